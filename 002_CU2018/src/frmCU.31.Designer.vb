@@ -1,0 +1,59 @@
+Partial Class frmCU
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents txtDB001473 As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents Label430 As System.Windows.Forms.Label
+    Friend WithEvents txtDB001471 As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents Label429 As System.Windows.Forms.Label
+    Friend WithEvents txtDB001470 As Janus.Windows.GridEX.EditControls.EditBox
+    Friend WithEvents Label428 As System.Windows.Forms.Label
+    Friend WithEvents Label427 As System.Windows.Forms.Label
+    Friend WithEvents txtDB001469 As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents Label425 As System.Windows.Forms.Label
+    Friend WithEvents Label426 As System.Windows.Forms.Label
+    Friend WithEvents cmbDB001468 As Janus.Windows.EditControls.UIComboBox
+    Friend WithEvents txtDB001467 As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents Label424 As System.Windows.Forms.Label
+    Friend WithEvents Label143 As System.Windows.Forms.Label
+    Friend WithEvents cmbDB001466 As Janus.Windows.EditControls.UIComboBox
+    Friend WithEvents Label423 As System.Windows.Forms.Label
+    Friend WithEvents txtDB001465 As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents Label422 As System.Windows.Forms.Label
+    Friend WithEvents UiTabPageG7 As Janus.Windows.UI.Tab.UITabPage
+    Friend WithEvents Label442 As System.Windows.Forms.Label
+    Friend WithEvents txtDB001492 As Janus.Windows.GridEX.EditControls.EditBox
+    Friend WithEvents txtDB001491 As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents Label441 As System.Windows.Forms.Label
+    Friend WithEvents txtDB001490 As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents Label440 As System.Windows.Forms.Label
+    Friend WithEvents Label439 As System.Windows.Forms.Label
+    Friend WithEvents txtDB001B89 As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents txtDB001A89 As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents Label438 As System.Windows.Forms.Label
+    Friend WithEvents Label437 As System.Windows.Forms.Label
+    Friend WithEvents txtDB001488 As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents Label436 As System.Windows.Forms.Label
+    Friend WithEvents txtDB001487 As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents Label435 As System.Windows.Forms.Label
+    Friend WithEvents Label434 As System.Windows.Forms.Label
+    Friend WithEvents cmbDB001486 As Janus.Windows.EditControls.UIComboBox
+    Friend WithEvents txtDB001485 As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents Label433 As System.Windows.Forms.Label
+    Friend WithEvents Label432 As System.Windows.Forms.Label
+    Friend WithEvents cmbDB001484 As Janus.Windows.EditControls.UIComboBox
+    Friend WithEvents UiTabPageG12 As Janus.Windows.UI.Tab.UITabPage
+    Friend WithEvents UiGroupBox14 As Janus.Windows.EditControls.UIGroupBox
+    Friend WithEvents txtDF001813 As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents Label478 As System.Windows.Forms.Label
+    Friend WithEvents txtDF001812 As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents Label479 As System.Windows.Forms.Label
+    Friend WithEvents txtDF001811 As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents Label480 As System.Windows.Forms.Label
+    Friend WithEvents txtDF001810 As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents Label481 As System.Windows.Forms.Label
+    Friend WithEvents txtDF001809 As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents Label482 As System.Windows.Forms.Label
+    Friend WithEvents Label483 As System.Windows.Forms.Label
+    Friend WithEvents txtDF001807 As Janus.Windows.GridEX.EditControls.NumericEditBox
+
+End Class

@@ -1,0 +1,50 @@
+Partial Class frmCU
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label206 As System.Windows.Forms.Label
+    Friend WithEvents txtDN001025 As Janus.Windows.GridEX.EditControls.EditBox
+    Friend WithEvents Label207 As System.Windows.Forms.Label
+    Friend WithEvents txtDN001024 As Janus.Windows.GridEX.EditControls.EditBox
+    Friend WithEvents Label208 As System.Windows.Forms.Label
+    Friend WithEvents txtDN001023 As Janus.Windows.GridEX.EditControls.EditBox
+    Friend WithEvents Label451 As System.Windows.Forms.Label
+    Friend WithEvents txtDN001022 As Janus.Windows.GridEX.EditControls.EditBox
+    Friend WithEvents Label633 As System.Windows.Forms.Label
+    Friend WithEvents txtDN001021 As Janus.Windows.GridEX.EditControls.EditBox
+    Friend WithEvents txtDB001111 As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents txtDF001808 As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents txtDF001874 As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents txtDF001881 As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents chkENORESSHUMAKER As Janus.Windows.EditControls.UICheckBox
+    Friend WithEvents UiGroupBox31 As Janus.Windows.EditControls.UIGroupBox
+    Friend WithEvents txtANNOTAZIONI As Janus.Windows.GridEX.EditControls.EditBox
+    Friend WithEvents JanusSuperTip1 As Janus.Windows.Common.JanusSuperTip
+    Friend WithEvents cmdHelpAnnotazioni As Janus.Windows.EditControls.UIButton
+    Friend WithEvents Label637 As System.Windows.Forms.Label
+    Friend WithEvents txtDC001072 As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents chkDB001053 As Janus.Windows.EditControls.UICheckBox
+    Friend WithEvents Label334 As System.Windows.Forms.Label
+    Friend WithEvents txtDB001475 As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents UiGroupBox54 As Janus.Windows.EditControls.UIGroupBox
+    Friend WithEvents chkDB001706 As Janus.Windows.EditControls.UICheckBox
+    Friend WithEvents Label646 As System.Windows.Forms.Label
+    Friend WithEvents txtDB001705 As Janus.Windows.GridEX.EditControls.EditBox
+    Friend WithEvents txtDB001704 As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents cmbDB001703 As Janus.Windows.EditControls.UIComboBox
+    Friend WithEvents Label649 As System.Windows.Forms.Label
+    Friend WithEvents cmbDB001702 As Janus.Windows.EditControls.UIComboBox
+    Friend WithEvents Label647 As System.Windows.Forms.Label
+    Friend WithEvents txtDB001701 As Janus.Windows.GridEX.EditControls.EditBox
+    Friend WithEvents Label648 As System.Windows.Forms.Label
+    Friend WithEvents Label650 As System.Windows.Forms.Label
+    Friend WithEvents txtAU001108 As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents Label517 As System.Windows.Forms.Label
+    Friend WithEvents txtAU001104 As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents Label84 As System.Windows.Forms.Label
+    Friend WithEvents Label651 As System.Windows.Forms.Label
+    Friend WithEvents txtFUSIONECOMUNI2018 As Janus.Windows.GridEX.EditControls.EditBox
+    Friend WithEvents UiGroupBox15 As Janus.Windows.EditControls.UIGroupBox
+    Friend WithEvents chkDB001612 As Janus.Windows.EditControls.UICheckBox
+    Friend WithEvents Label460 As System.Windows.Forms.Label
+    Friend WithEvents txtDB001611 As Janus.Windows.GridEX.EditControls.EditBox
+End Class

@@ -1,0 +1,4 @@
+Partial Class frmImportaCSV
+    Inherits System.Windows.Forms.Form
+
+End Class
