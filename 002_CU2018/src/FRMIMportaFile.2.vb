@@ -6,7 +6,7 @@ Imports System.Data.SqlClient
 Partial Public Class frmImportaFile
     Inherits System.Windows.Forms.Form
 
-    Private Sub Importa()
+    Friend Sub Importa(Optional ByVal FileDaImportare As String = "")
         Dim Percorso As String = ""
         Dim ImportatoQualcosa As Boolean = False
         Dim PrimoRecord As Boolean = True
@@ -27,7 +27,7 @@ Partial Public Class frmImportaFile
         OpenFileDialog.FileName = ""
         OpenFileDialog.Title = "Importa file"
         OpenFileDialog.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory)
-        OpenFileDialog.ShowDialog()
+        If FileDaImportare = "" Then OpenFileDialog.ShowDialog() Else OpenFileDialog.FileName = FileDaImportare
         Percorso = OpenFileDialog.FileName
 
         ' The path is empty when the dialog is cancelled.

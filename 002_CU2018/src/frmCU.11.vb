@@ -618,7 +618,7 @@ Partial Public Class frmCU
         ' Section F is filled from the DC fields. Besides plain values, it holds five coded
         ' strings (DC001008, DC001036, DC001038, DC001042, DC001048), and each one drives a row of
         ' twelve check boxes.
-        If chkQuadroF.Checked = True Then
+        If chkQuadroG.Checked = True Then
 
             txtDC001001.Value = DC001001
             chkDC001002.Checked = DC001002
@@ -1034,7 +1034,7 @@ Partial Public Class frmCU
 
         ' Section F2 is filled from the DF fields. Every control here takes its value directly,
         ' with no decoding.
-        If chkQuadroF2.Checked = True Then
+        If chkQuadroG.Checked = True Then
 
             txtDF001801.Value = DF001801
             txtDF001802.Value = DF001802
@@ -1172,7 +1172,7 @@ Partial Public Class frmCU
 
         ' Section F3 is filled from the DN fields, all through Text, so each value reaches its
         ' control as a string.
-        If chkQuadroF3.Checked = True Then
+        If chkQuadroG.Checked = True Then
 
             txtDN001001.Text = DN001001
             txtDN001002.Text = DN001002
@@ -1226,7 +1226,7 @@ Partial Public Class frmCU
         End If
 
         ' The annotations section is a single free-text field.
-        If chkQuadroANNOTAZIONI.Checked = True Then
+        If chkQuadroG.Checked = True Then
 
             txtANNOTAZIONI.Text = ANNOTAZIONI
 

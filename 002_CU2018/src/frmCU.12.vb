@@ -9,7 +9,7 @@ Partial Public Class frmCU
     ''' Any combination of flags is valid, and all False leaves the form untouched. Only the
     ''' controls named here are reset; any other control on the form keeps its current value.
     ''' </summary>
-    Private Sub SvuotaCampiGHL(G As Boolean, H As Boolean, L As Boolean)
+    Private Sub SvuotaCampiGHL(G As Boolean, Optional H As Boolean = False, Optional L As Boolean = False)
 
         ' The blocks always run in the order L, then H, then G. If any of these controls raise
         ' change events, their handlers fire in that order, one line at a time.

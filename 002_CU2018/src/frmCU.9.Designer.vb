@@ -1054,7 +1054,7 @@ Partial Class frmCU
     Friend WithEvents Label645 As System.Windows.Forms.Label
     Friend WithEvents Label660 As System.Windows.Forms.Label
     Friend WithEvents Label385 As System.Windows.Forms.Label
-    Friend WithEvents txtDB001595 As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents txtDB001595 As Janus.Windows.GridEX.EditControls.EditBox
     Friend WithEvents txtDB001588 As Janus.Windows.GridEX.EditControls.NumericEditBox
     Friend WithEvents txtDB001589 As Janus.Windows.GridEX.EditControls.NumericEditBox
     Friend WithEvents txtDB001592 As Janus.Windows.GridEX.EditControls.NumericEditBox

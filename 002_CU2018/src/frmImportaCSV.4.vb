@@ -116,56 +116,56 @@ Partial Public Class frmImportaCSV
                 Dato(0) = "1"
                 'DB0001
                 'Casella 1 Codice Fiscale 16 alfanumerici
-                Dato(1) = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, 0)), 16)
+                Dato(1) = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, 0)), 16)
                 'Casella 2 Cognome 24 alfanumerici
-                Dato(2) = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, 1)), 24)
+                Dato(2) = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, 1)), 24)
                 'Casella 3 Nome 20 alfanumerici
-                Dato(3) = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, 2)), 20)
+                Dato(3) = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, 2)), 20)
                 'Casella 4 Sesso 1 alfanumerico
-                Dato(4) = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, 3)), 1)
+                Dato(4) = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, 3)), 1)
                 'Casella 5 Data nascita 10 data
-                Dato(5) = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, 4)), 10)
+                Dato(5) = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, 4)), 10)
                 'Casella 6 Comune 35 alfanumerici
-                Dato(6) = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, 5)), 35)
+                Dato(6) = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, 5)), 35)
                 'Casella 7 Provincia 2 alfanumerici
-                Dato(7) = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, 6)), 2)
+                Dato(7) = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, 6)), 2)
                 'Casella 8 NazioneEstera 3 alfanumerici
-                Dato(8) = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, 7)), 3)
+                Dato(8) = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, 7)), 3)
                 'Casella 9 Cessazione 1 alfanumerico
-                Dato(9) = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, 8)), 1)
+                Dato(9) = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, 8)), 1)
                 'Casella 10 Codice Carica 1 alfanumerico
-                Dato(10) = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, 9)), 1)
+                Dato(10) = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, 9)), 1)
                 'Se nel file c'è seconda carica mancherà la terza in ordine alfabetico codice fiscale
                 'Casella 11 Comune di domicilio fiscale ridummza altrimenti
-                Dato(11) = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, 10)), 35)
+                Dato(11) = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, 10)), 35)
                 'Casella 12 Provincia 2 alfanumerici
-                Dato(12) = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, 11)), 2)
+                Dato(12) = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, 11)), 2)
                 'Casella 13 Nazione 4 alfanumerici
-                Dato(13) = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, 12)), 4)
+                Dato(13) = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, 12)), 4)
                 'Casella CAP 34
-                Dato(34) = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, 13)), 4)
+                Dato(34) = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, 13)), 4)
                 'Casella 14 Comune di Domicilio 35 alfanumerici
-                Dato(14) = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, 14)), 35)
+                Dato(14) = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, 14)), 35)
                 'Casella 15 Provincia 2 alfanumerici
-                Dato(15) = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, 15)), 2)
+                Dato(15) = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, 15)), 2)
                 'Casella 16 Nazione estera 4 alfanumerici
-                Dato(16) = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, 16)), 4)
+                Dato(16) = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, 16)), 4)
                 'Casella CAP 33
-                Dato(33) = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, 17)), 4)
+                Dato(33) = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, 17)), 4)
                 'Casella 17 Codice Fiscale 16 alfanumerici
                 '  da impostare uguale a casella 1
-                Dato(17) = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, 18)), 16)
+                Dato(17) = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, 18)), 16)
                 'Casella 18 Codice Fiscale 16 alfanumerici
                 'se percettore occasionale indicare i dati del responsabile
-                Dato(18) = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, 19)), 16)
+                Dato(18) = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, 19)), 16)
                 'Casella 19 Cognome o Ragione Sociale 40 alfanumerici
-                Dato(19) = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, 20)), 40)
+                Dato(19) = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, 20)), 40)
                 'Casella 20 Nome 40 alfanumerici
-                Dato(20) = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, 21)), 40)
+                Dato(20) = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, 21)), 40)
                 'Casella 32 Sesso di nascita 1 alfanumerici
-                Dato(32) = DaXABoolean(Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, 22)), 1))
+                Dato(32) = DaXABoolean(Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, 22)), 1))
                 'Casella 31 (campo nascosto) non gestito per DB001 Data di nascita del responsabile 10 data
-                Dato(21) = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, 23)), 16)
+                Dato(21) = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, 23)), 16)
                 'Casella 21 Dati eliminazione
                 Dato(22) = True
                 'Casella 22 Dati duplicati
@@ -174,7 +174,7 @@ Partial Public Class frmImportaCSV
                 ' of the file feeds them.
                 Dato(35) = False
                 'Casella Codice Fiscale società che cede immobile
-                Dato(25) = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, 619)), 16)
+                Dato(25) = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, 619)), 16)
                 'Casella Numero Moduli
                 Dato(26) = 1
                 ' Dato(25), just above, reads column 619 by fixed index rather than through n. It
@@ -236,15 +236,15 @@ Partial Public Class frmImportaCSV
                 n = n + 1
                 ' The period dates are kept as text of at most 10 characters and are not checked
                 ' as dates, unlike the birth date in casella 5.
-                DB001008 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 10)
+                DB001008 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 10)
                 'Casella 109 Periodo di riferimento di cui al rigo 101 data Al ()
                 n = n + 1
-                DB001009 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 10)
+                DB001009 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 10)
                 'Casella 110 Spese per addetti all assistenza personale certificate 1 alfanumerico
                 n = n + 1
                 ' Only the first character left by TogliSpazi is passed to DaXABoolean. The rest
                 ' of a flag cell is ignored.
-                DB001010 = DaXABoolean(Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1))
+                DB001010 = DaXABoolean(Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1))
                 'Casella 111 Totale delle detrazioni di cui all'articolo 11, 3 comma, del TUIR 13 numerico
                 n = n + 1
                 DB001011 = CNumero(CSVReader.GetCell(IndiceRiga, n))
@@ -304,13 +304,13 @@ Partial Public Class frmImportaCSV
                 n = n + 1
                 'Voce 3
                 'Casella 162 Aliquota 1 alfanumerici
-                DB001051 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1)
+                DB001051 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1)
                 'Casella 163 Lavoro frontaliere 1 alfanumerico
                 n = n + 1
-                DB001052 = DaXABoolean(Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1))
+                DB001052 = DaXABoolean(Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1))
                 'Casella 164 Ramazioni militari 1 alfanumerico
                 n = n + 1
-                DB001053 = DaXABoolean(Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1))
+                DB001053 = DaXABoolean(Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1))
                 'Casella 165 Saldo finale di imposta a debito 13 numerici
                 n = n + 1
                 DB001054 = CNumero(CSVReader.GetCell(IndiceRiga, n))
@@ -362,7 +362,7 @@ Partial Public Class frmImportaCSV
                 DB001084 = CNumero(CSVReader.GetCell(IndiceRiga, n))
                 'Voce 115 casella 195 Reddito di lavoro dipendente e assimilati di cui al rigo 121 di Euro 4 alfanumerico
                 n = n + 1
-                DB001085 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 4)
+                DB001085 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 4)
 
                 'Percettori occ. DB001010
                 'Voce 116 casella 201 Reddito di lavoro dipendente e assimilati di cui al rigo 121 di Euro 13 numerico
@@ -411,13 +411,13 @@ Partial Public Class frmImportaCSV
                 DB001122 = CNumero(CSVReader.GetCell(IndiceRiga, n))
                 'Voce 128 casella 243 Importo al 31/12/2017 1 numerico
                 n = n + 1
-                DB001123 = DaXABoolean(Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1))
+                DB001123 = DaXABoolean(Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1))
                 'Voce 129 casella 244 Importo al 31/12/2017 13 numerico
                 n = n + 1
                 DB001124 = CNumero(CSVReader.GetCell(IndiceRiga, n))
                 'Voce 130 casella 245 Importo al 31/12/2017 4 alfanumerico
                 n = n + 1
-                DB001125 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 4)
+                DB001125 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 4)
                 'Voce 131 casella 246 Importo al 31/12/2017 13 numerico
                 n = n + 1
                 DB001126 = CNumero(CSVReader.GetCell(IndiceRiga, n))
@@ -426,7 +426,7 @@ Partial Public Class frmImportaCSV
                 DB001127 = CNumero(CSVReader.GetCell(IndiceRiga, n))
                 'Voce 133 casella 248 Importo al 31/12/2017 1 numerico
                 n = n + 1
-                DB001128 = DaXABoolean(Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1))
+                DB001128 = DaXABoolean(Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1))
 
                 'DB001024    
                 'Voce 134 casella 251 Importo al 31/12/2017 13 numerico
@@ -532,7 +532,7 @@ Partial Public Class frmImportaCSV
                 DB001284 = CNumero(CSVReader.GetCell(IndiceRiga, n))
                 'Voce 216 casella 325 Importo al 31/12/2017 4 alfanumerico
                 n = n + 1
-                DB001285 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 4)
+                DB001285 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 4)
 
                 'DB001031    
                 'Voce 217 casella 331 Importo al 31/12/2017 13 numerico
@@ -581,13 +581,13 @@ Partial Public Class frmImportaCSV
                 DB001322 = CNumero(CSVReader.GetCell(IndiceRiga, n))
                 'Voce 239 casella 373 Importo al 31/12/2017 13 numerico
                 n = n + 1
-                DB001323 = DaXABoolean(Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1))
+                DB001323 = DaXABoolean(Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1))
                 'Voce 240 casella 374 Importo al 31/12/2017 13 numerico
                 n = n + 1
                 DB001324 = CNumero(CSVReader.GetCell(IndiceRiga, n))
                 'Voce 241 casella 375 Importo al 31/12/2017 4 alfanumerico
                 n = n + 1
-                DB001325 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 4)
+                DB001325 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 4)
                 'Voce 242 casella 376 Importo al 31/12/2017 13 numerico
                 n = n + 1
                 DB001326 = CNumero(CSVReader.GetCell(IndiceRiga, n))
@@ -596,7 +596,7 @@ Partial Public Class frmImportaCSV
                 DB001327 = CNumero(CSVReader.GetCell(IndiceRiga, n))
                 'Voce 244 casella 378 Importo al 31/12/2017 1 numerico
                 n = n + 1
-                DB001328 = DaXABoolean(Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1))
+                DB001328 = DaXABoolean(Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1))
 
                 'DB001036 
                 'Voce 249 casella 391 Importo al 31/12/2017 13 numerico
@@ -697,7 +697,7 @@ Partial Public Class frmImportaCSV
                 DB001375 = CNumero(CSVReader.GetCell(IndiceRiga, n))
                 'Voce 285 casella 446 Importo al 31/12/2017 4 alfanumerico
                 n = n + 1
-                DB001376 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 4)
+                DB001376 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 4)
                 'Voce 286 casella 447 Importo al 31/12/2017 13 numerico
                 n = n + 1
                 DB001377 = CNumero(CSVReader.GetCell(IndiceRiga, n))
@@ -732,7 +732,7 @@ Partial Public Class frmImportaCSV
                 DB001398 = CNumero(CSVReader.GetCell(IndiceRiga, n))
                 'Voce 299 casella 469 Importo al 31/12/2017 16 alfanumerico
                 n = n + 1
-                DB001399 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
+                DB001399 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
 
                 'DB001081    
                 'Voce 301 casella 481 Importo al 31/12/2017 13 numerico
@@ -752,7 +752,7 @@ Partial Public Class frmImportaCSV
                 DB001414 = CNumero(CSVReader.GetCell(IndiceRiga, n))
                 'Voce 305 casella 485 Importo al 31/12/2017 13 numerico
                 n = n + 1
-                DB001415 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 10)
+                DB001415 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 10)
                 'Voce 306 casella 486 Importo al 31/12/2017 13 numerico
                 n = n + 1
                 DB001416 = CNumero(CSVReader.GetCell(IndiceRiga, n))
@@ -779,16 +779,16 @@ Partial Public Class frmImportaCSV
                 DB001423 = CNumero(CSVReader.GetCell(IndiceRiga, n))
                 'Voce 314 casella 494 Redditi assimilati di lavoro dipendente 16 alfanumerico
                 n = n + 1
-                DB001424 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
+                DB001424 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
                 'Voce 315 casella 495 Redditi assimilati di lavoro dipendente 16 alfanumerico
                 n = n + 1
-                DB001425 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
+                DB001425 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
                 'Voce 316 casella 496 Redditi assimilati di lavoro dipendente 16 alfanumerico
                 n = n + 1
-                DB001426 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
+                DB001426 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
                 'Voce 317 casella 497 Redditi assimilati di lavoro dipendente 16 alfanumerico
                 n = n + 1
-                DB001427 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
+                DB001427 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
 
                 'DB001091    
                 'Voce 320 casella 561 Redditi assimilati di lavoro dipendente 13 numerico
@@ -830,10 +830,10 @@ Partial Public Class frmImportaCSV
                 DB001442 = CNumero(CSVReader.GetCell(IndiceRiga, n))
                 'Voce 332 casella 573 Redditi assimilati di lavoro dipendente 13 numerico
                 n = n + 1
-                DB001443 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
+                DB001443 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
                 'Voce 333 casella 574 Redditi assimilati di lavoro dipendente 1 numerico
                 n = n + 1
-                DB001444 = DaXABoolean(Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1))
+                DB001444 = DaXABoolean(Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1))
 
                 'DB001301
                 'Voce 520 casella 751 Redditi assimilati di lavoro dipendente 13 numerico
@@ -885,7 +885,7 @@ Partial Public Class frmImportaCSV
                 DB001469 = CNumero(CSVReader.GetCell(IndiceRiga, n))
                 'Voce 335 casella 766 Importo al 31/12 Redditi assimilati di lavoro dipendente 4 alfanumerico
                 n = n + 1
-                DB001470 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 4)
+                DB001470 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 4)
                 'Voce 336 casella 767 Importo al 31/12 Redditi assimilati di lavoro dipendente 13 numerico
                 n = n + 1
                 DB001471 = CNumero(CSVReader.GetCell(IndiceRiga, n))
@@ -903,10 +903,10 @@ Partial Public Class frmImportaCSV
                 DB001475 = CNumero(CSVReader.GetCell(IndiceRiga, n))
                 'Voce 341 casella 772 Esame formazione e cattedra 1 alfanumerico
                 n = n + 1
-                DB001476 = DaXABoolean(Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1))
+                DB001476 = DaXABoolean(Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1))
                 'Voce 342 casella 773 Esame formazione e cattedra 1 alfanumerico
                 n = n + 1
-                DB001477 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1)
+                DB001477 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1)
                 'Voce 343 casella 774 Esame formazione e cattedra 13 numerico
                 n = n + 1
                 DB001478 = CNumero(CSVReader.GetCell(IndiceRiga, n))
@@ -928,7 +928,7 @@ Partial Public Class frmImportaCSV
                 DB001485 = CNumero(CSVReader.GetCell(IndiceRiga, n))
                 'Voce 21 casella 780 Importo al 31/12 Esame formazione e cattedra 13 numerico
                 n = n + 1
-                DB001486 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1)
+                DB001486 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1)
                 'Voce 22 casella 781 Importo al 31/12 Esame formazione e cattedra 13 numerico
                 n = n + 1
                 DB001487 = CNumero(CSVReader.GetCell(IndiceRiga, n))
@@ -949,7 +949,7 @@ Partial Public Class frmImportaCSV
                 DB001491 = CNumero(CSVReader.GetCell(IndiceRiga, n))
                 'Voce 347 casella 795 Esame formazione e cattedra 16 alfanumerico
                 n = n + 1
-                DB001492 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
+                DB001492 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
 
                 'Voce 34 casella 805 Tabello lla anni precedenti 13 numerico
                 n = n + 1
@@ -984,7 +984,7 @@ Partial Public Class frmImportaCSV
                 DB001514 = CNumero(CSVReader.GetCell(IndiceRiga, n))
                 'Voce 46 casella 819 Comuni Tassato 4 alfanumerico
                 n = n + 1
-                DB001515 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 4)
+                DB001515 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 4)
                 'Voce 47 casella 820 Comuni Tassato 13 numerico
                 n = n + 1
                 DB001516 = CNumero(CSVReader.GetCell(IndiceRiga, n))
@@ -1003,10 +1003,10 @@ Partial Public Class frmImportaCSV
                 DB001520 = CNumero(CSVReader.GetCell(IndiceRiga, n))
                 'Voce 54 casella 827 Reddito Tassato 4 alfanumerico
                 n = n + 1
-                DB001521 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 4)
+                DB001521 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 4)
                 'Voce 55 casella 828 Reddito Tassato 16 alfanumerico
                 n = n + 1
-                DB001522 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
+                DB001522 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
 
                 'DB001351 
                 'Voce 630 casella 836 Reddito Tassato 13 numerico
@@ -1027,7 +1027,7 @@ Partial Public Class frmImportaCSV
                 DB001535 = CNumero(CSVReader.GetCell(IndiceRiga, n))
                 'Voce 635 casella 841 punente Tassato 16 alfanumerico
                 n = n + 1
-                DB001536 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
+                DB001536 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
                 'Voce 636 casella 845 Reddito Tassato 13 numerico
                 n = n + 1
                 DB001537 = CNumero(CSVReader.GetCell(IndiceRiga, n))
@@ -1165,7 +1165,7 @@ Partial Public Class frmImportaCSV
                 DB001592 = CNumero(CSVReader.GetCell(IndiceRiga, n))
                 'Voce 60 casella 925 Codice Fiscale del comune Lavoro dipendente 16 alfanumerico
                 n = n + 1
-                DB001595 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
+                DB001595 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
                 'Voce 62 casella 927 Contributi 13 numerico
                 n = n + 1
                 DB001596 = CNumero(CSVReader.GetCell(IndiceRiga, n))
@@ -1189,23 +1189,23 @@ Partial Public Class frmImportaCSV
                 DB001602 = CNumero(CSVReader.GetCell(IndiceRiga, n))
                 'Voce 70 casella 935 Contributi 16 alfanumerico
                 n = n + 1
-                DB001611 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
+                DB001611 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
 
                 'Voce 72 casella 1001 Spese per addetti all assistenza personale certificate 1 alfanumerico
                 n = n + 1
                 ' DB001612, DB001613 and DB601001 are columns 323 to 325. The spouse fields
                 ' DB601004 and DB601005 follow on 326 and 327.
-                DB001612 = DaXABoolean(Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1))
+                DB001612 = DaXABoolean(Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1))
                 'Voce 73 casella 1002 Spese per addetti all assistenza personale certificate 1 alfanumerico
                 n = n + 1
-                DB001613 = DaXABoolean(Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1))
+                DB001613 = DaXABoolean(Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1))
                 'Voce 74 casella 1003 Spese per addetti all assistenza personale certificate 1 alfanumerico
                 n = n + 1
-                DB601001 = DaXABoolean(Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1))
+                DB601001 = DaXABoolean(Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1))
 
                 'Voce 78 casella 1010 Dati relativi al coniuge 16 alfanumerico
                 n = n + 1
-                DB601004 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
+                DB601004 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
                 'Voce 79 casella 1011 Dati relativi al coniuge 13 numerici
                 n = n + 1
                 DB601005 = CNumero(CSVReader.GetCell(IndiceRiga, n))
@@ -1215,10 +1215,10 @@ Partial Public Class frmImportaCSV
                 ' The eight child blocks DB602 to DB609 each take the same seven columns: 001,
                 ' 004, 005, 006, A07, B07 and 008. That is 56 columns in all, 328 to 383. Adding a
                 ' column to one block shifts every block after it and everything that follows.
-                DB602001 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1)
+                DB602001 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1)
                 'Voce 81 casella 1013 Dati relativi al primo figlio 16 alfanumerico
                 n = n + 1
-                DB602004 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
+                DB602004 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
                 'Voce 82 casella 1014 Dati relativi al primo figlio 13 numerici
                 n = n + 1
                 DB602005 = CNumero(CSVReader.GetCell(IndiceRiga, n))
@@ -1230,7 +1230,7 @@ Partial Public Class frmImportaCSV
                 DB602A07 = CNumero(CSVReader.GetCell(IndiceRiga, n))
                 'Voce 90 casella 1025 Dati relativi al primo figlio 1 Alfanumerico
                 n = n + 1
-                DB602B07 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1)
+                DB602B07 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1)
                 ' This increment moves n to the column of DB602008, which is read after the check
                 ' below. The check itself reads no column, so the two lines may not be separated
                 ' by another read.
@@ -1241,14 +1241,14 @@ Partial Public Class frmImportaCSV
                     If DB602B07 <> "C" Then DB602B07 = ""
                 End If
                 'Voce 83 casella 1016 Dati relativi al primo figlio 1 alfanumerico
-                DB602008 = DaXABoolean(Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1))
+                DB602008 = DaXABoolean(Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1))
 
                 'Voce 84 casella 1017 Dati relativi al secondo figlio 1 alfanumerica + 1 numerici
                 n = n + 1
-                DB603001 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1)
+                DB603001 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1)
                 'Voce 85 casella 1018 Dati relativi al secondo figlio 16 alfanumerico
                 n = n + 1
-                DB603004 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
+                DB603004 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
                 'Voce 86 casella 1019 Dati relativi al secondo figlio 13 numerici
                 n = n + 1
                 DB603005 = CNumero(CSVReader.GetCell(IndiceRiga, n))
@@ -1259,7 +1259,7 @@ Partial Public Class frmImportaCSV
                 DB603A07 = CNumero(CSVReader.GetCell(IndiceRiga, n))
                 '                Voce 90 casella 1028 Dati relativi al secondo figlio 1 Alfanumerico
                 n = n + 1
-                DB603B07 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1)
+                DB603B07 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1)
                 ' As for the first child, this increment belongs to the flag read after the check,
                 ' DB603008.
                 n = n + 1
@@ -1268,14 +1268,14 @@ Partial Public Class frmImportaCSV
                     If DB603B07 <> "C" Then DB603B07 = ""
                 End If
                 'Voce 87 casella 1020 Dati relativi al secondo figlio 1 alfanumerico
-                DB603008 = DaXABoolean(Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1))
+                DB603008 = DaXABoolean(Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1))
 
                 'Voce 88 casella 1021 Dati relativi al terzo figlio 1 alfanumerica + 1 numerici
                 n = n + 1
-                DB604001 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1)
+                DB604001 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1)
                 'Voce 89 casella 1022 Dati relativi al terzo figlio 16 alfanumerico
                 n = n + 1
-                DB604004 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
+                DB604004 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
                 ''Voce 90 casella 1023 Dati relativi al terzo figlio 13 numerici
                 n = n + 1
                 DB604005 = CNumero(CSVReader.GetCell(IndiceRiga, n))
@@ -1284,7 +1284,7 @@ Partial Public Class frmImportaCSV
                 n = n + 1
                 DB604A07 = CNumero(CSVReader.GetCell(IndiceRiga, n))
                 n = n + 1
-                DB604B07 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1)
+                DB604B07 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1)
                 n = n + 1
                 ' Same rule for the third child. The increment just above already points n at
                 ' DB604008.
@@ -1292,13 +1292,13 @@ Partial Public Class frmImportaCSV
                     If DB604B07 <> "C" Then DB604B07 = ""
                 End If
                 ' B Dati relativi al terzo figlio flag
-                DB604008 = DaXABoolean(Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1))
+                DB604008 = DaXABoolean(Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1))
 
                 ' B Dati relativi al quarto figlio
                 n = n + 1
-                DB605001 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1)
+                DB605001 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1)
                 n = n + 1
-                DB605004 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
+                DB605004 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
                 n = n + 1
                 DB605005 = CNumero(CSVReader.GetCell(IndiceRiga, n))
                 n = n + 1
@@ -1306,20 +1306,20 @@ Partial Public Class frmImportaCSV
                 n = n + 1
                 DB605A07 = CNumero(CSVReader.GetCell(IndiceRiga, n))
                 n = n + 1
-                DB605B07 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1)
+                DB605B07 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1)
                 n = n + 1
                 ' Same rule for the fourth child block, DB605.
                 If DB605B07 <> "" Then
                     If DB605B07 <> "C" Then DB605B07 = ""
                 End If
                 ' B Dati relativi al quarto figlio flag
-                DB605008 = DaXABoolean(Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1))
+                DB605008 = DaXABoolean(Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1))
 
                 ' B Dati relativi altri figli 1
                 n = n + 1
-                DB606001 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1)
+                DB606001 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1)
                 n = n + 1
-                DB606004 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
+                DB606004 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
                 n = n + 1
                 DB606005 = CNumero(CSVReader.GetCell(IndiceRiga, n))
                 n = n + 1
@@ -1327,20 +1327,20 @@ Partial Public Class frmImportaCSV
                 n = n + 1
                 DB606A07 = CNumero(CSVReader.GetCell(IndiceRiga, n))
                 n = n + 1
-                DB606B07 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1)
+                DB606B07 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1)
                 n = n + 1
                 ' Same rule for DB606. A non-"C" code is dropped silently, not flagged.
                 If DB606B07 <> "" Then
                     If DB606B07 <> "C" Then DB606B07 = ""
                 End If
                 ' B Dati relativi ad altri figli 1 flag
-                DB606008 = DaXABoolean(Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1))
+                DB606008 = DaXABoolean(Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1))
 
                 ' B Dati relativi ad altri figli 2
                 n = n + 1
-                DB607001 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1)
+                DB607001 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1)
                 n = n + 1
-                DB607004 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
+                DB607004 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
                 n = n + 1
                 DB607005 = CNumero(CSVReader.GetCell(IndiceRiga, n))
                 n = n + 1
@@ -1348,20 +1348,20 @@ Partial Public Class frmImportaCSV
                 n = n + 1
                 DB607A07 = CNumero(CSVReader.GetCell(IndiceRiga, n))
                 n = n + 1
-                DB607B07 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1)
+                DB607B07 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1)
                 n = n + 1
                 ' Same rule for DB607.
                 If DB607B07 <> "" Then
                     If DB607B07 <> "C" Then DB607B07 = ""
                 End If
                 ' B Dati relativi ad altri figli 2 flag
-                DB607008 = DaXABoolean(Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1))
+                DB607008 = DaXABoolean(Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1))
 
                 ' B Dati relativi ad altri figli 3
                 n = n + 1
-                DB608001 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1)
+                DB608001 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1)
                 n = n + 1
-                DB608004 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
+                DB608004 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
                 n = n + 1
                 DB608005 = CNumero(CSVReader.GetCell(IndiceRiga, n))
                 n = n + 1
@@ -1369,20 +1369,20 @@ Partial Public Class frmImportaCSV
                 n = n + 1
                 DB608A07 = CNumero(CSVReader.GetCell(IndiceRiga, n))
                 n = n + 1
-                DB608B07 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1)
+                DB608B07 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1)
                 n = n + 1
                 ' Same rule for DB608.
                 If DB608B07 <> "" Then
                     If DB608B07 <> "C" Then DB608B07 = ""
                 End If
                 ' B Dati relativi ad altri figli 3 flag
-                DB608008 = DaXABoolean(Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1))
+                DB608008 = DaXABoolean(Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1))
 
                 ' B Dati relativi ad altri figli 4
                 n = n + 1
-                DB609001 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1)
+                DB609001 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1)
                 n = n + 1
-                DB609004 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
+                DB609004 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
                 n = n + 1
                 DB609005 = CNumero(CSVReader.GetCell(IndiceRiga, n))
                 n = n + 1
@@ -1390,14 +1390,14 @@ Partial Public Class frmImportaCSV
                 n = n + 1
                 DB609A07 = CNumero(CSVReader.GetCell(IndiceRiga, n))
                 n = n + 1
-                DB609B07 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1)
+                DB609B07 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1)
                 n = n + 1
                 ' Same rule for DB609, the last child block. DB610001 follows on the next column.
                 If DB609B07 <> "" Then
                     If DB609B07 <> "C" Then DB609B07 = ""
                 End If
                 ' B Dati relativi ad altri figli 4 flag
-                DB609008 = DaXABoolean(Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1))
+                DB609008 = DaXABoolean(Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1))
 
                 'DB610002    
                 'Voce 600 casella 2002 Importo al 31/12/2017 13 numerico
@@ -1411,7 +1411,7 @@ Partial Public Class frmImportaCSV
                 n = n + 1
                 ' DB001701 is column 385. The two comune sections take thirteen columns, 385 to
                 ' 397.
-                DB001701 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 4)
+                DB001701 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 4)
                 'Voce 11 casella 702 Dati relativi al comune ( sezione 1 ) 13 numerici
                 n = n + 1
                 DB001702 = CNumero(CSVReader.GetCell(IndiceRiga, n))
@@ -1423,17 +1423,17 @@ Partial Public Class frmImportaCSV
                 DB001704 = CNumero(CSVReader.GetCell(IndiceRiga, n))
                 'Voce 14 casella 704 Dati relativi al comune ( sezione 1 ) 15 alfanumerici
                 n = n + 1
-                DB001705 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
+                DB001705 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
                 'Voce 2 casella 706 Imposta comunale sugli oneri 1 alfanumerici
                 n = n + 1
-                DB001706 = DaXABoolean(Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1))
+                DB001706 = DaXABoolean(Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1))
 
                 'Voce 13 casella 707 Dati relativi al comune ( sezione 2 ) 16 alfanumerici
                 n = n + 1
-                DB001707 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
+                DB001707 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
                 'Voce 14 casella 708 Dati relativi al comune ( sezione 2 ) 4 alfanumerici
                 n = n + 1
-                DB001708 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 4)
+                DB001708 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 4)
                 'Voce 14 casella 709 Dati relativi al comune ( sezione 2 ) 13 numerici
                 n = n + 1
                 DB001709 = CNumero(CSVReader.GetCell(IndiceRiga, n))
@@ -1445,10 +1445,10 @@ Partial Public Class frmImportaCSV
                 DB001711 = CNumero(CSVReader.GetCell(IndiceRiga, n))
                 'Voce 14 casella 712 Dati relativi al comune ( sezione 2 ) 16 alfanumerici
                 n = n + 1
-                DB001712 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
+                DB001712 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
                 'Voce 14 casella 713 Dati relativi al comune ( sezione 2 ) 1 alfanumerici
                 n = n + 1
-                DB001713 = DaXABoolean(Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1))
+                DB001713 = DaXABoolean(Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1))
 
                 'Quadro C Unico persone fisiche
                 'Voce 15 nascosta del quadro C DC001001
@@ -1456,15 +1456,15 @@ Partial Public Class frmImportaCSV
                 n = n + 1
                 ' The C section starts at column 398 with dc001001. Its first twelve fields take
                 ' 398 to 409.
-                dc001001 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 10)
+                dc001001 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 10)
                 'Voce 18 casella 1111 Acquistato nel periodo d'imposta
                 n = n + 1
-                dc001002 = DaXABoolean(Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1))
+                dc001002 = DaXABoolean(Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1))
                 'Voce 19 DC001003    
                 'Venduto o sfrattato nell'esercizio 1
                 'Voce 20 (casella nascosta) data 10 Alfanumerici 
                 n = n + 1
-                dc001003 = DaXABoolean(Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1))
+                dc001003 = DaXABoolean(Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1))
                 'Voce 20 (casella nascosta) data 10 Alfanumerici 
                 n = n + 1
                 dc001004 = CNumero(CSVReader.GetCell(IndiceRiga, n))
@@ -1477,23 +1477,23 @@ Partial Public Class frmImportaCSV
                 'Voce 25 casella 1118  DC001007
                 'Immobile concesso in locazione 1
                 n = n + 1
-                dc001007 = DaXABoolean(Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1))
+                dc001007 = DaXABoolean(Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1))
                 'Voce 27 casella 1119 Immobile sfitto e/o concesso in locazione in base alla Legge 3
                 n = n + 1
                 ' VB names are not case sensitive, so dc001008 here is the same variable as the
                 ' DC001008 that is padded after the reads when it is left blank. Only the first 12
                 ' characters of the cell are kept here.
-                dc001008 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 12)
+                dc001008 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 12)
                 'incongruente: DC001008	numerico (0) non accetta gli spazi vuoti.
                 'Voce 28 casella 1121 Rendita catastale già rivalutata del 5 Euro
                 n = n + 1
-                dc001009 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
+                dc001009 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
                 'Voce 29 casella 1122 Data di inizio di concessione in locazione del periodo d’imposta
                 n = n + 1
-                dc001010 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
+                dc001010 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
                 'Voce 30 casella 1123 Data di fine di concessione in locazione del periodo d’imposta
                 n = n + 1
-                dc001011 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
+                dc001011 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
                 'Voce 31 casella 1124 Quota rendita fiscale attribuita per colui che effettua 2
                 n = n + 1
                 dc001012 = CNumero(CSVReader.GetCell(IndiceRiga, n))
@@ -1518,7 +1518,7 @@ Partial Public Class frmImportaCSV
                 'Voce 35 DC001017 Imposta sostitutiva Codice Amministrazione
                 n = n + 1
                 'DC001017    caratteri    4
-                dc001017 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 4)
+                dc001017 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 4)
 
                 'DC001018 - DC001076
                 n = n + 1
@@ -1558,21 +1558,21 @@ Partial Public Class frmImportaCSV
                 n = n + 1
                 DC001034 = CNumero(CSVReader.GetCell(IndiceRiga, n))
                 n = n + 1
-                DC001035 = DaXABoolean(Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1))
+                DC001035 = DaXABoolean(Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1))
                 n = n + 1
-                DC001036 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 12)
+                DC001036 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 12)
                 n = n + 1
-                DC001037 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
+                DC001037 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
                 n = n + 1
-                DC001038 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 12)
+                DC001038 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 12)
                 n = n + 1
-                DC001039 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
+                DC001039 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
                 n = n + 1
                 DC001040 = CNumero(CSVReader.GetCell(IndiceRiga, n))
                 n = n + 1
-                DC001041 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
+                DC001041 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
                 n = n + 1
-                DC001042 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 12)
+                DC001042 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 12)
                 n = n + 1
                 DC001043 = CNumero(CSVReader.GetCell(IndiceRiga, n))
                 n = n + 1
@@ -1582,21 +1582,21 @@ Partial Public Class frmImportaCSV
                 n = n + 1
                 DC001046 = CNumero(CSVReader.GetCell(IndiceRiga, n))
                 n = n + 1
-                DC001047 = DaXABoolean(Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1))
+                DC001047 = DaXABoolean(Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1))
                 n = n + 1
-                DC001048 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 12)
+                DC001048 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 12)
                 n = n + 1
-                DC001049 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
+                DC001049 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
                 n = n + 1
-                DC001050 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
+                DC001050 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
                 n = n + 1
-                DC001051 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
+                DC001051 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
                 n = n + 1
-                DC001052 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 50)
+                DC001052 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 50)
                 n = n + 1
-                DC001053 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
+                DC001053 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
                 n = n + 1
-                DC001054 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1)
+                DC001054 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1)
                 n = n + 1
                 DC001055 = CNumero(CSVReader.GetCell(IndiceRiga, n))
                 n = n + 1
@@ -1606,21 +1606,21 @@ Partial Public Class frmImportaCSV
                 n = n + 1
                 DC001058 = CNumero(CSVReader.GetCell(IndiceRiga, n))
                 n = n + 1
-                DC001059 = DaXABoolean(Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1))
+                DC001059 = DaXABoolean(Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1))
                 n = n + 1
                 DC001060 = CNumero(CSVReader.GetCell(IndiceRiga, n))
                 n = n + 1
-                DC001071 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1)
+                DC001071 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1)
                 n = n + 1
                 DC001072 = CNumero(CSVReader.GetCell(IndiceRiga, n))
                 n = n + 1
-                DC001073 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 5)
+                DC001073 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 5)
                 n = n + 1
-                DC001074 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 5)
+                DC001074 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 5)
                 n = n + 1
-                DC001075 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
+                DC001075 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
                 n = n + 1
-                DC001076 = DaXABoolean(Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1))
+                DC001076 = DaXABoolean(Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1))
 
                 'DF001801
                 'Voce 36 casella 1801 Canone rivalutato 13 numerico
@@ -1669,10 +1669,10 @@ Partial Public Class frmImportaCSV
                 'DF001803    
                 'Voce 49 casella 1814 Dati relativi ai contratti di locazione 10 alfanumerico
                 n = n + 1
-                DF001814 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 10)
+                DF001814 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 10)
                 'Voce 50 casella 1815 Dati relativi ai contratti di locazione 10 alfanumerico
                 n = n + 1
-                DF001815 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 10)
+                DF001815 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 10)
                 'Voce 51 casella 1816 Dati relativi ai contratti di locazione 13 numerico
                 n = n + 1
                 DF001816 = CNumero(CSVReader.GetCell(IndiceRiga, n))
@@ -1682,11 +1682,11 @@ Partial Public Class frmImportaCSV
 
                 'Voce 53 casella 1818 Dati relativi ai contratti di locazione 1 alfanumerico
                 n = n + 1
-                DF001818 = DaXABoolean(Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1))
+                DF001818 = DaXABoolean(Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1))
 
                 'Voce 54 casella 1819 Dati relativi ai contratti di locazione 16 alfanumerico
                 n = n + 1
-                DF001819 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
+                DF001819 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
 
                 'DF001804        
                 'Voce 13 casella 5001 Comodatario 1 Data 13 numerico
@@ -1717,7 +1717,7 @@ Partial Public Class frmImportaCSV
                 DF001824 = CNumero(CSVReader.GetCell(IndiceRiga, n))
                 'Voce 57 casella 1823 Comodatario 1 è al 31/12 dell'anno d’imposta 1 alfanumerico
                 n = n + 1
-                DF001825 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1)
+                DF001825 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1)
                 'Voce 58 casella 1824 Comodatario 1 è al 31/12 dell'anno d’imposta 13 numerico
                 n = n + 1
                 DF001826 = CNumero(CSVReader.GetCell(IndiceRiga, n))
@@ -1729,23 +1729,23 @@ Partial Public Class frmImportaCSV
                 DF001828 = CNumero(CSVReader.GetCell(IndiceRiga, n))
                 'Voce 61 casella 1827 Comodatario 1 è al 31/12 dell'anno d’imposta 4 alfanumerico
                 n = n + 1
-                DF001829 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 4)
+                DF001829 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 4)
 
                 'Voce 62 casella 1828 Comodatario 1 è al 31/12 dell'anno d’imposta 13 numerico
                 n = n + 1
                 DF001830 = CNumero(CSVReader.GetCell(IndiceRiga, n))
                 'Voce 63 casella 1829 Comodatario 1 è al 31/12 dell'anno d’imposta 1 alfanumerico
                 n = n + 1
-                DF001831 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1)
+                DF001831 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1)
                 'Voce 64 casella 1830 Comodatario 1 è al 31/12 dell'anno d’imposta 13 numerico
                 n = n + 1
                 DF001832 = CNumero(CSVReader.GetCell(IndiceRiga, n))
                 'Voce 65 casella 1831 Comodatario 1 è al 31/12 dell'anno d’imposta 4 alfanumerico
                 n = n + 1
-                DF001833 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 4)
+                DF001833 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 4)
                 'Voce 66 casella 1832 Comodatario 1 è al 31/12 dell'anno d’imposta 16 alfanumerico
                 n = n + 1
-                DF001834 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
+                DF001834 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
 
                 'DF001805
                 'Voce 67 casella 1835 Comodatario 1 13 numerico
@@ -1779,7 +1779,7 @@ Partial Public Class frmImportaCSV
                 DF001840 = CNumero(CSVReader.GetCell(IndiceRiga, n))
                 'Voce 76 casella 1841 Dati riguardante il comodatario 1 alfanumerico
                 n = n + 1
-                DF001841 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1)
+                DF001841 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1)
                 'Voce 77 casella 1842 Dati riguardante il comodatario 13 numerico
                 n = n + 1
                 DF001842 = CNumero(CSVReader.GetCell(IndiceRiga, n))
@@ -1791,7 +1791,7 @@ Partial Public Class frmImportaCSV
                 DF001844 = CNumero(CSVReader.GetCell(IndiceRiga, n))
                 'Voce 80 casella 1845 Dati riguardante il comodatario 4 alfanumerico
                 n = n + 1
-                DF001845 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 4)
+                DF001845 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 4)
 
                 'DF001807
                 'Voce 81 casella 1846 Dati riguardante il comodatario 13 numerico
@@ -1808,25 +1808,25 @@ Partial Public Class frmImportaCSV
                 DF001849 = CNumero(CSVReader.GetCell(IndiceRiga, n))
                 'Voce 84 casella 1850 Dati riguardante il comodatario 13 numerico
                 n = n + 1
-                DF001850 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1)
+                DF001850 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1)
                 'Voce 85 casella 1851 Dati riguardante il comodatario 13 numerico
                 n = n + 1
                 DF001851 = CNumero(CSVReader.GetCell(IndiceRiga, n))
                 'Voce 86 casella 1852 Dati riguardante il comodatario 4 alfanumerico
                 n = n + 1
-                DF001852 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 4)
+                DF001852 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 4)
                 'Voce 87 casella 1853 Dati riguardante il comodatario 16 alfanumerico
                 n = n + 1
-                DF001853 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
+                DF001853 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
                 'Voce 88 casella 1854 Dati riguardante il comodatario 1 alfanumerico
                 n = n + 1
-                DF001854 = DaXABoolean(Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1))
+                DF001854 = DaXABoolean(Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1))
                 'Voce 89 casella 1855 Dati riguardante il comodatario 1 alfanumerico
                 n = n + 1
-                DF001855 = DaXABoolean(Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1))
+                DF001855 = DaXABoolean(Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1))
                 'Voce 90 casella 1856 Dati riguardante il comodatario 16 alfanumerico
                 n = n + 1
-                DF001856 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
+                DF001856 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
 
                 'DF001808    
                 'Voce 2 casella 1857 Comodatario 13 numerico
@@ -1860,7 +1860,7 @@ Partial Public Class frmImportaCSV
                 DF001862 = CNumero(CSVReader.GetCell(IndiceRiga, n))
                 'Voce 96 casella 1866 Comodatario 1 alfanumerico
                 n = n + 1
-                DF001863 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1)
+                DF001863 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1)
                 'Voce 97 casella 1867 Comodatario 13 numerico
                 n = n + 1
                 DF001864 = CNumero(CSVReader.GetCell(IndiceRiga, n))
@@ -1872,7 +1872,7 @@ Partial Public Class frmImportaCSV
                 DF001866 = CNumero(CSVReader.GetCell(IndiceRiga, n))
                 'Voce 100 casella 1870 Comodatario 4 alfanumerico
                 n = n + 1
-                DF001867 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 4)
+                DF001867 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 4)
 
                 'DF001810    
                 'Voce 101 casella 1871 Comodatario 13 numerico
@@ -1883,16 +1883,16 @@ Partial Public Class frmImportaCSV
                 DF001869 = CNumero(CSVReader.GetCell(IndiceRiga, n))
                 'Voce 103 casella 1873 Comodatario 13 numerico
                 n = n + 1
-                DF001870 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1)
+                DF001870 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1)
                 'Voce 104 casella 1874 Comodatario 13 numerico
                 n = n + 1
                 DF001871 = CNumero(CSVReader.GetCell(IndiceRiga, n))
                 'Voce 105 casella 1875 Comodatario 4 alfanumerico
                 n = n + 1
-                DF001872 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 4)
+                DF001872 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 4)
                 'Voce 106 casella 1876 Comodatario 16 alfanumerico
                 n = n + 1
-                DF001873 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
+                DF001873 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
                 'Voce 107 casella 1877 Importo al 31/12 dell'anno d’imposta 13 numerico
                 n = n + 1
                 DF001874 = CNumero(CSVReader.GetCell(IndiceRiga, n))
@@ -1910,16 +1910,16 @@ Partial Public Class frmImportaCSV
                 DF001876 = CNumero(CSVReader.GetCell(IndiceRiga, n))
                 'Voce 111 casella 1881 Contratti di locazione breve 1 alfanumerico
                 n = n + 1
-                DF001877 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1)
+                DF001877 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1)
                 'Voce 112 casella 1882 Contratti di locazione breve 13 numerico
                 n = n + 1
                 DF001878 = CNumero(CSVReader.GetCell(IndiceRiga, n))
                 'Voce 113 casella 1883 Contratti di locazione breve 4 alfanumerico
                 n = n + 1
-                DF001879 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 4)
+                DF001879 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 4)
                 'Voce 114 casella 1884 Contratti di locazione breve 16 alfanumerico
                 n = n + 1
-                DF001880 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
+                DF001880 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
                 'Voce 115 casella 1885 Contratti di locazione breve 13 numerico
                 n = n + 1
                 DF001881 = CNumero(CSVReader.GetCell(IndiceRiga, n))
@@ -1939,19 +1939,19 @@ Partial Public Class frmImportaCSV
                 DF001884 = CNumero(CSVReader.GetCell(IndiceRiga, n))
                 'Voce 10 casella 1890 Comodatario 1 alfanumerico
                 n = n + 1
-                DF001885 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1)
+                DF001885 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1)
                 'Voce 10 casella 1891 Comodatario 13 numerico
                 n = n + 1
                 DF001886 = CNumero(CSVReader.GetCell(IndiceRiga, n))
                 'Voce 10 casella 1892 Comodatario 4 alfanumerico
                 n = n + 1
-                DF001887 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 4)
+                DF001887 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 4)
                 'Voce 10 casella 1893 Comodatario 13 numerico
                 n = n + 1
                 DF001888 = CNumero(CSVReader.GetCell(IndiceRiga, n))
                 'Voce 10 casella 1894 Comodatario 1 alfanumerico
                 n = n + 1
-                DF001889 = DaXABoolean(Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1))
+                DF001889 = DaXABoolean(Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1))
                 'Voce 10 casella 1895 Comodatario 13 numerico
                 n = n + 1
                 DF001890 = CNumero(CSVReader.GetCell(IndiceRiga, n))
@@ -1969,19 +1969,19 @@ Partial Public Class frmImportaCSV
                 DF001894 = CNumero(CSVReader.GetCell(IndiceRiga, n))
                 'Voce 10 casella 1900 Comodatario 1 alfanumerico
                 n = n + 1
-                DF001895 = DaXABoolean(Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1))
+                DF001895 = DaXABoolean(Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1))
                 'Voce 26 casella 1631 Comodatario 13 numerico
                 n = n + 1
                 DF001A96 = CNumero(CSVReader.GetCell(IndiceRiga, n))
                 'Voce 26 casella 1632 Comodatario 1 alfanumerico
                 n = n + 1
-                DF001B96 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1)
+                DF001B96 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1)
                 'Voce 27 casella 1633 Comodatario 13 numerico
                 n = n + 1
                 DF001A97 = CNumero(CSVReader.GetCell(IndiceRiga, n))
                 'Voce 27 casella 1634 Comodatario 1 alfanumerico
                 n = n + 1
-                DF001B97 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1)
+                DF001B97 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 1)
 
                 'DF001813 
                 'Voce 28 casella 1901 Dati catastali 13 numerico
@@ -2022,9 +2022,9 @@ Partial Public Class frmImportaCSV
                 n = n + 1
                 ' DF001914, DF001915, DF001916 and DF001920 take columns 589 to 592. The DN block
                 ' then starts on 593.
-                DF001914 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
+                DF001914 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
                 n = n + 1
-                DF001915 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
+                DF001915 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 16)
                 n = n + 1
                 DF001916 = CNumero(CSVReader.GetCell(IndiceRiga, n))
                 n = n + 1
@@ -2036,159 +2036,159 @@ Partial Public Class frmImportaCSV
                 ' DN001001 to DN001048 take 48 consecutive columns, 593 to 640, and each keeps at
                 ' most two characters. The repeated box labels in the comments do not change the
                 ' column each line reads.
-                DN001001 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
+                DN001001 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
                 'Voce 391 casella 7003 AGENZIA DELLE ENTRATE - DICHIARAZIONI SEDE DI DOMICILIO FISCALE 4 alfanumerico
                 n = n + 1
-                DN001002 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
+                DN001002 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
                 'Voce 392 casella 7004 AGENZIA DELLE ENTRATE - DICHIARAZIONI SEDE DI DOMICILIO FISCALE 4 alfanumerico
                 n = n + 1
-                DN001003 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
+                DN001003 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
                 'Voce 393 casella 7005 AGENZIA DELLE ENTRATE - DICHIARAZIONI SEDE DI DOMICILIO FISCALE 4 alfanumerico
                 n = n + 1
-                DN001004 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
+                DN001004 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
                 'Voce 394 casella 7006 AGENZIA DELLE ENTRATE - DICHIARAZIONI SEDE DI DOMICILIO FISCALE 4 alfanumerico
                 n = n + 1
-                DN001005 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
+                DN001005 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
                 'Voce 395 casella 7007 AGENZIA DELLE ENTRATE - DICHIARAZIONI SEDE DI DOMICILIO FISCALE 4 alfanumerico
                 n = n + 1
-                DN001006 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
+                DN001006 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
                 'Voce 396 casella 7008 AGENZIA DELLE ENTRATE - DICHIARAZIONI SEDE DI DOMICILIO FISCALE 4 alfanumerico
                 n = n + 1
-                DN001007 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
+                DN001007 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
                 'Voce 397 casella 7009 AGENZIA DELLE ENTRATE - DICHIARAZIONI SEDE DI DOMICILIO FISCALE 4 alfanumerico
                 n = n + 1
-                DN001008 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
+                DN001008 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
                 'Voce 398 casella 7010 AGENZIA DELLE ENTRATE - DICHIARAZIONI SEDE DI DOMICILIO FISCALE 4 alfanumerico
                 n = n + 1
-                DN001009 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
+                DN001009 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
                 'Voce 399 casella 7011 AGENZIA DELLE ENTRATE - DICHIARAZIONI SEDE DI DOMICILIO FISCALE 4 alfanumerico
                 n = n + 1
-                DN001010 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
+                DN001010 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
                 'Voce 400 casella 7012 AGENZIA DELLE ENTRATE - DICHIARAZIONI SEDE DI DOMICILIO FISCALE 4 alfanumerico
                 n = n + 1
-                DN001011 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
+                DN001011 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
                 'Voce 401 casella 7013 AGENZIA DELLE ENTRATE - DICHIARAZIONI SEDE DI DOMICILIO FISCALE 4 alfanumerico
                 n = n + 1
-                DN001012 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
+                DN001012 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
                 'Voce 402 casella 7014 AGENZIA DELLE ENTRATE - DICHIARAZIONI SEDE DI DOMICILIO FISCALE 4 alfanumerico
                 n = n + 1
-                DN001013 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
+                DN001013 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
                 'Voce 403 casella 7015 AGENZIA DELLE ENTRATE - DICHIARAZIONI SEDE DI DOMICILIO FISCALE 4 alfanumerico
                 n = n + 1
-                DN001014 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
+                DN001014 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
                 'Voce 404 casella 7016 AGENZIA DELLE ENTRATE - DICHIARAZIONI SEDE DI DOMICILIO FISCALE 4 alfanumerico
                 n = n + 1
-                DN001015 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
+                DN001015 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
                 'Voce 405 casella 7017 AGENZIA DELLE ENTRATE - DICHIARAZIONI SEDE DI DOMICILIO FISCALE 4 alfanumerico
                 n = n + 1
-                DN001016 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
+                DN001016 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
                 'Voce 406 casella 7018 AGENZIA DELLE ENTRATE - DICHIARAZIONI SEDE DI DOMICILIO FISCALE 4 alfanumerico
                 n = n + 1
-                DN001017 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
+                DN001017 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
                 'Voce 407 casella 7019 AGENZIA DELLE ENTRATE - DICHIARAZIONI SEDE DI DOMICILIO FISCALE 4 alfanumerico
                 n = n + 1
-                DN001018 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
+                DN001018 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
                 'Voce 408 casella 7020 AGENZIA DELLE ENTRATE - DICHIARAZIONI SEDE DI DOMICILIO FISCALE 4 alfanumerico
                 n = n + 1
-                DN001019 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
+                DN001019 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
                 'Voce 409 casella 7021 AGENZIA DELLE ENTRATE - DICHIARAZIONI SEDE DI DOMICILIO FISCALE 4 alfanumerico
                 n = n + 1
-                DN001020 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
+                DN001020 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
                 'Voce 410 casella 7022 AGENZIA DELLE ENTRATE - DICHIARAZIONI SEDE DI DOMICILIO FISCALE 4 alfanumerico
                 n = n + 1
-                DN001021 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
+                DN001021 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
                 'Voce 411 casella 7023 AGENZIA DELLE ENTRATE - DICHIARAZIONI SEDE DI DOMICILIO FISCALE 4 alfanumerico
                 n = n + 1
-                DN001022 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
+                DN001022 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
                 'Voce 412 casella 7024 AGENZIA DELLE ENTRATE - DICHIARAZIONI SEDE DI DOMICILIO FISCALE 4 alfanumerico
                 n = n + 1
-                DN001023 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
+                DN001023 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
                 'Voce 412 casella 7024 AGENZIA DELLE ENTRATE - DICHIARAZIONI SEDE DI DOMICILIO FISCALE 4 alfanumerico
                 n = n + 1
-                DN001024 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
+                DN001024 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
                 'Voce 412 casella 7024 AGENZIA DELLE ENTRATE - DICHIARAZIONI SEDE DI DOMICILIO FISCALE 4 alfanumerico
                 n = n + 1
-                DN001025 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
+                DN001025 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
 
                 'Voce 412 casella 7024 AGENZIA DELLE ENTRATE - DICHIARAZIONI SEDE DI DOMICILIO FISCALE 4 alfanumerico
                 n = n + 1
-                DN001026 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
+                DN001026 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
 
                 'Voce 412 casella 7024 AGENZIA DELLE ENTRATE - DICHIARAZIONI SEDE DI DOMICILIO FISCALE 4 alfanumerico
                 n = n + 1
-                DN001027 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
+                DN001027 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
 
                 'Voce 412 casella 7024 AGENZIA DELLE ENTRATE - DICHIARAZIONI SEDE DI DOMICILIO FISCALE 4 alfanumerico
                 n = n + 1
-                DN001028 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
+                DN001028 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
                 'Voce 412 casella 7024 AGENZIA DELLE ENTRATE - DICHIARAZIONI SEDE DI DOMICILIO FISCALE 4 alfanumerico
                 n = n + 1
-                DN001029 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
+                DN001029 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
                 'Voce 412 casella 7024 AGENZIA DELLE ENTRATE - DICHIARAZIONI SEDE DI DOMICILIO FISCALE 4 alfanumerico
                 n = n + 1
-                DN001030 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
+                DN001030 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
                 'Voce 412 casella 7024 AGENZIA DELLE ENTRATE - DICHIARAZIONI SEDE DI DOMICILIO FISCALE 4 alfanumerico
                 n = n + 1
-                DN001031 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
+                DN001031 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
                 'Voce 412 casella 7024 AGENZIA DELLE ENTRATE - DICHIARAZIONI SEDE DI DOMICILIO FISCALE 4 alfanumerico
                 n = n + 1
-                DN001032 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
+                DN001032 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
                 'Voce 412 casella 7024 AGENZIA DELLE ENTRATE - DICHIARAZIONI SEDE DI DOMICILIO FISCALE 4 alfanumerico
                 n = n + 1
-                DN001033 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
+                DN001033 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
                 'Voce 412 casella 7024 AGENZIA DELLE ENTRATE - DICHIARAZIONI SEDE DI DOMICILIO FISCALE 4 alfanumerico
                 n = n + 1
-                DN001034 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
+                DN001034 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
                 'Voce 412 casella 7024 AGENZIA DELLE ENTRATE - DICHIARAZIONI SEDE DI DOMICILIO FISCALE 4 alfanumerico
                 n = n + 1
-                DN001035 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
+                DN001035 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
                 'Voce 412 casella 7024 AGENZIA DELLE ENTRATE - DICHIARAZIONI SEDE DI DOMICILIO FISCALE 4 alfanumerico
                 n = n + 1
-                DN001036 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
+                DN001036 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
                 'Voce 412 casella 7024 AGENZIA DELLE ENTRATE - DICHIARAZIONI SEDE DI DOMICILIO FISCALE 4 alfanumerico
                 n = n + 1
-                DN001037 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
+                DN001037 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
                 'Voce 412 casella 7024 AGENZIA DELLE ENTRATE - DICHIARAZIONI SEDE DI DOMICILIO FISCALE 4 alfanumerico
                 n = n + 1
-                DN001038 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
+                DN001038 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
                 'Voce 412 casella 7024 AGENZIA DELLE ENTRATE - DICHIARAZIONI SEDE DI DOMICILIO FISCALE 4 alfanumerico
                 n = n + 1
-                DN001039 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
+                DN001039 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
 
                 'Voce 412 casella 7024 AGENZIA DELLE ENTRATE - DICHIARAZIONI SEDE DI DOMICILIO FISCALE 4 alfanumerico
                 n = n + 1
-                DN001040 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
+                DN001040 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
 
                 'Voce 412 casella 7024 AGENZIA DELLE ENTRATE - DICHIARAZIONI SEDE DI DOMICILIO FISCALE 4 alfanumerico
                 n = n + 1
-                DN001041 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
+                DN001041 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
 
                 'Voce 412 casella 7024 AGENZIA DELLE ENTRATE - DICHIARAZIONI SEDE DI DOMICILIO FISCALE 4 alfanumerico
                 n = n + 1
-                DN001042 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
+                DN001042 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
                 'Voce 412 casella 7024 AGENZIA DELLE ENTRATE - DICHIARAZIONI SEDE DI DOMICILIO FISCALE 4 alfanumerico
                 n = n + 1
-                DN001043 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
+                DN001043 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
                 'Voce 412 casella 7024 AGENZIA DELLE ENTRATE - DICHIARAZIONI SEDE DI DOMICILIO FISCALE 4 alfanumerico
                 n = n + 1
-                DN001044 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
+                DN001044 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
                 'Voce 412 casella 7024 AGENZIA DELLE ENTRATE - DICHIARAZIONI SEDE DI DOMICILIO FISCALE 4 alfanumerico
                 n = n + 1
-                DN001045 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
+                DN001045 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
                 'Voce 412 casella 7024 AGENZIA DELLE ENTRATE - DICHIARAZIONI SEDE DI DOMICILIO FISCALE 4 alfanumerico
                 n = n + 1
-                DN001046 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
+                DN001046 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
                 'Voce 412 casella 7024 AGENZIA DELLE ENTRATE - DICHIARAZIONI SEDE DI DOMICILIO FISCALE 4 alfanumerico
                 n = n + 1
-                DN001047 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
+                DN001047 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
                 'Voce 412 casella 7024 AGENZIA DELLE ENTRATE - DICHIARAZIONI SEDE DI DOMICILIO FISCALE 4 alfanumerico
                 n = n + 1
-                DN001048 = Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
+                DN001048 = Strings.Left(TogliSpazi(CSVReader.GetCell(IndiceRiga, n)), 2)
 
                 n = n + 1
                 ' Unlike every other field, the note is not passed through TogliSpazi and may be
                 ' up to 1400 characters long. With the present order of reads this is column 641.
-                ANNOTAZIONI = Left(CSVReader.GetCell(IndiceRiga, n), 1400)
+                ANNOTAZIONI = Strings.Left(CSVReader.GetCell(IndiceRiga, n), 1400)
 
                 Dim Anomalia As Boolean
                 ' Anomalia only marks the row. Every row is handed to AggiungiRiga at the end of

@@ -35,7 +35,7 @@ Partial Class frmModello
     Friend WithEvents cmdInviaFile1 As Janus.Windows.UI.CommandBars.UICommand
     Friend WithEvents cmdEliminaModello1 As Janus.Windows.UI.CommandBars.UICommand
     Friend WithEvents Separator2 As Janus.Windows.UI.CommandBars.UICommand
-    Friend WithEvents cmdImportDaAbaco1 As Janus.Windows.UI.CommandBars.UICommand
+    Friend WithEvents cmdImportDaJalvevio1 As Janus.Windows.UI.CommandBars.UICommand
     Friend WithEvents Percipienti As Janus.Windows.UI.CommandBars.UICommand
     Friend WithEvents cmdInserisci1 As Janus.Windows.UI.CommandBars.UICommand
     Friend WithEvents cmdModifica1 As Janus.Windows.UI.CommandBars.UICommand

@@ -68,7 +68,7 @@ Partial Class frmModello
     Friend WithEvents Label23 As System.Windows.Forms.Label
     Friend WithEvents grpD As Janus.Windows.EditControls.UIGroupBox
     Friend WithEvents rptcD As Janus.Windows.GridEX.GridEX
-    Friend WithEvents cmdImportDaAbaco2 As Janus.Windows.UI.CommandBars.UICommand
+    Friend WithEvents cmdImportDaJalvevio2 As Janus.Windows.UI.CommandBars.UICommand
     Friend WithEvents UiGroupBox7 As Janus.Windows.EditControls.UIGroupBox
     Friend WithEvents txtFiltro As Janus.Windows.GridEX.EditControls.EditBox
     Friend WithEvents lblAnamalieDettagli As System.Windows.Forms.Label

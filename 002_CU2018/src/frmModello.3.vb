@@ -75,7 +75,7 @@ Partial Public Class frmModello
         If CodAnaAzienda = "" Then Exit Sub
 
         If basModulo.AziendaAbaco = True Then
-            uiCommandManagerStandard.Commands("cmdImportDaAbaco").Enabled = Janus.Windows.UI.InheritableBoolean.True
+            uiCommandManagerStandard.Commands("cmdImportDaJalvevio").Enabled = Janus.Windows.UI.InheritableBoolean.True
         End If
 
         ' The percipient import is enabled only when a non-blank connection is stored under the

@@ -383,7 +383,7 @@ Partial Public Class frmModello
                 '    '*****************************
                 '    'Importa i dati da Jalvevio
                 '    '*****************************
-                ImportQuadroH_Da_Jalvevio()
+                ImportQuadroH_Da_Abaco()
             Case "cmdImportCSV"
                 Dim frmCsv As New frmImportaCSV
                 frmCsv.ShowDialog()

@@ -10,6 +10,7 @@ Public Class Archivio
 
     Public Sub New()
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("it-IT")
+        If Environ("TEMP") = "" Then Environment.SetEnvironmentVariable("TEMP", Path.GetTempPath())
         Cartella = Path.Combine(Path.GetTempPath(), "cu2018-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(Cartella)
         Dim Sorgente As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Modelli")
