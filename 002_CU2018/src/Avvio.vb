@@ -27,7 +27,7 @@ Module basAvvio
         Base = New ADODB.Connection
         Base.ConnectionString = StringaConnessioneDB
         Base.Open()
-        If Nuovo Then Base.Execute(System.IO.File.ReadAllText(System.IO.Path.Combine(Application.StartupPath, "CU2018.sql")))
+        If Nuovo Then Base.Execute(System.IO.File.ReadAllText(System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "CU2018.sql")))
     End Sub
 
     Private Sub ChiudiSenzaFinestre(ByVal sender As Object, ByVal e As EventArgs)

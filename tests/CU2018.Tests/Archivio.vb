@@ -1,5 +1,7 @@
-' Test helper: a database made from the shipped schema in a folder of its own, with the PDF
-' templates beside it, as the program's start lays them out.
+' Test helper: a database made from the shipped schema in a folder of its own by the program's own
+' start routine, with the PDF templates beside it, as the program lays them out.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 Public Class Archivio
     Implements IDisposable
 
@@ -20,11 +22,10 @@ Public Class Archivio
             IO.File.Copy(Pdf, Destinazione)
         Next
         File = Path.Combine(Cartella, "CU2018.db")
-        StringaConnessione = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & File & ";Persist Security Info=False;"
-        Base = New ADODB.Connection
-        Base.ConnectionString = StringaConnessione
-        Base.Open()
-        Base.Execute(IO.File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "CU2018.sql")))
+        CU2018.basModulo.CartellaDtb = File
+        CU2018.basAvvio.ApriDatabase(File)
+        StringaConnessione = CU2018.basModulo.StringaConnessioneDB
+        Base = CU2018.basModulo.Base
     End Sub
 
     ' Adds one row to a table through a recordset, the way the program writes; returns the row's ID.
