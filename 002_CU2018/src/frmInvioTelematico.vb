@@ -171,7 +171,7 @@ Errore:
         End If
         CF = Trim(rsAz.Fields("CF").Value & "")
 
-        'A: fornitore (l'intermediario se c'è, altrimenti il sostituto)
+        'A: the supplier, the intermediary if there is one, else the company
         R = NuovoRecord("A", "")
         If Trim(rsAz.Fields("INTCF").Value & "") = "" Then
             Metti(R, 21, 2, "01")
@@ -182,7 +182,7 @@ Errore:
         End If
         ScriviRecord(Righe, R, Nothing)
 
-        'B: sostituto e frontespizio, at the positions SalvaAzienda_Frontespizio reads
+        'B: the company and the cover page, at the positions Importa reads into BDato
         R = NuovoRecord("B", CF)
         Metti(R, 18, 8, "00000001")
         If rsF.Fields("TIPOINVIO").Value & "" <> "0" Then Metti(R, 92, 1, "1")
@@ -208,7 +208,7 @@ Errore:
         Metti(R, 429, 8, Replace(rsF.Fields("DATAIMPEGNO").Value & "", "/", ""))
         ScriviRecord(Righe, R, Nothing)
 
-        'C: comunicazione telematica
+        'C: the CT row
         rs = ApriRecordset("SELECT * FROM CT WHERE ID=?", LockTypeEnum.adLockReadOnly, ID)
         If Not rs.EOF Then
             Elementi = New List(Of String)
@@ -269,7 +269,7 @@ Errore:
         rsD.Close()
         rsAz.Close()
 
-        'Z: numero dei record B, C, D, G, H, L
+        'Z: the numbers of B, C, D, G, H and L records
         R = NuovoRecord("Z", "")
         Metti(R, 16, 9, NumeroRecord(Righe, "B"))
         Metti(R, 25, 9, NumeroRecord(Righe, "C"))
