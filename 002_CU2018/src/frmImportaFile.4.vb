@@ -252,7 +252,7 @@ Partial Public Class frmImportaFile
 
             Cmd = "AU001033"
             If Trim$(Mid$(Dato(i), 1, 8)) = Cmd Then
-                R(Cmd).Value = CDbl(Trim$(Mid$(Dato(i), 9, 16)))
+                R(Cmd).Value = Trim$(Mid$(Dato(i), 9, 16))
             End If
 
             Cmd = "AU001034"

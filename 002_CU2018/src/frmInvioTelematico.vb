@@ -246,11 +246,9 @@ Errore:
                     Chiave = Strings.Left(Tabella, 1) & Format(rs.Fields("MODULO").Value, "00000000")
                     If Not Moduli.ContainsKey(Chiave) Then Moduli.Add(Chiave, New List(Of String))
                     For Each Campo As ADODB.Field In rs.Fields
-                        ' The section columns have 8-character names; ANNOTAZIONI has no code. A zero
-                        ' in the column of a code (a text section value) is written: the import's
-                        ' empty value for a code is "", not 0.
+                        ' The section columns have 8-character names; ANNOTAZIONI has no code.
                         If Len(Campo.Name) = 8 AndAlso CampoQuadro(Campo.Name) IsNot Nothing Then
-                            AggiungiCampo(Moduli(Chiave), UCase(Campo.Name), Campo.Value, InStr(CAMPI_DATA_G, UCase(Campo.Name)) > 0, CampoQuadro(Campo.Name).FieldType Is GetType(String))
+                            AggiungiCampo(Moduli(Chiave), UCase(Campo.Name), Campo.Value, InStr(CAMPI_DATA_G, UCase(Campo.Name)) > 0)
                         End If
                     Next
                     rs.MoveNext()
@@ -305,13 +303,13 @@ Errore:
 
     ''' <summary>
     ''' Adds the items of one value: the 8-character code, then the value in 16 characters. Null,
-    ''' empty text, zero (unless Zero) and False are left out, as the import's defaults give them
+    ''' empty text, zero and False are left out, as the import's defaults give them
     ''' back. True is "1"; numbers are right-aligned with a decimal comma ("1234,5"); a date loses
     ''' its "/" ("31/12/2018" -> "31122018", "12/18" -> "1218"). A longer text goes on in further
     ''' items of the same code, each starting with "+"; no piece ends with a space, because the
     ''' import trims every value before joining the pieces.
     ''' </summary>
-    Private Sub AggiungiCampo(ByVal Elementi As List(Of String), ByVal Codice As String, ByVal Valore As Object, ByVal Data As Boolean, Optional ByVal Zero As Boolean = False)
+    Private Sub AggiungiCampo(ByVal Elementi As List(Of String), ByVal Codice As String, ByVal Valore As Object, ByVal Data As Boolean)
         Dim Testo As String
         Dim Pezzo As String
         Dim Segno As String = ""
@@ -331,7 +329,7 @@ Errore:
                 Segno = "+"
             Loop
         ElseIf IsNumeric(Valore) Then
-            If CDbl(Valore) <> 0 OrElse Zero Then
+            If CDbl(Valore) <> 0 Then
                 Elementi.Add(Codice & Replace(CDbl(Valore).ToString("0.##########", Globalization.CultureInfo.InvariantCulture), ".", ",").PadLeft(16))
             End If
         End If
