@@ -12,6 +12,13 @@ Public Class frmPrintPreview
     Public Overloads Sub Show(ByVal Doc As Janus.Windows.GridEX.GridEXPrintDocument, ByVal Owner As Form, ByVal Titolo As String)
         On Error GoTo errHandler
 
+        ' Without an installed printer the pages cannot be laid out, for the preview as for printing.
+        If System.Drawing.Printing.PrinterSettings.InstalledPrinters.Count = 0 Then
+            MsgBox("Nessuna stampante installata: l'anteprima di stampa non è disponibile.", MsgBoxStyle.Exclamation, Titolo)
+            Me.Dispose()
+            Exit Sub
+        End If
+
         Documento = Doc
         Me.Text = Titolo
         ppcAnteprima.Document = Doc
