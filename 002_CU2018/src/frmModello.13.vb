@@ -60,6 +60,9 @@ Partial Public Class frmModello
                 ImportoQuadro(i1) = ""
             Next
 
+            If RegMovRA.Fields("CODICEANA").Value = "ONDEGG" Then
+                Stop
+            End If
             'Leggo in anagrafica
             RegAna.Open("SELECT * FROM Anagrafiche where CodiceAna='" & Replace(RegMovRA.Fields("CodiceAna").Value & "", "'", "''") & "'", BaseAbaco, CursorTypeEnum.adOpenKeyset, LockTypeEnum.adLockReadOnly)
             If Not RegAna.EOF Then
