@@ -25,4 +25,67 @@ Public Class StampaTest
         End Using
     End Sub
 
+    ' J26: the whole filing to one PDF on the Desktop through the Ordinario layout, with the sort
+    ' order chosen in frmFitroStampa, called the way frmModello.6.vb calls the library.
+    <Fact>
+    Public Sub StampaModelloUnisceIPercipientiInUnPdf()
+        Using A As New Archivio
+            Dim ID As Object = Filing(A)
+            Dim Zeri As String = "    000000000000"
+            A.Aggiungi("D", "ID", ID, "CodiceAZ", "1", "PROGRESSIVO", 1, "CF", "RSSMRA80A01H501U", "COGNOME", "ROSSI", "NOME", "MARIO", "QUADROG", True, "QUADROH", True, "NMODULIG", 1, "NMODULIH", 1)
+            A.Aggiungi("G1", "ID", ID, "CodiceAZ", "1", "PROGRESSIVO", 1, "MODULO", 1, "CF", "RSSMRA80A01H501U", "DB001001", 25000.5, "DB001021", 4321)
+            A.Aggiungi("G2", "ID", ID, "CodiceAZ", "1", "PROGRESSIVO", 1, "MODULO", 1, "CF", "RSSMRA80A01H501U", "DB001531", 88.8, "DC001008", "    110000000000", "DC001036", Zeri, "DC001038", Zeri, "DC001042", Zeri, "DC001048", Zeri)
+            A.Aggiungi("H", "ID", ID, "CodiceAZ", "1", "PROGRESSIVO", 1, "MODULO", 1, "CF", "RSSMRA80A01H501U", "AU001001", "A", "AU001004", 1234.5)
+            A.Aggiungi("D", "ID", ID, "CodiceAZ", "1", "PROGRESSIVO", 2, "CF", "BNCLRA85M41F205X", "COGNOME", "BIANCHI", "NOME", "LAURA", "QUADROH", True, "NMODULIH", 1)
+            A.Aggiungi("H", "ID", ID, "CodiceAZ", "1", "PROGRESSIVO", 2, "MODULO", 1, "CF", "BNCLRA85M41F205X", "AU001001", "M", "AU001004", 700)
+
+            Dim Scrivania As String = Path.Combine(A.Cartella, "Desktop")
+            Directory.CreateDirectory(Scrivania)
+            Environment.SetEnvironmentVariable("XDG_DESKTOP_DIR", Scrivania)
+            Using R As New Risposte()
+                Scegli(R, Sub(F) F.optOrdineCognome.Checked = True)
+                StampaTutto(A, ID)
+                Assert.Equal(New String() {"Il file PDF è stato salvato nella cartella " & Scrivania & "\Modello_CU_2018.pdf."}, R.Messaggi.ToArray())
+            End Using
+
+            ' Cover, contacts, then by surname: BIANCHI (D, H) and ROSSI (D, eight G pages, H).
+            Dim Pagine() As String = Archivio.TestoPdf(Path.Combine(Scrivania, "Modello_CU_2018.pdf")).Split(ChrW(12))
+            Assert.Equal(15, Pagine.Length)
+            Assert.Contains("ALFA SRL", Pagine(0))
+            Assert.Contains("BIANCHI", Pagine(2))
+            Assert.Contains("700,00", Pagine(3))
+            Assert.Contains("ROSSI", Pagine(4))
+            Assert.Contains("25.000,50", Pagine(5))
+            Assert.Contains("4.321,00", Pagine(5))
+            Assert.Contains("88,80", Pagine(8))
+            Assert.Equal(2, Pagine(9).Count(Function(c) c = "X"c))
+            Assert.Contains("1.234,50", Pagine(13))
+        End Using
+    End Sub
+
+    ' A filing of company "1" with its header and CT rows; returns its ID.
+    Private Function Filing(ByVal A As Archivio) As Object
+        A.Aggiungi("AB_AZIENDE", "CodiceAz", "1", "CF", "01234567897", "Persona", False, "RS", "ALFA SRL")
+        Filing = A.Aggiungi("AB_FRONTESPIZIO", "CodiceAZ", "1", "TIPOINVIO", "0", "NG", 1, "NH", 2, "DATAFIRMA", "15/03/2018")
+        A.Aggiungi("CT", "ID", Filing, "CodiceAZ", "1")
+    End Function
+
+    ' frmFitroStampa shown as frmModello shows it, answered by the given choice and OK.
+    Private Sub Scegli(ByVal R As Risposte, ByVal Scelta As Action(Of CU2018.frmFitroStampa))
+        R.Finestra = Function(F)
+                         If TypeOf F IsNot CU2018.frmFitroStampa Then Return False
+                         Scelta(F)
+                         CType(F, CU2018.frmFitroStampa).cmdOK.PerformClick()
+                         Return True
+                     End Function
+        CU2018.My.MyProject.Forms.frmFitroStampa.ShowDialog()
+    End Sub
+
+    ' The print of frmModello.6.vb's "cmdStampaModello" after the dialog, with the program's globals.
+    Private Sub StampaTutto(ByVal A As Archivio, ByVal ID As Object)
+        Dim Ordinario As New clsStampaModelloOrdinario
+        Assert.True(Ordinario.IniziaStampa(A.Cartella & "\Modelli\Pagine\Ordinario", CStr(ID), CU2018.basModulo.StringaConnessioneDB, "1", 0, CU2018.basModulo.CampoDOrdinamentoStampa, CU2018.basModulo.CampoOrdinamentoDaStampare))
+        Ordinario.StampaDefinitivamente("", "", False)
+    End Sub
+
 End Class
