@@ -2,26 +2,49 @@ Imports DllStampaModello
 
 Public Class StampaTest
 
-    ' J27: one certificate printed to its own PDF through the Sintetico layout, called the way
-    ' frmModello.6.vb calls the library (templates beside the database, its connection string).
+    ' J27: one PDF per ticked row of frmModello's recipient grid, through the Sintetico layout,
+    ' called the way frmModello.6.vb's "cmdStampaSingoloModello" calls the library for each row.
     <Fact>
-    Public Sub StampaSingolaScriveIlPdfDelPercipiente()
+    Public Sub StampaSingolaScriveUnPdfPerRigaSpuntata()
         Using A As New Archivio
-            A.Aggiungi("AB_AZIENDE", "CodiceAz", "1", "CF", "01234567897", "Persona", False, "RS", "ALFA SRL")
-            Dim ID As Object = A.Aggiungi("AB_FRONTESPIZIO", "CodiceAZ", "1", "TIPOINVIO", "0")
-            A.Aggiungi("CT", "ID", ID, "CodiceAZ", "1")
+            Dim ID As Object = Filing(A)
             A.Aggiungi("D", "ID", ID, "CodiceAZ", "1", "PROGRESSIVO", 1, "CF", "RSSMRA80A01H501U", "COGNOME", "ROSSI", "NOME", "MARIO", "QUADROH", True, "NMODULIH", 1)
             A.Aggiungi("H", "ID", ID, "CodiceAZ", "1", "PROGRESSIVO", 1, "MODULO", 1, "CF", "RSSMRA80A01H501U", "AU001001", "A", "AU001004", 1234.5)
+            A.Aggiungi("D", "ID", ID, "CodiceAZ", "1", "PROGRESSIVO", 2, "CF", "VRDLGU70C10F205Z", "COGNOME", "VERDI", "NOME", "LUIGI")
+            A.Aggiungi("D", "ID", ID, "CodiceAZ", "1", "PROGRESSIVO", 3, "CF", "BNCLRA85M41F205X", "COGNOME", "BIANCHI", "NOME", "LAURA", "QUADROG", True, "NMODULIG", 1)
+            A.Aggiungi("G1", "ID", ID, "CodiceAZ", "1", "PROGRESSIVO", 3, "MODULO", 1, "CF", "BNCLRA85M41F205X", "DB001001", 25000.5)
 
-            Dim Stampa As New clsStampaModelloSintetico
+            CU2018.basModulo.CodAnaAzienda = "1"
+            Dim Modello As CU2018.frmModello = CU2018.My.MyProject.Forms.frmModello
+            Modello.CreaColonne("0", 0)
+            Modello.RichiamaModelloEsistente(CLng(ID))
+            Modello.Show()
             Dim Uscita As String = Path.Combine(A.Cartella, "uscita")
             Directory.CreateDirectory(Uscita)
-            Assert.True(Stampa.IniziaStampa(A.Cartella & "\Modelli\Pagine\Sintetico", CStr(ID), A.StringaConnessione, "1", 1, "CF", ""))
-            Stampa.StampaDefinitivamente("RSSMRA80A01H501U", Uscita, True)
+            Try
+                Modello.rptcD.Row = 0
+                Modello.rptcD.SelectedItems(0).GetRow().Cells(31).Value = True
+                Modello.rptcD.Row = 2
+                Modello.rptcD.SelectedItems(0).GetRow().Cells(31).Value = True
+                Using R As New Risposte()
+                    For Each Riga As Janus.Windows.GridEX.GridEXRow In Modello.rptcD.GetCheckedRows
+                        Dim Sintetico As New clsStampaModelloSintetico
+                        Assert.True(Sintetico.IniziaStampa(IO.Path.GetDirectoryName(CU2018.basModulo.CartellaDtb) & "\Modelli\Pagine\Sintetico", Modello.lblID.Text, CU2018.basModulo.StringaConnessioneDB, CU2018.basModulo.CodAnaAzienda, CLng(Riga.Cells(0).Value), "CF", ""))
+                        Sintetico.StampaDefinitivamente(CStr(Riga.Cells(1).Value), Uscita, True)
+                    Next
+                    Assert.Empty(R.Messaggi)
+                End Using
+            Finally
+                Modello.Dispose()
+            End Try
 
-            Dim Testo As String = Archivio.TestoPdf(Path.Combine(Uscita, "RSSMRA80A01H501U.pdf"))
-            Assert.Contains("RSSMRA80A01H501U", Testo)
-            Assert.Contains("1.234,50", Testo)
+            Assert.Equal(New String() {"BNCLRA85M41F205X.pdf", "RSSMRA80A01H501U.pdf"}, Directory.GetFiles(Uscita).Select(Function(F) Path.GetFileName(F)).OrderBy(Function(F) F).ToArray())
+            Dim Rossi As String = Archivio.TestoPdf(Path.Combine(Uscita, "RSSMRA80A01H501U.pdf"))
+            Assert.Contains("1.234,50", Rossi)
+            Assert.DoesNotContain("BIANCHI", Rossi)
+            Dim Bianchi As String = Archivio.TestoPdf(Path.Combine(Uscita, "BNCLRA85M41F205X.pdf"))
+            Assert.Contains("25.000,50", Bianchi)
+            Assert.DoesNotContain("ROSSI", Bianchi)
         End Using
     End Sub
 
@@ -63,8 +86,10 @@ Public Class StampaTest
         End Using
     End Sub
 
-    ' A filing of company "1" with its header and CT rows; returns its ID.
+    ' A filing of company "1" with its header and CT rows; returns its ID. The pages go to a TEMP
+    ' of this run's own, as their names (the time to the second) would clash with other runs.
     Private Function Filing(ByVal A As Archivio) As Object
+        Environment.SetEnvironmentVariable("TEMP", Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "cu2018-pagine-" & Process.GetCurrentProcess().Id)).FullName)
         A.Aggiungi("AB_AZIENDE", "CodiceAz", "1", "CF", "01234567897", "Persona", False, "RS", "ALFA SRL")
         Filing = A.Aggiungi("AB_FRONTESPIZIO", "CodiceAZ", "1", "TIPOINVIO", "0", "NG", 1, "NH", 2, "DATAFIRMA", "15/03/2018")
         A.Aggiungi("CT", "ID", Filing, "CodiceAZ", "1")
