@@ -113,4 +113,68 @@ Public Class StampaTest
         Ordinario.StampaDefinitivamente("", "", False)
     End Sub
 
+    ' frmFitroStampa: grouping lists each internal-order group once (blank skipped) and prints only
+    ' the chosen group; sort by tax code orders the recipients; Cancel leaves no sort field.
+    <Fact>
+    Public Sub FiltroStampaOrdinaERaggruppa()
+        Using A As New Archivio
+            Dim ID As Object = Filing(A)
+            A.Aggiungi("D", "ID", ID, "CodiceAZ", "1", "PROGRESSIVO", 1, "CF", "ZZZZZZ80A01H501U", "COGNOME", "ALFIERI", "ORDINEINTERNO", "B")
+            A.Aggiungi("D", "ID", ID, "CodiceAZ", "1", "PROGRESSIVO", 2, "CF", "AAAAAA80A01H501U", "COGNOME", "ZANETTI", "ORDINEINTERNO", "B")
+            A.Aggiungi("D", "ID", ID, "CodiceAZ", "1", "PROGRESSIVO", 3, "CF", "MMMMMM80A01H501U", "COGNOME", "MORO", "ORDINEINTERNO", "A")
+            A.Aggiungi("D", "ID", ID, "CodiceAZ", "1", "PROGRESSIVO", 4, "CF", "CCCCCC80A01H501U", "COGNOME", "CONTI", "ORDINEINTERNO", "")
+            CU2018.My.MyProject.Forms.frmModello.lblID.Text = CStr(ID)
+            Dim Scrivania As String = Path.Combine(A.Cartella, "Desktop")
+            Directory.CreateDirectory(Scrivania)
+            Environment.SetEnvironmentVariable("XDG_DESKTOP_DIR", Scrivania)
+            Dim Gruppi As String = ""
+            Try
+                Using R As New Risposte()
+                    Scegli(R, Sub(F)
+                                  F.optOrdineCI.Checked = True
+                                  For i As Integer = 0 To F.cmbRaggruppamento.Items.Count - 1
+                                      Gruppi &= F.cmbRaggruppamento.Items(i).Text & "|"
+                                  Next
+                                  F.cmbRaggruppamento.SelectedValue = "B"
+                              End Sub)
+                    Assert.Equal("Tutti|A|B|", Gruppi)
+                    Assert.Equal("ORDINEINTERNO", CU2018.basModulo.CampoDOrdinamentoStampa)
+                    StampaTutto(A, ID)
+                    Scegli(R, Sub(F) F.optOrdineCF.Checked = True)
+                    Assert.Equal("", CU2018.basModulo.CampoOrdinamentoDaStampare)
+                    StampaTutto(A, ID)
+                    R.Finestra = Function(F)
+                                     CType(F, CU2018.frmFitroStampa).cmdCancel.PerformClick()
+                                     Return True
+                                 End Function
+                    CU2018.My.MyProject.Forms.frmFitroStampa.ShowDialog()
+                    Assert.Equal("", CU2018.basModulo.CampoDOrdinamentoStampa)
+                End Using
+            Finally
+                CU2018.My.MyProject.Forms.frmModello.Dispose()
+            End Try
+
+            Dim Gruppo As String = Archivio.TestoPdf(Path.Combine(Scrivania, "Modello_CU_2018.pdf"))
+            Assert.Contains("ALFIERI", Gruppo)
+            Assert.Contains("ZANETTI", Gruppo)
+            Assert.DoesNotContain("MORO", Gruppo)
+            Assert.DoesNotContain("CONTI", Gruppo)
+            Dim Tutti As String = Archivio.TestoPdf(Path.Combine(Scrivania, "Modello_CU_2018- Copia(1).pdf"))
+            Dim Ordine() As Integer = {Tutti.IndexOf("ZANETTI"), Tutti.IndexOf("CONTI"), Tutti.IndexOf("MORO"), Tutti.IndexOf("ALFIERI")}
+            Assert.True(Ordine(0) > 0 AndAlso Ordine(0) < Ordine(1) AndAlso Ordine(1) < Ordine(2) AndAlso Ordine(2) < Ordine(3), Tutti)
+        End Using
+    End Sub
+
+    ' Amounts are printed Italian style, right-aligned to their box; a zero leaves the box blank.
+    <Fact>
+    Public Sub ImportiAllineatiAllItaliana()
+        Assert.Equal("      1.234,50", FormattaADestra("1234.5", 14, 2))
+        Assert.Equal("1.234,50", FormattaADestra("1234,5", 0, 2))
+        Assert.Equal("12.345.678,00", FormattaADestra("12.345.678", 0, 2))
+        Assert.Equal("0,13", FormattaADestra("0,125", 0, 2))
+        Assert.Equal("", FormattaADestra("0", 11, 2))
+        Assert.Equal("", FormattaADestra("", 11, 2))
+        Assert.Equal("  abc", FormattaADestra("abc", 5, 2))
+    End Sub
+
 End Class
