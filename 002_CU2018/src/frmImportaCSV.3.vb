@@ -115,8 +115,8 @@ Partial Public Class frmImportaCSV
             Dato(35) = True 'FLAG QUADRO L sempre uguale ai dati in L
             Dato(25) = Strings.Left(TogliSpazi(CSV.GetCell(iRow, 87)), 16) 'CF SOSTITUITO
             Dato(26) = 0  'TIPO DI RECORD
-            Dato(27) = 1 'DATI MONOCOMMITTENTE
-            Dato(36) = 0
+            Dato(27) = 0 'DATI MONOCOMMITTENTE
+            Dato(36) = 1
             Dato(28) = "0" 'IDENTIFICATIVO QUADRO H
             Dato(29) = "0" 'IDENTIFICATIVO QUADRO DI
             Dato(30) = "000000"  'ID QUADRO D 

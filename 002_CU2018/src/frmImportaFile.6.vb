@@ -73,6 +73,8 @@ Partial Public Class frmImportaFile
         Base.Execute(strDELETE("SQL") & "G2 WHERE ID=" & IDimportato)
         Base.Execute(strDELETE("SQL") & "G3 WHERE ID=" & IDimportato)
         Base.Execute(strDELETE("SQL") & "L WHERE ID=" & IDimportato)
+        Base.Execute(strDELETE("SQL") & "D WHERE ID=" & IDimportato)
+        Base.Execute(strDELETE("SQL") & "CT WHERE ID=" & IDimportato)
         Base.Execute(strDELETE("SQL") & "AB_FRONTESPIZIO WHERE ID=" & IDimportato)
 
         Exit Sub
