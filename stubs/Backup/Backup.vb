@@ -13,7 +13,10 @@ Module Backup
         End If
         Dim Programma As String = Argomenti(0)
         Dim Database As String = GetSetting(Programma, "Costanti", "Connessione", "")
-        If Trim$(Database) = "" Then Database = Path.Combine(Path.GetDirectoryName(AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c, "\"c)), Programma & ".db")
+        ' Started as "...\Redis\ZallaFenBackup.exe", Mono keeps the backslashes in the location and
+        ' cuts the base directory at the last slash, so the folders come from the location, mended.
+        Dim Cartella As String = Path.GetDirectoryName(Reflection.Assembly.GetEntryAssembly().Location.Replace("\"c, "/"c))
+        If Trim$(Database) = "" Then Database = Path.Combine(Path.GetDirectoryName(Cartella), Programma & ".db")
         Database = Database.Replace("\"c, Path.DirectorySeparatorChar)
         Dim Copia As String = Database & ".bak"
         Select Case UCase(Argomenti(1))
