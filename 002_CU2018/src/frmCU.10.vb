@@ -16,6 +16,7 @@ Partial Public Class frmCU
         '------------- ELIMINAZIONE DEL SINGOLO MODULO -----------------------------------------------
         frmModello.EliminaRecordG1(ProgressivoCU, udNModuliG.Value)
         frmModello.EliminaRecordG2(ProgressivoCU, udNModuliG.Value)
+        frmModello.EliminaRecordG3(ProgressivoCU, udNModuliG.Value)
 
         ''-------------- AGGIORNAMENTO DEL MODULO -----------------------------
         'aggiorno i numeri di modulo
@@ -41,6 +42,16 @@ Partial Public Class frmCU
             drvG2.BeginEdit()
             drvG2("MODULO") = moduloG2 + 1
             drvG2.EndEdit()
+        Next
+        Dim bsG3 = New BindingSource
+        bsG3.DataSource = frmModello.dsG3
+        bsG3.DataMember = "G3"
+        bsG3.Filter = "PROGRESSIVO =" & ProgressivoCU & ""
+        For moduloG3 As Integer = 0 To bsG3.Count - 1
+            Dim drvG3 As DataRowView = CType(bsG3.Item(moduloG3), System.Data.DataRowView)
+            drvG3.BeginEdit()
+            drvG3("MODULO") = moduloG3 + 1
+            drvG3.EndEdit()
         Next
 
         ' The selector never drops below 1, even after deleting the only module.

@@ -148,9 +148,8 @@ Partial Public Class frmCU
         ' A zero progressive means this certificate has no row in table D yet. One is created
         ' here, so the page records below have a parent to point to.
         If ProgressivoCU = 0 Then
-            ' The new progressive is the grid's row count plus one: with 5 rows shown, this
-            ' certificate becomes 6.
-            ProgressivoCU = frmModello.rptcD.RowCount + 1
+            ' The new progressive is the first free one, as AggiungiRiga gives it.
+            ProgressivoCU = frmModello.ProgressivoLibero()
             dr = frmModello.dsD.Tables("D").NewRow
             ' The row is added to the table before its fields are filled. BeginEdit/EndEdit then
             ' commit all the fields as one edit.
@@ -195,6 +194,8 @@ Partial Public Class frmCU
             dr("FUSIONECOMUNI2018") = Dato(33)
             dr("FUSIONECOMUNI2017") = Dato(34)
             dr.EndEdit()
+            frmModello.rptcD.Refetch()
+            frmModello.rptcD.Row = frmModello.rptcD.RowCount - 1
             Modifica = True
         End If
 
@@ -218,7 +219,7 @@ Gestione_Err:
         frmModello.EliminaRecordH(ProgressivoCU, udNModuliH.Value)
         If ProgressivoCU = 0 Then
 
-            ProgressivoCU = frmModello.rptcD.RowCount + 1
+            ProgressivoCU = frmModello.ProgressivoLibero()
             dr = frmModello.dsD.Tables("D").NewRow
             frmModello.dsD.Tables("D").Rows.Add(dr)
             dr.BeginEdit()
@@ -259,6 +260,8 @@ Gestione_Err:
             dr("FUSIONECOMUNI2018") = Dato(33)
             dr("FUSIONECOMUNI2017") = Dato(34)
             dr.EndEdit()
+            frmModello.rptcD.Refetch()
+            frmModello.rptcD.Row = frmModello.rptcD.RowCount - 1
             Modifica = True
         End If
 
@@ -381,7 +384,7 @@ Gestione_Err:
 
         If ProgressivoCU = 0 Then
 
-            ProgressivoCU = frmModello.rptcD.RowCount + 1
+            ProgressivoCU = frmModello.ProgressivoLibero()
             dr = frmModello.dsD.Tables("D").NewRow
             frmModello.dsD.Tables("D").Rows.Add(dr)
             dr.BeginEdit()
@@ -422,6 +425,8 @@ Gestione_Err:
             dr("FUSIONECOMUNI2018") = Dato(33)
             dr("FUSIONECOMUNI2017") = Dato(34)
             dr.EndEdit()
+            frmModello.rptcD.Refetch()
+            frmModello.rptcD.Row = frmModello.rptcD.RowCount - 1
             Modifica = True
         End If
 

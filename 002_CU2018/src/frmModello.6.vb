@@ -58,6 +58,7 @@ Partial Public Class frmModello
                         Base.Execute(strDELETE("SQL") & "D WHERE ID=" & Me.lblID.Text)
                         Base.Execute(strDELETE("SQL") & "G1 WHERE ID=" & Me.lblID.Text)
                         Base.Execute(strDELETE("SQL") & "G2 WHERE ID=" & Me.lblID.Text)
+                        Base.Execute(strDELETE("SQL") & "G3 WHERE ID=" & Me.lblID.Text)
                         Base.Execute(strDELETE("SQL") & "H WHERE ID=" & Me.lblID.Text)
                         Base.Execute(strDELETE("SQL") & "L WHERE ID=" & Me.lblID.Text)
                         ' This is reset before Close so the Closing check does not block the exit
