@@ -234,6 +234,7 @@ errori:
                     riga_R.Item("PROTOCOLLO_SOST_ANN") = Adp.Fields("PROTOCOLLO_SOST_ANN").Value
                     riga_R.Item("PROTOCOLLO") = Adp.Fields("PROTOCOLLO").Value
                     riga_R.EndEdit()
+                    frmModello.rptcD.Refetch()
 
                     '---H--------------------------------------------------------------------------------------
                     rsC = New ADODB.Recordset()
@@ -930,7 +931,7 @@ errori:
                         DC001044 = rsC.Fields("DC001044").Value
                         DC001045 = rsC.Fields("DC001045").Value
                         DC001046 = rsC.Fields("DC001046").Value
-
+                        DC001047 = rsC.Fields("DC001047").Value
                         DC001048 = rsC.Fields("DC001048").Value
                         DC001049 = rsC.Fields("DC001049").Value
                         DC001050 = rsC.Fields("DC001050").Value
