@@ -72,13 +72,7 @@ errHandler:
     End Sub
 
     Private Function EsisteAzienda(ByVal Codice As String) As Boolean
-        Dim rs As New ADODB.Recordset
-        Dim cmd As New ADODB.Command
-
-        cmd.ActiveConnection = Base
-        cmd.CommandText = "SELECT CodiceAz FROM AB_AZIENDE WHERE CodiceAz=?"
-        cmd.Parameters.Append(cmd.CreateParameter("CodiceAz", DataTypeEnum.adVarWChar, ParameterDirectionEnum.adParamInput, 255, Codice))
-        rs.Open(cmd, , CursorTypeEnum.adOpenKeyset, LockTypeEnum.adLockReadOnly)
+        Dim rs As ADODB.Recordset = ApriRecordset("SELECT CodiceAz FROM AB_AZIENDE WHERE CodiceAz=?", LockTypeEnum.adLockReadOnly, Codice)
         EsisteAzienda = Not rs.EOF
         rs.Close()
     End Function

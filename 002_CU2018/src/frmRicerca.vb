@@ -17,7 +17,6 @@ Public Class frmRicerca
         On Error GoTo errHandler
 
         Dim rs As New ADODB.Recordset
-        Dim cmd As ADODB.Command
         Dim Tabella As New DataTable
 
         ' The callers do not reset the result, so a cancelled search must leave it empty.
@@ -39,11 +38,7 @@ Public Class frmRicerca
                 Tabella.Columns.Add("Protocollo")
 
                 ' Same selection as frmGestioneModello: type "0" alone, or every type other than "0".
-                cmd = New ADODB.Command
-                cmd.ActiveConnection = Base
-                cmd.CommandText = "SELECT * FROM AB_FRONTESPIZIO WHERE CodiceAz=? AND TIPOINVIO" & IIf(Filtro = "0", "=", "<>") & "'0' ORDER BY ID"
-                cmd.Parameters.Append(cmd.CreateParameter("CodiceAz", DataTypeEnum.adVarWChar, ParameterDirectionEnum.adParamInput, 255, CodAnaAzienda))
-                rs.Open(cmd, , CursorTypeEnum.adOpenKeyset, LockTypeEnum.adLockReadOnly)
+                rs = ApriRecordset("SELECT * FROM AB_FRONTESPIZIO WHERE CodiceAz=? AND TIPOINVIO" & IIf(Filtro = "0", "=", "<>") & "'0' ORDER BY ID", LockTypeEnum.adLockReadOnly, CodAnaAzienda)
                 Do While Not rs.EOF
                     Tabella.Rows.Add(Testo(rs.Fields("ID").Value), DescrizioneTipo(Testo(rs.Fields("TIPOINVIO").Value)),
                                      DataCreazione(rs.Fields("DATACREAZIONEMOD").Value),
