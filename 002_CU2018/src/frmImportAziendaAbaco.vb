@@ -1,4 +1,4 @@
-Imports ADODB
+﻿Imports ADODB
 
 ''' <summary>
 ''' Imports companies from the Abaco database (table Aziende) into AB_AZIENDE. Each company keeps its
@@ -94,6 +94,8 @@ errHandler:
         For Each Riga As DataGridViewRow In grdAziende.Rows
             Azienda = Riga.Tag
             If Riga.Cells(0).Value = True AndAlso Not EsisteAzienda(Azienda(0)) Then
+                ' A company beside those already stored (another CF) needs the multi-company licence.
+                If Not ApriRecordset("SELECT CodiceAz FROM AB_AZIENDE WHERE CF<>?", LockTypeEnum.adLockReadOnly, Azienda(1)).EOF AndAlso VersioneMultiaziendale() = False Then Exit For
                 CodAnaAzienda = Azienda(0)
                 SalvaAB_AZIENDE(Azienda(1), Azienda(2) = "1", Azienda(3), Azienda(4), Azienda(5), Azienda(6), Azienda(7), Azienda(8), Azienda(9), "", "", "", "", "", _
                                 "", "", "", "", "", True, "")

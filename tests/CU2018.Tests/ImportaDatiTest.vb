@@ -1,4 +1,4 @@
-Imports System.Reflection
+﻿Imports System.Reflection
 Imports CU2018
 
 ' The imports of frmInputAzienda and frmModello (J5, J7, J28-J31) driven through the program's
@@ -156,28 +156,27 @@ Public Class ImportaDatiTest
         End Using
     End Sub
 
-    ' J5: with the AbaAziendale setting the company list offers the Abaco companies; one already
-    ' there is left out, the other is added under its Abaco code and marked Abaco.
+    ' J5: with the AbaAziendale setting an empty company list offers the Abaco companies; both ticked,
+    ' the first is added under its Abaco code and marked Abaco, and the second, a further company,
+    ' is refused by the one-company licence.
     <Fact>
-    Public Sub AziendeAbacoImportateUnaVolta()
+    Public Sub AziendeAbacoImportateEntroLaLicenza()
         Using A As New Archivio
-            A.Aggiungi("AB_AZIENDE", "CodiceAz", "ABA1", "CF", "01234567897", "Persona", False, "RS", "ALFA SRL", "ABACO", True)
             Abaco(A)
             Using New Impostazione("AbaAziendale", "Costanti", "CartellaProgramma", A.Cartella)
                 Dim Lista As frmInputAzienda = CU2018.My.MyProject.Forms.frmInputAzienda
-                Lista.Show()
                 Try
-                    Using R As New Risposte()
+                    Using R As New Risposte(DialogResult.Yes)
                         R.Finestra = Una(Of frmImportAziendaAbaco)(Sub(F) F.cmdImporta.PerformClick())
-                        Lista.cmdImportaAbaco.PerformClick()
-                        Assert.Equal({"Aziende importate: 1"}, R.Messaggi)
+                        Lista.Show()
+                        Assert.Equal({"Vuoi importare le aziende di Abaco Enterprise?", "La versione in uso gestisce una sola azienda.", "Aziende importate: 1"}, R.Messaggi)
                     End Using
-                    Assert.Equal(2, Lista.rptcLista.RowCount)
+                    Assert.Equal(1, Lista.rptcLista.RowCount)
                 Finally
                     Lista.Dispose()
                 End Try
             End Using
-            Assert.Equal(CF_ROSSI & "|ROSSI|MARIO|True|True", Righe(A, "SELECT CF, COGNOME, NOME, Persona, ABACO FROM AB_AZIENDE WHERE CodiceAz='ABA2'"))
+            Assert.Equal("ABA1|01234567897|ALFA SRL|False|True", Righe(A, "SELECT CodiceAz, CF, RS, Persona, ABACO FROM AB_AZIENDE"))
         End Using
     End Sub
 
