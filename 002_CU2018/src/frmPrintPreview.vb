@@ -45,6 +45,8 @@ errHandler:
         dlgStampa.UseEXDialog = True
         If dlgStampa.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             Cursor.Current = Cursors.WaitCursor
+            ' The preview leaves its own controller on the document, which would print nothing.
+            Documento.PrintController = New System.Drawing.Printing.StandardPrintController()
             Documento.Print()
             Cursor.Current = Cursors.Default
         End If

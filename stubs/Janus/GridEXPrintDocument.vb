@@ -20,9 +20,25 @@ Namespace Janus.Windows.GridEX
             mProssima = 0
         End Sub
 
+        ' Mono's preview draws every page on portrait paper: a landscape page is previewed on paper
+        ' turned the other way.
+        Protected Overrides Sub OnQueryPageSettings(ByVal e As QueryPageSettingsEventArgs)
+            MyBase.OnQueryPageSettings(e)
+            If e.PageSettings.Landscape AndAlso PrintController.IsPreview Then
+                e.PageSettings.PaperSize = New PaperSize(e.PageSettings.PaperSize.PaperName, e.PageSettings.PaperSize.Height, e.PageSettings.PaperSize.Width)
+                e.PageSettings.Landscape = False
+            End If
+        End Sub
+
         Protected Overrides Sub OnPrintPage(ByVal e As PrintPageEventArgs)
             MyBase.OnPrintPage(e)
             Dim g As Graphics = e.Graphics
+            ' On a printer Mono places text in points and lines in hundredths of an inch: in points
+            ' scaled to hundredths both go to the same place.
+            If Not PrintController.IsPreview Then
+                g.PageUnit = GraphicsUnit.Point
+                g.Transform = New Drawing2D.Matrix(0.72!, 0, 0, 0.72!, 0, 0)
+            End If
             Dim area As Rectangle = e.MarginBounds
             Using carattere As New Font(If(GridEX IsNot Nothing, GridEX.Font, SystemFonts.DefaultFont).FontFamily, 8.0!),
                   grassetto As New Font(carattere, FontStyle.Bold),

@@ -95,6 +95,16 @@ Public Class ModelloTest
         Return T.Select("", "", DataViewRowState.CurrentRows)
     End Function
 
+    ' The number of the last print job CUPS has been given ("PDF-12 root ..."), 0 before the first.
+    Private Shared Function UltimoLavoroDiStampa() As Integer
+        Dim Info As New ProcessStartInfo("lpstat", "-W all -o") With {.UseShellExecute = False, .RedirectStandardOutput = True}
+        Using P As Process = Process.Start(Info)
+            Dim Righe As String() = P.StandardOutput.ReadToEnd().Split(New Char() {ControlChars.Lf}, StringSplitOptions.RemoveEmptyEntries)
+            P.WaitForExit()
+            Return Righe.Select(Function(Riga) CInt(Riga.Split(" "c)(0).Split("-"c).Last())).DefaultIfEmpty(0).Max()
+        End Using
+    End Function
+
     ' A saved filing: ROSSI with two G pages (1000, 2000) and an H page, VERDI with an H page.
     Private Shared Function ModelloSalvato(ByVal A As Archivio) As Object
         NuovaAzienda(A)
@@ -282,8 +292,9 @@ Public Class ModelloTest
         End Using
     End Sub
 
-    ' J25 + J32: the recipient list opens in frmPrintPreview as a print of the grid; Informazioni
-    ' su opens the about box.
+    ' J25 + J32: the recipient list opens in frmPrintPreview as a print of the grid, on a landscape
+    ' page that holds the whole table, and Stampa sends it to the printer; Informazioni su opens the
+    ' about box.
     <Fact>
     Public Sub AnteprimaElencoEInformazioni()
         Using A As New Archivio
@@ -295,6 +306,25 @@ Public Class ModelloTest
                     Dim Documento = CType(Anteprima.ppcAnteprima.Document, Janus.Windows.GridEX.GridEXPrintDocument)
                     Assert.Same(F.rptcD, Documento.GridEX)
                     Assert.Equal("ALFA SRL - Percipienti", Documento.PageHeaderCenter)
+
+                    Dim Margini As New List(Of Rectangle)
+                    AddHandler Documento.PrintPage, Sub(s, e) Margini.Add(e.MarginBounds)
+                    Dim Controllo As New Printing.PreviewPrintController
+                    Documento.PrintController = Controllo
+                    Documento.Print()
+                    Dim Pagina As Image = Controllo.GetPreviewPageInfo().Single().Image
+                    Assert.True(Pagina.Width > Pagina.Height)
+                    Assert.True(New Rectangle(Point.Empty, Pagina.Size).Contains(Margini.Single()))
+
+                    Dim Lavoro As Integer = UltimoLavoroDiStampa()
+                    ' The print dialog, with the default printer, is confirmed with its OK button.
+                    R.Finestra = Function(Dialogo)
+                                     If Dialogo.GetType().Name <> "DialogForm" Then Return False
+                                     Dialogo.AcceptButton.PerformClick()
+                                     Return True
+                                 End Function
+                    Anteprima.cmdStampa.PerformClick()
+                    Assert.Equal(Lavoro + 1, UltimoLavoroDiStampa())
                     Anteprima.Close()
                     Comando(F, "cmdInformazioniSu")
                     Dim Info = Application.OpenForms.OfType(Of frmAbout)().Single()
