@@ -142,6 +142,16 @@ Namespace Janus.Windows.GridEX.EditControls
             End Set
         End Property
 
+        ' Text set empty shows the value 0, as a box with no number reads.
+        Public Overrides Property Text As String
+            Get
+                Return MyBase.Text
+            End Get
+            Set(ByVal value As String)
+                MyBase.Text = If(String.IsNullOrEmpty(value), Formatta(0D), value)
+            End Set
+        End Property
+
         Private Function Formatta(ByVal d As Decimal) As String
             If Not String.IsNullOrEmpty(FormatString) Then Return d.ToString(FormatString, Italiano)
             Dim cifre As Integer = Math.Max(0, Math.Min(DecimalDigits, 28))

@@ -5,9 +5,9 @@ Imports CU2018
 Public Class ModelloTest
 
     ' Opens the filing ID (0 = new) of company "1" as frmGestioneModello.cmdModello_Click does.
-    Private Shared Function ApriModello(ByVal ID As Long) As frmModello
+    Private Shared Function ApriModello(ByVal ID As Long, Optional ByVal Tipo As String = "0") As frmModello
         basModulo.CodAnaAzienda = "1"
-        CU2018.My.MyProject.Forms.frmModello.CreaColonne("0", 0)
+        CU2018.My.MyProject.Forms.frmModello.CreaColonne(Tipo, 0)
         CU2018.My.MyProject.Forms.frmModello.RichiamaModelloEsistente(ID)
         CU2018.My.MyProject.Forms.frmModello.Show()
         CU2018.My.MyProject.Forms.frmModello.tabModello.SelectedTab = CU2018.My.MyProject.Forms.frmModello.UiTabPageD
@@ -73,6 +73,58 @@ Public Class ModelloTest
                     Assert.True(F.rptcD.RowCount = 1, String.Join(" / ", R.Messaggi))
                 End Using
                 Assert.Equal(1, F.dsG1.Tables("G1").Rows.Count)
+            Finally
+                F.Dispose()
+            End Try
+        End Using
+    End Sub
+
+    ' J20 + J20d: a second G page added with "Aggiungi modulo" is saved with its own G2 row, and a
+    ' new certificate of a replacement filing passes the protocol check once its questions are
+    ' answered: the protocol boxes left as they open read as zero.
+    <Fact>
+    Public Sub ModuloGAggiuntoEProtocolliVuoti()
+        Using A As New Archivio
+            NuovaAzienda(A)
+            Dim F As frmModello = ApriModello(0)
+            Try
+                Using R As New Risposte(Enumerable.Repeat(DialogResult.Yes, 20).ToArray())
+                    R.Finestra = Editore(Sub(CU)
+                                             CU.txtCF.Text = "RSSMRA80A01H501U"
+                                             CU.txtCOGNOME.Text = "ROSSI"
+                                             CU.txtNOME.Text = "MARIO"
+                                             CU.cmbSESSO.SelectedValue = "M"
+                                             CU.txtDATANASCITA.Text = "01/01/1980"
+                                             CU.txtCOMUNENASCITA.Text = "ROMA"
+                                             CU.txtPRNASCITA.Text = "RM"
+                                             CU.chkQuadroG.Checked = True
+                                             CU.cmdQuadroG.PerformClick()
+                                             CU.cmdNuovoModuloG.PerformClick()
+                                         End Sub)
+                    Comando(F, "cmdInserisci")
+                    F.txtDATAFIRMA.Text = "28/02/2018"
+                    Comando(F, "cmdSalva")
+                    Assert.Empty(R.Messaggi.Where(Function(M) M.StartsWith("Errore")))
+                End Using
+                Assert.Equal(1, F.rptcD.RowCount)
+                Assert.Equal(2, Conta(A, "G2", F.lblID.Text))
+                Assert.Equal(New Object() {0, 0}, Vive(F.dsG2.Tables("G2")).Select(Function(G) G("DC001072")).ToArray())
+            Finally
+                F.Dispose()
+            End Try
+
+            F = ApriModello(0, "1")
+            Try
+                Using R As New Risposte(Enumerable.Repeat(DialogResult.Yes, 20).ToArray())
+                    R.Finestra = Editore(Sub(CU)
+                                             CU.txtCF.Text = "VRDLGU75B41F205Z"
+                                             CU.txtCOGNOME.Text = "VERDI"
+                                         End Sub)
+                    Comando(F, "cmdInserisci")
+                    Assert.Equal({"Campo protocollo telematico non corretto. Previsti 17 numeri. Continuare?", "Campo protocollo non corretto. Previsti 6 numeri. Continuare?"},
+                                 R.Messaggi.Where(Function(M) M.StartsWith("Campo protocollo") OrElse M.StartsWith("Errore")))
+                End Using
+                Assert.Equal(1, F.rptcD.RowCount)
             Finally
                 F.Dispose()
             End Try
