@@ -970,9 +970,10 @@ Module basModulo
         End If
         rsAz.Fields("CF").Value = CF
         rsAz.Fields("Persona").Value = Persona
-        rsAz.Fields("COGNOME").Value = Cognome
-        rsAz.Fields("NOME").Value = Nome
-        rsAz.Fields("RS").Value = RS
+        ' Surname and name belong to a person, the company name to another subject only.
+        rsAz.Fields("COGNOME").Value = IIf(Persona, Cognome, "")
+        rsAz.Fields("NOME").Value = IIf(Persona, Nome, "")
+        rsAz.Fields("RS").Value = IIf(Persona, "", RS)
         rsAz.Fields("COMUNE").Value = Comune
         rsAz.Fields("PR").Value = PR
         rsAz.Fields("CAP").Value = CAP

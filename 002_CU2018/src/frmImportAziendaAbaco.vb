@@ -1,4 +1,4 @@
-﻿Imports ADODB
+Imports ADODB
 
 ''' <summary>
 ''' Imports companies from the Abaco database (table Aziende) into AB_AZIENDE. Each company keeps its

@@ -1,7 +1,8 @@
 ' Stand-in for the Janus GridEX grid (namespace Janus.Windows.GridEX), which can't be had here.
 ' A DataGridView that shows the rows of a DataTable (SetDataBinding) or rows added one by one
 ' (ClearItems/AddItem) in the columns of the layout. The layout is plain text, one column a line:
-' Key|Caption|Width|Kind, Kind being Text or Check; lines starting with # are ignored.
+' Key|Caption|Width|Kind, Kind being Text or Check; lines starting with # are ignored. A format
+' condition line Key|Value|Color|Condition draws a row whose Key cell shows Value in that color.
 Namespace Janus.Windows.GridEX
 
     Public Enum VisualStyle
@@ -373,6 +374,7 @@ Namespace Janus.Windows.GridEX
         Private mRiempie As Boolean
         Private mAllowEdit As InheritableBoolean
         Private mAlternatingColors As Boolean
+        Private ReadOnly mCondizioni As New List(Of String())
 
         Public Sub New()
             RootTable = New GridEXTable(Me)
@@ -437,12 +439,17 @@ Namespace Janus.Windows.GridEX
             End Get
             Set(ByVal value As GridEXLayout)
                 mLayout = value
+                mCondizioni.Clear()
                 Dim colonne As New List(Of GridEXColumn)
                 If value IsNot Nothing AndAlso value.LayoutString IsNot Nothing Then
                     For Each riga As String In value.LayoutString.Split(New Char() {ControlChars.Cr, ControlChars.Lf})
                         Dim t As String = riga.Trim()
                         If t = "" OrElse t.StartsWith("#") Then Continue For
                         Dim p() As String = t.Split("|"c)
+                        If p.Length > 3 AndAlso p(3).Trim().Equals("Condition", StringComparison.OrdinalIgnoreCase) Then
+                            mCondizioni.Add(p.Select(Function(x) x.Trim()).ToArray())
+                            Continue For
+                        End If
                         Dim c As New GridEXColumn With {.Key = p(0).Trim()}
                         c.Caption = If(p.Length > 1, p(1).Trim(), c.Key)
                         Dim w As Integer
@@ -631,6 +638,11 @@ Namespace Janus.Windows.GridEX
                 Else
                     riga.Cells(i).Value = r.Testo(c)
                 End If
+            Next
+            riga.DefaultCellStyle.ForeColor = Color.Empty
+            For Each f As String() In mCondizioni
+                Dim c As GridEXColumn = RootTable.Columns(f(0))
+                If c IsNot Nothing AndAlso String.Equals(r.Testo(c), f(1), StringComparison.OrdinalIgnoreCase) Then riga.DefaultCellStyle.ForeColor = Color.FromName(f(2))
             Next
         End Sub
 

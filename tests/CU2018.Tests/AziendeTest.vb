@@ -60,7 +60,8 @@ Public Class AziendeTest
     End Sub
 
     ' J3 and J14: the chosen company opens with its data; the activity code comes from the lookup
-    ' over _CODICEATTIVITA (filtered, dots dropped); back to the list it is saved without questions.
+    ' over _CODICEATTIVITA (filtered, dots dropped); back to the list it is saved without questions,
+    ' switched to another subject with its company name only.
     <Fact>
     Public Sub AziendaApertaModificataESalvata()
         Using A As New Archivio
@@ -95,12 +96,14 @@ Public Class AziendeTest
             Assert.Equal("620100", G.txtCODICEATTIVITA.Text)
 
             G.txtEMAIL.Text = "mario@example.it"
+            G.optPersona2.Checked = True
+            G.txtRS.Text = "ROSSI CONSULTING SRL"
             Using R As New Risposte()
                 G.cmdCambioAzienda.PerformClick()
                 Assert.Empty(R.Messaggi)
             End Using
             CU2018.My.MyProject.Forms.frmInputAzienda.Dispose()
-            Assert.Equal(1, Conta(A, "SELECT * FROM AB_AZIENDE WHERE CodiceAz='002' AND EMAIL='mario@example.it' AND CODICEATTIVITA='620100'"))
+            Assert.Equal(1, Conta(A, "SELECT * FROM AB_AZIENDE WHERE CodiceAz='002' AND EMAIL='mario@example.it' AND CODICEATTIVITA='620100' AND Persona=0 AND COGNOME='' AND NOME='' AND RS='ROSSI CONSULTING SRL'"))
         End Using
     End Sub
 

@@ -1,4 +1,4 @@
-﻿Imports System.Reflection
+Imports System.Reflection
 Imports CU2018
 
 ' The imports of frmInputAzienda and frmModello (J5, J7, J28-J31) driven through the program's

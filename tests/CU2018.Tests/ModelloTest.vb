@@ -131,6 +131,29 @@ Public Class ModelloTest
         End Using
     End Sub
 
+    ' J24: a certificate confirmed past a check is stored as anomalous and its row is drawn red,
+    ' the other recipients' rows are not.
+    <Fact>
+    Public Sub PercipienteAnomaloInRosso()
+        Using A As New Archivio
+            Dim F As frmModello = ApriModello(CLng(ModelloSalvato(A)))
+            Try
+                Using R As New Risposte(Enumerable.Repeat(DialogResult.Yes, 20).ToArray())
+                    R.Finestra = Editore(Sub(CU)
+                                             CU.txtCF.Text = "RSSMRA80A01H501X"
+                                             CU.txtCOGNOME.Text = "ROSSI"
+                                         End Sub)
+                    Comando(F, "cmdInserisci")
+                    Assert.Contains("Campo 1 - Codice fiscale formalmente errato. Continuare?", R.Messaggi)
+                End Using
+                Assert.Equal({False, False, True}, Vive(F.dsD.Tables("D")).Select(Function(D) CBool(D("DatoAnomalo"))))
+                Assert.Equal({False, False, True}, F.rptcD.Rows.Cast(Of DataGridViewRow).Select(Function(Riga) Riga.DefaultCellStyle.ForeColor = Color.Red))
+            Finally
+                F.Dispose()
+            End Try
+        End Using
+    End Sub
+
     ' Rows of a table for a filing, as stored.
     Private Shared Function Conta(ByVal A As Archivio, ByVal Tabella As String, ByVal ID As Object) As Integer
         Dim R As New ADODB.Recordset
