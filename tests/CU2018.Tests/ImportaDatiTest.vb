@@ -158,7 +158,7 @@ Public Class ImportaDatiTest
 
     ' J5: with the AbaAziendale setting an empty company list offers the Abaco companies; both ticked,
     ' the first is added under its Abaco code and marked Abaco, and the second, a further company,
-    ' is refused by the one-company licence.
+    ' is refused by the one-company licence, then and when the import is offered again.
     <Fact>
     Public Sub AziendeAbacoImportateEntroLaLicenza()
         Using A As New Archivio
@@ -172,6 +172,12 @@ Public Class ImportaDatiTest
                         Assert.Equal({"Vuoi importare le aziende di Abaco Enterprise?", "La versione in uso gestisce una sola azienda.", "Aziende importate: 1"}, R.Messaggi)
                     End Using
                     Assert.Equal(1, Lista.rptcLista.RowCount)
+                    ' Offered again, the stored company is left out and the other is still refused.
+                    Using R As New Risposte()
+                        R.Finestra = Una(Of frmImportAziendaAbaco)(Sub(F) F.cmdImporta.PerformClick())
+                        Lista.cmdImportaAbaco.PerformClick()
+                        Assert.Equal({"La versione in uso gestisce una sola azienda.", "Aziende importate: 0"}, R.Messaggi)
+                    End Using
                 Finally
                     Lista.Dispose()
                 End Try
