@@ -253,8 +253,10 @@ Partial Public Class clsStampaModelloOrdinario
         If Prova = True Then
             Dato(3) = "1"
         End If
-        ' Dato(3) gets no empty-string default here, so it must already hold a value CBool
-        ' accepts.
+        ' CBool("") throws, so an empty Dato(3) is turned into "0" (False) before conversion.
+        If Len(Dato(3)) = 0 Then
+            Dato(3) = "0"
+        End If
         pdfdocument4.ShowTextAt(225, ddi, DaBooleanAX(CBool(Dato(3))))
         pdfdocument4.ShowTextAt(312, ddi, FormattaADestra(Dato(4), 18, 2))
         pdfdocument4.ShowTextAt(466, ddi, FormattaADestra(Dato(5), 18, 2))
@@ -300,7 +302,10 @@ Partial Public Class clsStampaModelloOrdinario
         If Prova = True Then
             Dato(36) = "1"
         End If
-        ' The same holds for Dato(36): an empty string throws.
+        ' The same holds for Dato(36): an empty string is turned into "0".
+        If Len(Dato(36)) = 0 Then
+            Dato(36) = "0"
+        End If
         pdfdocument4.ShowTextAt(464, ddi, DaBooleanAX(CBool(Dato(36))))
 
         '6490
