@@ -361,7 +361,7 @@ Partial Public Class clsStampaModelloOrdinario
                 AZINTRECORDSET.Close()
                 AZINTRECORDSET = Nothing
 
-                ' CFSPEZZATO is emptied once, before the recipient loop.
+                ' CFSPEZZATO is emptied before the recipient loop and again for each recipient.
                 For cnt = 1 To 16
                     CFSPEZZATO(cnt) = ""
                 Next
@@ -385,7 +385,7 @@ Partial Public Class clsStampaModelloOrdinario
                 End If
                 'non sono presenti campi della dichiarazione se non protocollo e codice fiscale, che sono contenuti nella tabella D
 
-                AZINTRECORDSET.Open("SELECT * FROM D WHERE ID=" & Idc & "  AND CodiceAz='" & CodiceAzienda & "'" & FiltroSingoloprogessivo & sCriterioStampaPerCampo & " ORDER BY " & sCampoOrdinamento & "", Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockReadOnly)
+                AZINTRECORDSET.Open("SELECT * FROM D WHERE ID=" & Idc & "  AND CodiceAz='" & CodiceAzienda & "'" & FiltroSingoloprogessivo & sCriterioStampaPerCampo & If(sCampoOrdinamento <> "", " ORDER BY " & sCampoOrdinamento, ""), Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockReadOnly)
                 Do While AZINTRECORDSET.EOF = False
 
 
@@ -407,8 +407,11 @@ Partial Public Class clsStampaModelloOrdinario
                     SDRECORD(11) = SCODICESEDE
                     'DATI DEL PERCIPIENTE
                     SDRECORD(12) = AZINTRECORDSET.Fields("CF").Value
-                    ' Overwrites CFSPEZZATO from position 1 up to the length of this recipient's
-                    ' code.
+                    ' Empties CFSPEZZATO, then overwrites it from position 1 up to the length of
+                    ' this recipient's code.
+                    For cnt = 1 To 16
+                        CFSPEZZATO(cnt) = ""
+                    Next
                     If Len(AZINTRECORDSET.Fields("CF").Value) > 0 Then
                         For I As Integer = 1 To Len(AZINTRECORDSET.Fields("CF").Value)
                             CFSPEZZATO(I) = Mid(AZINTRECORDSET.Fields("CF").Value, I, 1)
@@ -643,7 +646,7 @@ Partial Public Class clsStampaModelloOrdinario
                         Call SvuotaCampi(SGR3RECORD2, 0, SGR3RECORD2.Length)
                         Call SvuotaCampi(SGR3RECORD3, 0, SGR3RECORD3.Length)
 
-                        Call SvuotaCampi(SGR5RECORD, 1, SPVRECORD.Length)
+                        Call SvuotaCampi(SGR5RECORD, 1, SGR5RECORD.Length)
 
                         G2REL2RECORDSET = New ADODB.Recordset
                         ' The same G2 row is opened again for sheets 7 and 8. Both sheets are
@@ -978,12 +981,11 @@ Partial Public Class clsStampaModelloOrdinario
                             ' boxes each. A "0" gives an empty box and any other character gives
                             ' X, so "100000000001" marks boxes 1 and 12. Trim runs first so
                             ' leading spaces do not shift positions. Positions past the end of the
-                            ' string give "" from Mid, which is not "0", so those boxes are marked
-                            ' as well.
+                            ' string give "" from Mid, and those boxes are left empty as well.
                             SGREL2R12RECORD(8) = Trim(SGREL2R12RECORD(8))
                             For cnt = 1 To 12
                                 SBoxFirmataRACFLVO(cnt) = Mid(SGREL2R12RECORD(8), cnt, 1)
-                                If SBoxFirmataRACFLVO(cnt) = "0" Then
+                                If SBoxFirmataRACFLVO(cnt) = "0" OrElse SBoxFirmataRACFLVO(cnt) = "" Then
                                     SBoxFirmataRACFLVO(cnt) = ""
                                 Else
                                     SBoxFirmataRACFLVO(cnt) = "X"
@@ -992,7 +994,7 @@ Partial Public Class clsStampaModelloOrdinario
                             SGREL2R12RECORD(36) = Trim(SGREL2R12RECORD(36))
                             For cnt = 1 To 12
                                 SBoxFirmataNONVALIDARACFLVO(cnt) = Mid(SGREL2R12RECORD(36), cnt, 1)
-                                If SBoxFirmataNONVALIDARACFLVO(cnt) = "0" Then
+                                If SBoxFirmataNONVALIDARACFLVO(cnt) = "0" OrElse SBoxFirmataNONVALIDARACFLVO(cnt) = "" Then
                                     SBoxFirmataNONVALIDARACFLVO(cnt) = ""
                                 Else
                                     SBoxFirmataNONVALIDARACFLVO(cnt) = "X"
@@ -1001,7 +1003,7 @@ Partial Public Class clsStampaModelloOrdinario
                             SGREL2R12RECORD(38) = Trim(SGREL2R12RECORD(38))
                             For cnt = 1 To 12
                                 SBoxFirmataNONVALIDANOMEECOGNOMERACFLVO(cnt) = Mid(SGREL2R12RECORD(38), cnt, 1)
-                                If SBoxFirmataNONVALIDANOMEECOGNOMERACFLVO(cnt) = "0" Then
+                                If SBoxFirmataNONVALIDANOMEECOGNOMERACFLVO(cnt) = "0" OrElse SBoxFirmataNONVALIDANOMEECOGNOMERACFLVO(cnt) = "" Then
                                     SBoxFirmataNONVALIDANOMEECOGNOMERACFLVO(cnt) = ""
                                 Else
                                     SBoxFirmataNONVALIDANOMEECOGNOMERACFLVO(cnt) = "X"
@@ -1010,7 +1012,7 @@ Partial Public Class clsStampaModelloOrdinario
                             SGREL2R12RECORD(42) = Trim(SGREL2R12RECORD(42))
                             For cnt = 1 To 12
                                 SBoxECF(cnt) = Mid(SGREL2R12RECORD(42), cnt, 1)
-                                If SBoxECF(cnt) = "0" Then
+                                If SBoxECF(cnt) = "0" OrElse SBoxECF(cnt) = "" Then
                                     SBoxECF(cnt) = ""
                                 Else
                                     SBoxECF(cnt) = "X"
@@ -1019,7 +1021,7 @@ Partial Public Class clsStampaModelloOrdinario
                             SGREL2R12RECORD(48) = Trim(SGREL2R12RECORD(48))
                             For cnt = 1 To 12
                                 SBoxFirmataNONVALIDAECF(cnt) = Mid(SGREL2R12RECORD(48), cnt, 1)
-                                If SBoxFirmataNONVALIDAECF(cnt) = "0" Then
+                                If SBoxFirmataNONVALIDAECF(cnt) = "0" OrElse SBoxFirmataNONVALIDAECF(cnt) = "" Then
                                     SBoxFirmataNONVALIDAECF(cnt) = ""
                                 Else
                                     SBoxFirmataNONVALIDAECF(cnt) = "X"
@@ -1409,11 +1411,13 @@ Partial Public Class clsStampaModelloOrdinario
         Exit Function
 ERR_START:
         ' Any answer other than "N" resumes right after the failing statement, so the recipient
-        ' and module loops keep running. "N" ends the method here, and it returns whatever
-        ' IniziaStampa held at that moment.
+        ' and module loops keep running. "N" closes the database and ends the method here, and it
+        ' returns whatever IniziaStampa held at that moment.
         If basGestioneErrore.GestioneERRORE(Err.Number, Err.Description, "DLLStampaModello - Compare", False) <> "N" Then
             Resume Next
         End If
+        If Base IsNot Nothing AndAlso Base.State <> 0 Then Base.Close()
+        Base = Nothing
         Cursor.Current = Cursors.Default
     End Function
 
