@@ -11,6 +11,7 @@ Partial Public Class clsStampaModelloOrdinario
         On Error GoTo L0
 
         Dim MyProcess As New System.Diagnostics.Process
+        Dim ErroreSalvataggio As Boolean = False
         Dim Desktoppath As String
         Desktoppath = Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory)
         Dim c As Integer
@@ -100,7 +101,7 @@ Partial Public Class clsStampaModelloOrdinario
         frmProg.Close()
         frmProg.Dispose()
 
-        If StampaSingola = False Then
+        If StampaSingola = False And Not ErroreSalvataggio Then
             MsgBox("Il file PDF è stato salvato nella cartella " & NomeFile & ".", MsgBoxStyle.Information, "Creazione file ultimata")
         End If
 
@@ -108,6 +109,7 @@ Partial Public Class clsStampaModelloOrdinario
 ' Unless GestioneERRORE returns "N", execution resumes at the statement after the failing one, so
 ' a failed append or save does not stop the rest.
 L0:
+        ErroreSalvataggio = True
         If GestioneERRORE(Err.Number, Err.Description, "DLLStampaModello - StampaDefinitivamente", False) <> "N" Then
             Resume Next
         End If
@@ -118,6 +120,7 @@ L0:
         Dim FileTMP As String = ""
         Dim ItmX As New ListViewItem
         Dim ItmY As New ListViewItem.ListViewSubItem
+        Dim ErroreSalvataggio As Boolean = False
 
         On Error GoTo L0
 
@@ -139,7 +142,11 @@ L0:
             Kill(FileTMP)
         End If
 
+        ErroreSalvataggio = False
         FileP.SaveToFile(FileTMP, False)
+        If ErroreSalvataggio Then
+            Exit Sub
+        End If
 
         ItmX.Text = FileTMP
         ' The index is read before the Add, so the first page gets "000". Zero padding keeps text
@@ -162,6 +169,7 @@ L0:
         frmProg.Refresh()
         Exit Sub
 L0:
+        ErroreSalvataggio = True
         If GestioneERRORE(Err.Number, Err.Description, "DLLStampaModello - SalvaFile", False) <> "N" Then
             Resume Next
         End If
@@ -253,9 +261,9 @@ L0:
             Dato(15) = "1"
         End If
 
-        ' This runs after the Prova override, so an empty Dato(14) always gives "0". CBool needs a
+        ' This runs after the Prova override, so an empty Dato(14) or Dato(15) gives "0". CBool needs a
         ' numeric string or "True"/"False", otherwise it throws.
-        If Len(Dato(14)) = 0 Then
+        If Len(Dato(14)) = 0 OrElse Len(Dato(15)) = 0 Then
             Dato(15) = "0"
         End If
 
