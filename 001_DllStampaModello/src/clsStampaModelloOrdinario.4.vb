@@ -80,7 +80,7 @@ Partial Public Class clsStampaModelloOrdinario
                 objPDFDoc.ShowTextAt(476, 148, CStr(CDate(Dato(9)).Year))
             End If
         End If
-        objPDFDoc.ShowTextAt(514, 148, DaBooleanAX(CBool(Dato(10))))
+        objPDFDoc.ShowTextAt(514, 148, DaBooleanAX(Len(Dato(10)) > 0 AndAlso CBool(Dato(10))))
         'MMOD 2807
         If Dato(11) = "0" Then
             Dato(11) = ""
@@ -115,10 +115,10 @@ Partial Public Class clsStampaModelloOrdinario
         ' conversion. A non-zero number such as "1" converts to True.
         If Len(Dato(52)) = 0 Then Dato(52) = "0"
         objPDFDoc.ShowTextAt(175, 319, DaBooleanAX(CBool(Dato(52))))
-        objPDFDoc.ShowTextAt(218, 315, DaBooleanAX(CBool(Dato(53))))
-        objPDFDoc.ShowTextAt(258, 315, DaBooleanAX(CBool(Dato(54))))
+        objPDFDoc.ShowTextAt(218, 315, DaBooleanAX(Len(Dato(53)) > 0 AndAlso CBool(Dato(53))))
+        objPDFDoc.ShowTextAt(258, 315, DaBooleanAX(Len(Dato(54)) > 0 AndAlso CBool(Dato(54))))
         If Prova = True Then Dato(55) = "1"
-        objPDFDoc.ShowTextAt(305, 315, DaBooleanAX(CBool(Dato(55))))
+        objPDFDoc.ShowTextAt(305, 315, DaBooleanAX(Len(Dato(55)) > 0 AndAlso CBool(Dato(55))))
 
         objPDFDoc.ShowTextAt(132, 351, FormattaADestra(Dato(61), 13, 2))
         objPDFDoc.ShowTextAt(220, 351, FormattaADestra(Dato(62), 13, 2))
