@@ -252,7 +252,7 @@ Partial Public Class clsStampaModelloSintetico
             End If
 
             ' The ORDER BY column fixes the order in which recipients are printed.
-            Call rs.Open("SELECT * FROM D WHERE ID=" & IdcSql & "  AND CodiceAz='" & CodiceAziendaSql & "'" & FiltroSingoloprogessivo & ApTutti & " ORDER BY " & CampoDOrdinamento & "", Base, 1, 1)
+            Call rs.Open("SELECT * FROM D WHERE ID=" & IdcSql & "  AND CodiceAz='" & CodiceAziendaSql & "'" & FiltroSingoloprogessivo & ApTutti & If(CampoDOrdinamento <> "", " ORDER BY " & CampoDOrdinamento, ""), Base, 1, 1)
 
             'Carica campi fissi nel Foglio1
             '*******************************
@@ -272,6 +272,9 @@ Partial Public Class clsStampaModelloSintetico
                 TemplateStampa(10) = CodiceATTIVITA
                 TemplateStampa(11) = CodiceSede
                 TemplateStampa(12) = rs.Fields("CF").Value
+                For k1 As Integer = 1 To 16
+                    CFSPEZZATO(k1) = ""
+                Next
                 ' CFSPEZZATO holds the recipient's code one character per position and is used for
                 ' page 9.
                 If Len(rs.Fields("CF").Value) > 0 Then
@@ -726,14 +729,14 @@ Partial Public Class clsStampaModelloSintetico
                         rsAZ = Nothing
 
                         ' Trim first so leading blanks don't shift positions. Each of the first 12
-                        ' characters becomes one box in rb1(1..12). Only a literal "0" leaves a
-                        ' box empty and any other character gives "X". For example, "110000000000"
+                        ' characters becomes one box in rb1(1..12). A literal "0" or a missing
+                        ' character leaves a box empty and any other character gives "X". For example, "110000000000"
                         ' ticks boxes 1 and 2. The same rule is repeated below for Fq(36), Fq(38),
                         ' Fq(42) and Fq(48).
                         Fq(8) = Trim(Fq(8))
                         For ik As Integer = 1 To 12
                             rb1(ik) = Mid$(Fq(8), ik, 1)
-                            If rb1(ik) = "0" Then
+                            If rb1(ik) = "0" Or rb1(ik) = "" Then
                                 rb1(ik) = ""
                             Else
                                 rb1(ik) = "X"
@@ -743,7 +746,7 @@ Partial Public Class clsStampaModelloSintetico
                         Fq(36) = Trim(Fq(36))
                         For ik As Integer = 1 To 12
                             rb2(ik) = Mid$(Fq(36), ik, 1)
-                            If rb2(ik) = "0" Then
+                            If rb2(ik) = "0" Or rb2(ik) = "" Then
                                 rb2(ik) = ""
                             Else
                                 rb2(ik) = "X"
@@ -753,7 +756,7 @@ Partial Public Class clsStampaModelloSintetico
                         Fq(38) = Trim(Fq(38))
                         For ik As Integer = 1 To 12
                             rb5(ik) = Mid$(Fq(38), ik, 1)
-                            If rb5(ik) = "0" Then
+                            If rb5(ik) = "0" Or rb5(ik) = "" Then
                                 rb5(ik) = ""
                             Else
                                 rb5(ik) = "X"
@@ -763,7 +766,7 @@ Partial Public Class clsStampaModelloSintetico
                         Fq(42) = Trim(Fq(42))
                         For ik As Integer = 1 To 12
                             rb6(ik) = Mid$(Fq(42), ik, 1)
-                            If rb6(ik) = "0" Then
+                            If rb6(ik) = "0" Or rb6(ik) = "" Then
                                 rb6(ik) = ""
                             Else
                                 rb6(ik) = "X"
@@ -773,7 +776,7 @@ Partial Public Class clsStampaModelloSintetico
                         Fq(48) = Trim(Fq(48))
                         For ik As Integer = 1 To 12
                             rb11(ik) = Mid$(Fq(48), ik, 1)
-                            If rb11(ik) = "0" Then
+                            If rb11(ik) = "0" Or rb11(ik) = "" Then
                                 rb11(ik) = ""
                             Else
                                 rb11(ik) = "X"
@@ -950,9 +953,16 @@ Fine:
         Exit Function
 
 L1:
-        ' Any answer other than "N" resumes after the failed statement. "N" ends the function
-        ' here, so the Close of Base and the cursor reset at Fine do not run on this path.
+        ' Any answer other than "N" resumes after the failed statement. "N" closes what is
+        ' still open and ends the function here.
         If GestioneERRORE(Err.Number, Err.Description, "DLLStampaModello - InizioStampa", False) <> "N" Then Resume Next
+
+        If rs IsNot Nothing AndAlso rs.State <> 0 Then rs.Close()
+        If rsGenerali IsNot Nothing AndAlso rsGenerali.State <> 0 Then rsGenerali.Close()
+        If rsFirma IsNot Nothing AndAlso rsFirma.State <> 0 Then rsFirma.Close()
+        If rsAZ IsNot Nothing AndAlso rsAZ.State <> 0 Then rsAZ.Close()
+        If Base IsNot Nothing AndAlso Base.State <> 0 Then Base.Close()
+        Base = Nothing
 
         Cursor.Current = Cursors.Default
     End Function

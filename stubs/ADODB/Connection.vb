@@ -11,6 +11,12 @@ Public Class Connection
     Public Property ConnectionString As String = ""
     Public Property CursorLocation As CursorLocationEnum = CursorLocationEnum.adUseServer
 
+    Public ReadOnly Property State As ObjectStateEnum
+        Get
+            Return If(Db Is Nothing, ObjectStateEnum.adStateClosed, ObjectStateEnum.adStateOpen)
+        End Get
+    End Property
+
     Public Sub Open(Optional ByVal ConnectionString As String = "")
         If ConnectionString <> "" Then Me.ConnectionString = ConnectionString
         Close()

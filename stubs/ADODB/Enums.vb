@@ -32,3 +32,8 @@ End Enum
 Public Enum ParameterDirectionEnum
     adParamInput = 1
 End Enum
+
+Public Enum ObjectStateEnum
+    adStateClosed = 0
+    adStateOpen = 1
+End Enum

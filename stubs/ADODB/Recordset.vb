@@ -21,6 +21,7 @@ Public Class RecordsetClass
     Private Posizione As Integer
     Private Nuova As Boolean
     Private ReadOnly Modificate As New SortedSet(Of Integer)
+    Private Aperto As Boolean
 
     Public ReadOnly Property Fields As Fields
         Get
@@ -41,6 +42,12 @@ Public Class RecordsetClass
     Public ReadOnly Property EOF As Boolean
         Get
             Return Posizione >= Righe.Count
+        End Get
+    End Property
+
+    Public ReadOnly Property State As ObjectStateEnum
+        Get
+            Return If(Aperto, ObjectStateEnum.adStateOpen, ObjectStateEnum.adStateClosed)
         End Get
     End Property
 
@@ -87,6 +94,7 @@ Public Class RecordsetClass
                 Loop
             End Using
         End Using
+        Aperto = True
     End Sub
 
     Public Sub MoveFirst()
@@ -160,6 +168,7 @@ Public Class RecordsetClass
         Nuova = False
         Tabella = ""
         Colonne = ""
+        Aperto = False
     End Sub
 
     Friend Function LeggiValore(ByVal Indice As Integer) As Object
