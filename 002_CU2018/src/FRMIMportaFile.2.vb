@@ -301,6 +301,7 @@ Partial Public Class frmImportaFile
                                     For ULastra = 1 To UBound(DatoCT)
                                         DatoCT(ULastra) = Nothing
                                     Next
+                                    CaricatoCT = False
                                 End If
 
                                 PrimoRecord = False
