@@ -74,6 +74,7 @@ Partial Public Class frmCU
                 MsgBox("Codice assente in Tabella C annotazioni", MsgBoxStyle.Exclamation, "Controllo")
                 Txt.Focus()
             End If
+            Rec.Close()
         End If
 
         Exit Sub
