@@ -99,16 +99,6 @@ Partial Public Class frmCU
 					DatoAnomaloDettagli = True
 				End If
 			End If
-			If Trim(txtNOME.Text) = "" Then
-				If MsgBox("Campo 3 - Nome obbligatorio. Continuare?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "Controllo") = MsgBoxResult.No Then
-					tabCertificazione.TabPages("tabPercipiente").Selected = True
-					txtNOME.Focus()
-					ControllaDati = False
-					Exit Function
-				Else
-					DatoAnomaloDettagli = True
-				End If
-			End If
 			' SelectedValue is an Object compared late-bound with Nothing. A missing selection, an
 			' empty string or zero all count as no value here.
 			If cmbSESSO.SelectedValue = Nothing Then
@@ -305,7 +295,7 @@ Partial Public Class frmCU
 			' A String compared with a number is converted to a number. A protocol typed as all
 			' zeros is caught here even though its length may be right. For example, seventeen
 			' zeros pass the length check below but equal 0.
-			If txtPROTOCOLLO_SOST_ANN.Text = 0 Then
+			If Val(txtPROTOCOLLO_SOST_ANN.Text) = 0 Then
 				If MsgBox("Campo protocollo telematico non corretto. Previsti 17 numeri. Continuare?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "Controllo") = MsgBoxResult.No Then
 					tabCertificazione.TabPages("tabPercipiente").Selected = True
 					txtPROTOCOLLO_SOST_ANN.Focus()
@@ -328,7 +318,7 @@ Partial Public Class frmCU
 					DatoAnomaloDettagli = True
 				End If
 			End If
-			If txtPROTOCOLLO.Text = 0 Then
+			If Val(txtPROTOCOLLO.Text) = 0 Then
 				If MsgBox("Campo protocollo non corretto. Previsti 6 numeri. Continuare?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "Controllo") = MsgBoxResult.No Then
 					tabCertificazione.TabPages("tabPercipiente").Selected = True
 					txtPROTOCOLLO.Focus()
@@ -1425,19 +1415,18 @@ Partial Public Class frmCU
 					Else
 						DatoAnomaloDettagli = True
 					End If
-				Else
-					If Trim(txtDB601004.Text) <> "" Then
-						If chkDB601001.Checked = False Then
-							If MsgBox("In presenza del Codice fiscale del coniuge è obbligatorio spuntare il campo coniuge. Continuare?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "Controllo") = MsgBoxResult.No Then
-								tabCertificazione.TabPages("tabG").Selected = True
-								UiTabPageG.TabPages("UiTabPageG9").Selected = True
-								chkDB601001.Focus()
-								ControllaDati = False
-								Exit Function
-							Else
-								DatoAnomaloDettagli = True
-							End If
-						End If
+				End If
+			End If
+			If Trim(txtDB601004.Text) <> "" Then
+				If chkDB601001.Checked = False Then
+					If MsgBox("In presenza del Codice fiscale del coniuge è obbligatorio spuntare il campo coniuge. Continuare?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "Controllo") = MsgBoxResult.No Then
+						tabCertificazione.TabPages("tabG").Selected = True
+						UiTabPageG.TabPages("UiTabPageG9").Selected = True
+						chkDB601001.Focus()
+						ControllaDati = False
+						Exit Function
+					Else
+						DatoAnomaloDettagli = True
 					End If
 				End If
 			End If
