@@ -473,7 +473,7 @@ Partial Class frmCU
         UIComboBoxItem298.FormatStyle.Alpha = 0
         UIComboBoxItem298.IsSeparator = False
         UIComboBoxItem298.Text = "6"
-        UIComboBoxItem298.Value = 6UI
+        UIComboBoxItem298.Value = 6
         UIComboBoxItem299.FormatStyle.Alpha = 0
         UIComboBoxItem299.IsSeparator = False
         UIComboBoxItem299.Text = "7"
