@@ -569,7 +569,7 @@ Partial Public Class frmCU
         UIComboBoxItem43.FormatStyle.Alpha = 0
         UIComboBoxItem43.IsSeparator = False
         UIComboBoxItem43.Text = "6"
-        UIComboBoxItem43.Value = CType(6, UInteger)
+        UIComboBoxItem43.Value = 6
         UIComboBoxItem44.FormatStyle.Alpha = 0
         UIComboBoxItem44.IsSeparator = False
         UIComboBoxItem44.Text = "7"
