@@ -291,6 +291,7 @@ errgestione:
         ' or a failed country query does not stop the remaining lists from being filled; "N"
         ' leaves the sub with the lists only partly filled.
         If GestioneERRORE(Err.Number, Err.Description, "RiempiCombo", False) <> "N" Then Resume Next
+        If Not rsTemp Is Nothing AndAlso rsTemp.State <> ADODB.ObjectStateEnum.adStateClosed Then rsTemp.Close()
 
     End Sub
 
