@@ -191,6 +191,8 @@ errHandler:
 
             End If
 
+            rs.Close()
+
         End If
 
         Exit Sub
@@ -371,6 +373,7 @@ errHandler:
 
                     ' Cancelling leaves this form open. The company data has already been saved.
                     If frmSceltaModello.ShowDialog = Windows.Forms.DialogResult.Cancel Then
+                        rs.Close()
                         Exit Sub
                     Else
                         If ModelloNuovo Then
@@ -398,12 +401,15 @@ errHandler:
                                 rs.Close()
                                 Me.Close()
                                 Me.Dispose()
+                            Else
+                                rs.Close()
                             End If
                         End If
                     End If
                 End If
             Else
                 'Ricerca correttiva o sostituzione
+                rs.Close()
                 Dim rs1 As New ADODB.Recordset
                 ' Filings of any type other than "0" count here, not only those of type "1". With
                 ' none found, a new filing opens directly.
@@ -413,6 +419,7 @@ errHandler:
                     frmSceltaModello.SceltaModello(tipo)
 
                     If frmSceltaModello.ShowDialog = Windows.Forms.DialogResult.Cancel Then
+                        rs1.Close()
                         Exit Sub
                     Else
                         If ModelloNuovo Then
@@ -438,6 +445,8 @@ errHandler:
                                 rs1.Close()
                                 Me.Close()
                                 Me.Dispose()
+                            Else
+                                rs1.Close()
                             End If
                         End If
                     End If
