@@ -374,6 +374,19 @@ Partial Public Class frmImportaCSV
 
             'controllo su quadro L 
             '-----------------------
+            'controllo LB001001
+            If LB001001 <> 0 Then
+                If LB001002 = False And LB001003 = False Then errore = True
+                If LB001002 And LB001003 Then errore = True
+                If LB001004 And LB001016 Then errore = True
+                If LB001005 = 0 Then errore = True
+                If LB001005 > 365 Then errore = True
+                If Trim(LB001008) = "" Then errore = True
+                If Trim(LB001010) = "" Then errore = True
+                If LB001014 = 0 Then errore = True
+                If LB001015 = 0 Then errore = True
+            End If
+
             'controllo LB001101
             If LB001101 <> 0 Then
                 ' Exactly one of flags 02 and 03 must be set. Both False or both True marks the
