@@ -21,6 +21,8 @@ Partial Public Class frmImportaFile
         Dim RsDL As New ADODB.Recordset
         Dim RsDLSorgente As New ADODB.Recordset
         Dim RsDN As New ADODB.Recordset
+        ' Set when any copy step raises an error, so the imported company's data is kept.
+        Dim ErroreCopia As Boolean = False
 
         ' Next free PROGRESSIVO in the open company. Each copied declaration and all its section
         ' rows take this value, and it is then raised by one.
@@ -1085,13 +1087,14 @@ Partial Public Class frmImportaFile
         RsDD.Close()
         ' This must run last, because every copy above reads from the imported company's rows.
         ' Deleting earlier would leave nothing to copy.
-        EliminaModelloImportato(IDcom)
+        If ErroreCopia = False Then EliminaModelloImportato(IDcom)
         ' Leaves before the handler label, so a normal run never reaches the error code.
         Exit Sub
 errFrmImportaFile:
         ' Any value other than "N" from the shared handler resumes at the statement after the
         ' failing one, and the merge goes on from there. "N" reaches End, which stops the whole
         ' application, not just this method.
+        ErroreCopia = True
         If GestioneERRORE(Err.Number, Err.Description, Me.Text & " FondiDichiarazione", False) <> "N" Then Resume Next
         End
     End Sub
