@@ -60,7 +60,7 @@ Partial Public Class frmModello
                 ImportoQuadro(i1) = ""
             Next
 
-            If RegMovRA.Fields("CODICEANA").Value = "ONDEGG" Then
+            If RegMovRA.Fields("CODICEANA").Value = "ONDEGG" AndAlso System.Diagnostics.Debugger.IsAttached Then
                 Stop
             End If
             'Leggo in anagrafica
@@ -272,10 +272,10 @@ Partial Public Class frmModello
                 Dato(13) = ""
                 If Mid(Trim(TipoTributo), 1, 2) = "N" Then Anomalia = True
             End If
-            If Trim(Dato(14)) = "" Then
+            If Trim(ImportoQuadro(14)) = "" Then
                 Dato(15) = ""
                 Dato(16) = ""
-                If AU001001 = "N" Then Anomalia = True
+                If Mid(Trim(TipoTributo), 1, 2) = "N" Then Anomalia = True
             End If
             If TotaleCorrisposto = 0 Then
                 Anomalia = True
