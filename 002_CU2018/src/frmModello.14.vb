@@ -101,8 +101,8 @@ erroreParticolare:
 
         indice = 1
 
-        ' When the grid shows no rows, 1 is returned without scanning the table.
-        If rptcD.RowCount > 0 Then
+        ' When the table holds no rows, 1 is returned without scanning it.
+        If dsD.Tables("D").Rows.Count > 0 Then
             pgbTempo.Maximum = dsD.Tables("D").Rows.Count
             pgbTempo.Value = pgbTempo.Minimum
 
@@ -146,6 +146,8 @@ erroreParticolare:
 
         cnn = New ADODB.Connection
         rs = New ADODB.Recordset
+
+        On Error GoTo erroreParticolare
 
         stringacon = GetSetting("CU2017", "Costanti", "Connessione", "")
 
@@ -195,7 +197,7 @@ erroreParticolare:
 
             ' The 2017 address fields are copied only when COMUNE2017 is filled; otherwise all
             ' four are blanked together.
-            If rs.Fields("COMUNE2017").Value <> "" Then
+            If Not IsDBNull(rs.Fields("COMUNE2017").Value) AndAlso rs.Fields("COMUNE2017").Value <> "" Then
                 Dato(11) = rs.Fields("COMUNE2017").Value
                 Dato(12) = rs.Fields("PR2017").Value
                 Dato(13) = rs.Fields("CODICECOMUNE2017").Value
@@ -246,6 +248,16 @@ erroreParticolare:
         Cursor.Current = Cursors.Default
         Me.Enabled = True
         Application.DoEvents()
+
+        Exit Sub
+
+erroreParticolare:
+        If (rs.State And ObjectStateEnum.adStateOpen) <> 0 Then rs.Close()
+        If (cnn.State And ObjectStateEnum.adStateOpen) <> 0 Then cnn.Close()
+        Cursor.Current = Cursors.Default
+        Me.Enabled = True
+
+        GestioneERRORE(Err.Number, Err.Description, Me.Text & " - ImportD_DaCU2017", False)
     End Sub
 
 End Class
