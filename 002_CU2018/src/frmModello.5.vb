@@ -113,11 +113,12 @@ Partial Public Class frmModello
         ' ID.
         R.Update()
 
-        ' Only a new cover sheet reads its ID back from the recordset after Update, because the
-        ' code never sets ID itself and the database has just assigned it. It must be read before
-        ' Close. Every later section writes this value into its own ID column, which is why the
-        ' cover sheet has to be saved before anything else.
-        If lblID.Text = "0" Then
+        ' A newly added cover sheet, including one added because the stored ID was missing, reads
+        ' its ID back from the recordset after Update, because the code never sets ID itself and
+        ' the database has just assigned it. It must be read before Close. Every later section
+        ' writes this value into its own ID column, which is why the cover sheet has to be saved
+        ' before anything else.
+        If lblID.Text <> CStr(R!ID.Value) Then
             lblID.Text = R!ID.Value
         End If
         R.Close()
@@ -1169,15 +1170,19 @@ Partial Public Class frmModello
         Exit Sub
 
 ERR_cmdSalva_Click:
-        ' The handler restores the cursor and re-enables the form before GestioneERRORE is called,
-        ' because after Resume Next the method may still run several more sections.
+        ' The handler restores the cursor and re-enables the form while GestioneERRORE is shown.
+        ' The form is disabled again before Resume Next, because the method may still run several
+        ' more sections.
         Cursor.Current = Cursors.Default
         Me.Enabled = True
         ' GestioneERRORE decides how a failure ends. Any answer other than "N" resumes at the
         ' statement after the one that failed, so the remaining steps and sections still run. "N"
         ' falls through to End, which stops the whole application at once without running the
         ' normal cleanup at the end of the method.
-        If GestioneERRORE(Err.Number, Err.Description, Me.Text & " Salva") <> "N" Then Resume Next
+        If GestioneERRORE(Err.Number, Err.Description, Me.Text & " Salva") <> "N" Then
+            Me.Enabled = False
+            Resume Next
+        End If
         End
     End Sub
 
