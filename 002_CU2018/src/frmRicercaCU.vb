@@ -39,6 +39,7 @@ Public Class frmRicercaCU
             If rptcD.RowCount > 0 Then rptcD.Row = 0
             rsT1.MoveNext()
         Loop
+        rsT1.Close()
 
 
         Cursor.Current = Cursors.Default
@@ -1204,6 +1205,8 @@ errori:
         If GestioneERRORE(Err.Number, Err.Description, Me.Text & " - " & "cmdOk_Click", False) <> "N" Then
             Resume Next
         End If
+        If Not rsC Is Nothing AndAlso rsC.State = ObjectStateEnum.adStateOpen Then rsC.Close()
+        If Not Adp Is Nothing AndAlso Adp.State = ObjectStateEnum.adStateOpen Then Adp.Close()
     End Sub
 
     ''' <summary>
