@@ -75,9 +75,9 @@ Partial Public Class clsStampaModelloSintetico
             End If
         End If
         ' CBool on a string accepts "True", "False" or a number ("1" is True, "0" is False). An
-        ' empty or non-numeric value throws InvalidCastException, which ends the method before the
-        ' page is saved.
-        PDFDoc2.ShowTextAt(514, 148, DaBooleanAX(CBool(Dato(10))))
+        ' empty value prints an empty box; a non-numeric one throws InvalidCastException, which
+        ' ends the method before the page is saved.
+        PDFDoc2.ShowTextAt(514, 148, DaBooleanAX(Len(Dato(10)) > 0 AndAlso CBool(Dato(10))))
         If Dato(11) = "0" Then Dato(11) = ""
         PDFDoc2.ShowTextAt(542, 148, Dato(11))
 
@@ -113,16 +113,16 @@ Partial Public Class clsStampaModelloSintetico
         '-----------------------------------------------------------------------------
         'OCCUPATO
         '-----------------------------------------------------------------------------
-        PDFDoc2.ShowTextAt(123, 255, DaBooleanAX(CBool(Dato(53))))
+        PDFDoc2.ShowTextAt(123, 255, DaBooleanAX(Len(Dato(53)) > 0 AndAlso CBool(Dato(53))))
         '-----------------------------------------------------------------------------
         'DISOCCUPATO
         '-----------------------------------------------------------------------------
-        PDFDoc2.ShowTextAt(166, 255, DaBooleanAX(CBool(Dato(54))))
+        PDFDoc2.ShowTextAt(166, 255, DaBooleanAX(Len(Dato(54)) > 0 AndAlso CBool(Dato(54))))
         '-----------------------------------------------------------------------------
         'INOPTANTE - PENSIONATO
         '-----------------------------------------------------------------------------
         If Prova = True Then Dato(55) = "1"
-        PDFDoc2.ShowTextAt(210, 255, DaBooleanAX(CBool(Dato(55))))
+        PDFDoc2.ShowTextAt(210, 255, DaBooleanAX(Len(Dato(55)) > 0 AndAlso CBool(Dato(55))))
         PDFDoc2.ShowTextAt(246, 255, FormattaADestra(Dato(64), 6, 2)) ' "INV_ALOC_LA")
         PDFDoc2.ShowTextAt(325, 255, FormattaADestra(Dato(74), 6, 2)) ' "CIGOSCORS")
         PDFDoc2.ShowTextAt(404, 255, FormattaADestra(Dato(84), 6, 2)) ' "MAT_DOM_LA")
