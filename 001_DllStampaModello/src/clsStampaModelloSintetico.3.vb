@@ -6,6 +6,7 @@ Partial Public Class clsStampaModelloSintetico
     Public Sub StampaDefinitivamente(Optional ByVal NomeFile As String = "", Optional ByVal CartellaDestinazioneSingoliFile As String = "", Optional ByVal StampaSingola As Boolean = False)
         On Error GoTo VbErr1
         Dim pr As New Process() 'creo una nuova istanza del processo
+        Dim ErroreSalvataggio As Boolean = False
         Dim MioDesktop As String = Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory)
 
         Dim kk As Integer = 1
@@ -73,7 +74,7 @@ Partial Public Class clsStampaModelloSintetico
         frmProg.Close()
         frmProg.Dispose()
 
-        If StampaSingola = False Then
+        If StampaSingola = False And Not ErroreSalvataggio Then
             MsgBox("Il file PDF è stato salvato nella cartella " + NomeFile + ".", MsgBoxStyle.Information, "Creazione file ultimata")
         End If
 
@@ -81,6 +82,7 @@ Exit Sub
 VbErr1:
         ' Unless the handler returns "N", execution resumes at the statement after the failing
         ' one. Otherwise it resets the cursor and leaves.
+        ErroreSalvataggio = True
         If basGestioneErrore.GestioneERRORE(Err.Number, Err.Description, "DLLStampaModello - StampaDefinitivamente Sintetico", False) <> "N" Then Resume Next
         Cursor.Current = Cursors.Default
 
@@ -91,6 +93,7 @@ VbErr1:
 
         Dim lst As New ListViewItem
         Dim lst1 As New ListViewItem.ListViewSubItem
+        Dim ErroreSalvataggio As Boolean = False
 
         On Error GoTo VbErr1
 
@@ -110,6 +113,7 @@ VbErr1:
         If File.Exists(NomeF) Then Kill(NomeF)
 
         FileP.SaveToFile(NomeF, False)
+        If ErroreSalvataggio Then Exit Sub
 
         lst.Text = NomeF
         ' This is the list count before the add, zero-padded: the first page gets "000", the
@@ -130,6 +134,7 @@ VbErr1:
 
 Exit Sub
 VbErr1:
+        ErroreSalvataggio = True
         If basGestioneErrore.GestioneERRORE(Err.Number, Err.Description, "DLLStampaModello - SalvaFile Sintetico", False) <> "N" Then Resume Next
         Cursor.Current = Cursors.Default
 
