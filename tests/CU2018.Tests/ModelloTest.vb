@@ -197,8 +197,8 @@ Public Class ModelloTest
         Return ID
     End Function
 
-    ' J17 + J19: Salva writes the filing and reads its new ID back; Elimina modello removes every
-    ' table of that ID, G3 included.
+    ' J17 + J19: a recipient without a first name is asked about once; Salva writes the filing and
+    ' reads its new ID back; Elimina modello removes every table of that ID, G3 included.
     <Fact>
     Public Sub SalvaEdEliminaIlModello()
         Using A As New Archivio
@@ -212,6 +212,7 @@ Public Class ModelloTest
                                              CU.chkQuadroG.Checked = True
                                          End Sub)
                     Comando(F, "cmdInserisci")
+                    Assert.Single(R.Messaggi.Where(Function(M) M.StartsWith("Campo 3 - Nome")))
                     F.txtDATAFIRMA.Text = "28/02/2018"
                     Comando(F, "cmdSalva")
                     Dim ID As String = F.lblID.Text
@@ -267,8 +268,9 @@ Public Class ModelloTest
         End Using
     End Sub
 
-    ' J24, J22, J23: the filter searches every column; Elimina Rigo removes one recipient with its
-    ' pages, Cancella Elenco all of them.
+    ' J24, J22, J23: the filter searches every column, and a filter that hides every row still
+    ' leaves the next free progressive past the stored ones; Elimina Rigo removes one recipient
+    ' with its pages, Cancella Elenco all of them.
     <Fact>
     Public Sub FiltroEdEliminazioni()
         Using A As New Archivio
@@ -278,6 +280,9 @@ Public Class ModelloTest
                 Assert.Equal(1, F.rptcD.RowCount)
                 F.txtFiltro.Text = "H501"
                 Assert.Equal("ROSSI", F.rptcD.SelectedItems(0).GetRow().Cells(2).Value)
+                F.txtFiltro.Text = "nessuno"
+                Assert.Equal(0, F.rptcD.RowCount)
+                Assert.Equal(3L, F.ProgressivoLibero())
                 F.txtFiltro.Text = ""
                 Assert.Equal(2, F.rptcD.RowCount)
                 Using R As New Risposte(DialogResult.Yes, DialogResult.Yes)

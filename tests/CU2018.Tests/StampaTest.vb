@@ -49,15 +49,15 @@ Public Class StampaTest
     End Sub
 
     ' J26: the whole filing to one PDF on the Desktop through the Ordinario layout, with the sort
-    ' order chosen in frmFitroStampa, called the way frmModello.6.vb calls the library.
+    ' order chosen in frmFitroStampa, called the way frmModello.6.vb calls the library. Box strings
+    ' left empty mark no box.
     <Fact>
     Public Sub StampaModelloUnisceIPercipientiInUnPdf()
         Using A As New Archivio
             Dim ID As Object = Filing(A)
-            Dim Zeri As String = "    000000000000"
             A.Aggiungi("D", "ID", ID, "CodiceAZ", "1", "PROGRESSIVO", 1, "CF", "RSSMRA80A01H501U", "COGNOME", "ROSSI", "NOME", "MARIO", "QUADROG", True, "QUADROH", True, "NMODULIG", 1, "NMODULIH", 1)
             A.Aggiungi("G1", "ID", ID, "CodiceAZ", "1", "PROGRESSIVO", 1, "MODULO", 1, "CF", "RSSMRA80A01H501U", "DB001001", 25000.5, "DB001021", 4321)
-            A.Aggiungi("G2", "ID", ID, "CodiceAZ", "1", "PROGRESSIVO", 1, "MODULO", 1, "CF", "RSSMRA80A01H501U", "DB001531", 88.8, "DC001008", "    110000000000", "DC001036", Zeri, "DC001038", Zeri, "DC001042", Zeri, "DC001048", Zeri)
+            A.Aggiungi("G2", "ID", ID, "CodiceAZ", "1", "PROGRESSIVO", 1, "MODULO", 1, "CF", "RSSMRA80A01H501U", "DB001531", 88.8, "DC001008", "    110000000000")
             A.Aggiungi("H", "ID", ID, "CodiceAZ", "1", "PROGRESSIVO", 1, "MODULO", 1, "CF", "RSSMRA80A01H501U", "AU001001", "A", "AU001004", 1234.5)
             A.Aggiungi("D", "ID", ID, "CodiceAZ", "1", "PROGRESSIVO", 2, "CF", "BNCLRA85M41F205X", "COGNOME", "BIANCHI", "NOME", "LAURA", "QUADROH", True, "NMODULIH", 1)
             A.Aggiungi("H", "ID", ID, "CodiceAZ", "1", "PROGRESSIVO", 2, "MODULO", 1, "CF", "BNCLRA85M41F205X", "AU001001", "M", "AU001004", 700)
