@@ -13,7 +13,7 @@ Public Class AziendeTest
         R.Close()
     End Function
 
-    ' J2, J16 and the licence: a new company from the list; a refused tax code keeps the form open
+    ' A new company from the list; a refused tax code keeps the form open
     ' and saves nothing; once valid, "Elenco Aziende" saves it as "001" and shows the list again,
     ' where a second company is refused.
     <Fact>
@@ -59,7 +59,7 @@ Public Class AziendeTest
         End Using
     End Sub
 
-    ' J3 and J14: the chosen company opens with its data; the activity code comes from the lookup
+    ' The chosen company opens with its data; the activity code comes from the lookup
     ' over _CODICEATTIVITA (filtered, dots dropped); back to the list it is saved without questions,
     ' switched to another subject with its company name only.
     <Fact>
@@ -107,7 +107,7 @@ Public Class AziendeTest
         End Using
     End Sub
 
-    ' J4: "No" deletes nothing; "Yes" deletes the chosen company from every table and leaves the
+    ' "No" deletes nothing; "Yes" deletes the chosen company from every table and leaves the
     ' other company's rows.
     <Fact>
     Public Sub AziendaEliminataDaOgniTabella()
@@ -147,7 +147,7 @@ Public Class AziendeTest
         End Using
     End Sub
 
-    ' J15: with an ordinary filing stored, "Modello" asks new or existing; Annulla stays on the
+    ' With an ordinary filing stored, "Modello" asks new or existing; Annulla stays on the
     ' company; "existing" lists only this company's filings and frmModello opens on the chosen one.
     <Fact>
     Public Sub ModelloEsistenteScelto()
@@ -202,7 +202,7 @@ Public Class AziendeTest
         End Using
     End Sub
 
-    ' J8 and J9: the instructions PDF beside the database and the help pages are handed to the
+    ' The instructions PDF beside the database and the help pages are handed to the
     ' desktop's opener (here a script on PATH that writes down what it gets).
     <Fact>
     Public Sub IstruzioniEHelpPassanoAllApertura()
@@ -235,7 +235,7 @@ Public Class AziendeTest
         End Using
     End Sub
 
-    ' The checks of J2/J15: a personal tax code by its check letter, month and day; an 11-digit
+    ' The code checks: a personal tax code by its check letter, month and day; an 11-digit
     ' code as a VAT number by its check digit; a foreign VAT number only has to be there.
     <Fact>
     Public Sub ControlliCodiceFiscaleEPartitaIVA()

@@ -1,14 +1,14 @@
 Imports System.Reflection
 Imports CU2018
 
-' The imports of frmInputAzienda and frmModello (J5, J7, J28-J31) driven through the program's
+' The imports of frmInputAzienda and frmModello driven through the program's
 ' forms, on small files made here.
 Public Class ImportaDatiTest
 
     Private Const CF_ROSSI As String = "RSSMRA80A01H501U"
     Private Const CF_VERDI As String = "VRDLGU75B02F205X"
 
-    ' J7: each template frmImportaCSV writes has the column count its import requires (G 643,
+    ' Each template frmImportaCSV writes has the column count its import requires (G 643,
     ' H 88, G notes 2, L 104) in a UTF-8 file with BOM; the specifications PDF is found.
     <Fact>
     Public Sub ModelliCsvHannoLeColonneRichiesteDallImport()
@@ -42,7 +42,7 @@ Public Class ImportaDatiTest
         End Using
     End Sub
 
-    ' J29: a CSV file without the section's column count is refused and adds nothing; H, L and G
+    ' A CSV file without the section's column count is refused and adds nothing; H, L and G
     ' rows become recipients with their section (an L row counts an L module), and the G notes go
     ' into the G3 row of the same tax code.
     <Fact>
@@ -81,7 +81,7 @@ Public Class ImportaDatiTest
         End Using
     End Sub
 
-    ' J28: in a replacement filing, "Richiama" copies the ticked certificates of the ordinary filing,
+    ' In a replacement filing, "Richiama" copies the ticked certificates of the ordinary filing,
     ' each under its own new progressive with all its G, H and L modules; saved, they belong to
     ' the new filing with type "1" and the anomaly flag.
     <Fact>
@@ -131,7 +131,7 @@ Public Class ImportaDatiTest
         End Using
     End Sub
 
-    ' J30: with the CU2017 setting naming last year's database, its recipients of this company
+    ' With the CU2017 setting naming last year's database, its recipients of this company
     ' come in without sections, flagged, with the 2018 residence left blank.
     <Fact>
     Public Sub PercipientiDellAnnoPrecedente()
@@ -156,7 +156,7 @@ Public Class ImportaDatiTest
         End Using
     End Sub
 
-    ' J5: with the AbaAziendale setting an empty company list offers the Abaco companies; both ticked,
+    ' With the AbaAziendale setting an empty company list offers the Abaco companies; both ticked,
     ' the first is added under its Abaco code and marked Abaco, and the second, a further company,
     ' is refused by the one-company licence, then and when the import is offered again.
     <Fact>
@@ -186,7 +186,7 @@ Public Class ImportaDatiTest
         End Using
     End Sub
 
-    ' J31: an Abaco company's 2017 withholdings become one H recipient per recipient and tax code,
+    ' An Abaco company's 2017 withholdings become one H recipient per recipient and tax code,
     ' amounts summed (2016 left out), names from AnaPerFis, birth data from the tax code (the town
     ' through the municipalities table); a complete recipient is not flagged.
     <Fact>

@@ -48,7 +48,7 @@ Public Class ImportaTest
         R.Close()
     End Function
 
-    ' J6: the file's records land in their tables (G split by code into G1/G2/G3 and flagged on D);
+    ' The file's records land in their tables (G split by code into G1/G2/G3 and flagged on D);
     ' a second import of the same company and type merges into the existing filing under new
     ' progressives and leaves nothing of the imported one.
     <Fact>
@@ -85,7 +85,7 @@ Public Class ImportaTest
         End Using
     End Sub
 
-    ' J6 licence rule: with a company stored, a file of another company stops the import (demo
+    ' The licence rule: with a company stored, a file of another company stops the import (demo
     ' version, one company only).
     <Fact>
     Public Sub TelematicoDiUnAltraAziendaNonEntraInDemo()

@@ -55,7 +55,7 @@ Public Class ModelloTest
         Return Nothing
     End Function
 
-    ' J20: Nuovo Rigo opens frmCU; OK validates, saves and adds the recipient with its G pages to the grid.
+    ' Nuovo Rigo opens frmCU; OK validates, saves and adds the recipient with its G pages to the grid.
     <Fact>
     Public Sub InserisciAggiungeIlPercipiente()
         Using A As New Archivio
@@ -79,7 +79,7 @@ Public Class ModelloTest
         End Using
     End Sub
 
-    ' J20 + J20d: a second G page added with "Aggiungi modulo" is saved with its own G2 row, and a
+    ' A second G page added with "Aggiungi modulo" is saved with its own G2 row, and a
     ' new certificate of a replacement filing passes the protocol check once its questions are
     ' answered: the protocol boxes left as they open read as zero.
     <Fact>
@@ -131,7 +131,7 @@ Public Class ModelloTest
         End Using
     End Sub
 
-    ' J24: a certificate confirmed past a check is stored as anomalous and its row is drawn red,
+    ' A certificate confirmed past a check is stored as anomalous and its row is drawn red,
     ' the other recipients' rows are not.
     <Fact>
     Public Sub PercipienteAnomaloInRosso()
@@ -197,7 +197,7 @@ Public Class ModelloTest
         Return ID
     End Function
 
-    ' J17 + J19: a recipient without a first name is asked about once; Salva writes the filing and
+    ' A recipient without a first name is asked about once; Salva writes the filing and
     ' reads its new ID back; Elimina modello removes every table of that ID, G3 included.
     <Fact>
     Public Sub SalvaEdEliminaIlModello()
@@ -233,7 +233,7 @@ Public Class ModelloTest
         End Using
     End Sub
 
-    ' J21 + J20d: a certificate opened from the grid shows its saved values and pages (RiempiDatiHGL
+    ' A certificate opened from the grid shows its saved values and pages (RiempiDatiHGL
     ' per page); deleting page 1 renumbers the G1, G2 and G3 rows left; OK writes the row back.
     <Fact>
     Public Sub ModificaMostraIDatiEIModuli()
@@ -268,7 +268,7 @@ Public Class ModelloTest
         End Using
     End Sub
 
-    ' J24, J22, J23: the filter searches every column, and a filter that hides every row still
+    ' The filter searches every column, and a filter that hides every row still
     ' leaves the next free progressive past the stored ones; Elimina Rigo removes one recipient
     ' with its pages, Cancella Elenco all of them.
     <Fact>
@@ -302,7 +302,7 @@ Public Class ModelloTest
         End Using
     End Sub
 
-    ' J20a: the tax code decodes birth date, sex and town (with its province); a town gives its
+    ' The tax code decodes birth date, sex and town (with its province); a town gives its
     ' province and cadastral code from _COMUNI, an unknown one leaves them empty.
     <Fact>
     Public Sub CodiceFiscaleEComuni()
@@ -333,7 +333,7 @@ Public Class ModelloTest
         End Using
     End Sub
 
-    ' J20f: OK refuses an empty tax code, and a wrong one when the user answers No; Annulla
+    ' OK refuses an empty tax code, and a wrong one when the user answers No; Annulla
     ' (confirmed) closes the editor and no recipient is added.
     <Fact>
     Public Sub OkRifiutaCodiceFiscaleVuotoOErrato()
@@ -372,7 +372,7 @@ Public Class ModelloTest
         End Using
     End Sub
 
-    ' J25 + J32: the recipient list opens in frmPrintPreview as a print of the grid, on a landscape
+    ' The recipient list opens in frmPrintPreview as a print of the grid, on a landscape
     ' page that holds the whole table, and Stampa sends it to the printer; Informazioni su opens the
     ' about box.
     <Fact>

@@ -2,7 +2,7 @@ Imports DllStampaModello
 
 Public Class StampaTest
 
-    ' J27: one PDF per ticked row of frmModello's recipient grid, through the Sintetico layout,
+    ' One PDF per ticked row of frmModello's recipient grid, through the Sintetico layout,
     ' called the way frmModello.6.vb's "cmdStampaSingoloModello" calls the library for each row.
     <Fact>
     Public Sub StampaSingolaScriveUnPdfPerRigaSpuntata()
@@ -48,7 +48,7 @@ Public Class StampaTest
         End Using
     End Sub
 
-    ' J26: the whole filing to one PDF on the Desktop through the Ordinario layout, with the sort
+    ' The whole filing to one PDF on the Desktop through the Ordinario layout, with the sort
     ' order chosen in frmFitroStampa, called the way frmModello.6.vb calls the library. Box strings
     ' left empty mark no box.
     <Fact>

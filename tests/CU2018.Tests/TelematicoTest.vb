@@ -43,7 +43,7 @@ Public Class TelematicoTest
         Return ID
     End Function
 
-    ' J10/J33: the form creates the file of the chosen filing with its own button and marks the
+    ' The form creates the file of the chosen filing with its own button and marks the
     ' filing as sent; importing the file on a new user's database (frmImportaFile's own code) gives
     ' back the same company, cover page and certificates.
     <Fact>
