@@ -1416,7 +1416,7 @@ ERR_START:
         If basGestioneErrore.GestioneERRORE(Err.Number, Err.Description, "DLLStampaModello - Compare", False) <> "N" Then
             Resume Next
         End If
-        If Base IsNot Nothing AndAlso Base.State <> 0 Then Base.Close()
+        If Base IsNot Nothing AndAlso Base.State <> ADODB.ObjectStateEnum.adStateClosed Then Base.Close()
         Base = Nothing
         Cursor.Current = Cursors.Default
     End Function

@@ -957,11 +957,11 @@ L1:
         ' still open and ends the function here.
         If GestioneERRORE(Err.Number, Err.Description, "DLLStampaModello - InizioStampa", False) <> "N" Then Resume Next
 
-        If rs IsNot Nothing AndAlso rs.State <> 0 Then rs.Close()
-        If rsGenerali IsNot Nothing AndAlso rsGenerali.State <> 0 Then rsGenerali.Close()
-        If rsFirma IsNot Nothing AndAlso rsFirma.State <> 0 Then rsFirma.Close()
-        If rsAZ IsNot Nothing AndAlso rsAZ.State <> 0 Then rsAZ.Close()
-        If Base IsNot Nothing AndAlso Base.State <> 0 Then Base.Close()
+        If rs IsNot Nothing AndAlso rs.State <> ADODB.ObjectStateEnum.adStateClosed Then rs.Close()
+        If rsGenerali IsNot Nothing AndAlso rsGenerali.State <> ADODB.ObjectStateEnum.adStateClosed Then rsGenerali.Close()
+        If rsFirma IsNot Nothing AndAlso rsFirma.State <> ADODB.ObjectStateEnum.adStateClosed Then rsFirma.Close()
+        If rsAZ IsNot Nothing AndAlso rsAZ.State <> ADODB.ObjectStateEnum.adStateClosed Then rsAZ.Close()
+        If Base IsNot Nothing AndAlso Base.State <> ADODB.ObjectStateEnum.adStateClosed Then Base.Close()
         Base = Nothing
 
         Cursor.Current = Cursors.Default
