@@ -3,7 +3,7 @@ Imports DllStampaModello
 Public Class StampaTest
 
     ' One PDF per ticked row of frmModello's recipient grid, through the Sintetico layout,
-    ' called the way frmModello.6.vb's "cmdStampaSingoloModello" calls the library for each row.
+    ' called the way frmModello.CommandClick.vb's "cmdStampaSingoloModello" calls the library for each row.
     <Fact>
     Public Sub StampaSingolaScriveUnPdfPerRigaSpuntata()
         Using A As New Archivio
@@ -49,7 +49,7 @@ Public Class StampaTest
     End Sub
 
     ' The whole filing to one PDF on the Desktop through the Ordinario layout, with the sort
-    ' order chosen in frmFitroStampa, called the way frmModello.6.vb calls the library. Box strings
+    ' order chosen in frmFitroStampa, called the way frmModello.CommandClick.vb calls the library. Box strings
     ' left empty mark no box.
     <Fact>
     Public Sub StampaModelloUnisceIPercipientiInUnPdf()
@@ -106,7 +106,7 @@ Public Class StampaTest
         CU2018.My.MyProject.Forms.frmFitroStampa.ShowDialog()
     End Sub
 
-    ' The print of frmModello.6.vb's "cmdStampaModello" after the dialog, with the program's globals.
+    ' The print of frmModello.CommandClick.vb's "cmdStampaModello" after the dialog, with the program's globals.
     Private Sub StampaTutto(ByVal A As Archivio, ByVal ID As Object)
         Dim Ordinario As New clsStampaModelloOrdinario
         Assert.True(Ordinario.IniziaStampa(A.Cartella & "\Modelli\Pagine\Ordinario", CStr(ID), CU2018.basModulo.StringaConnessioneDB, "1", 0, CU2018.basModulo.CampoDOrdinamentoStampa, CU2018.basModulo.CampoOrdinamentoDaStampare))
