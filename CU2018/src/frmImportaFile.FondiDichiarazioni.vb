@@ -35,7 +35,7 @@ Partial Public Class frmImportaFile
         On Error GoTo errFrmImportaFile
         ' Read-only pass: cursor type 1 is keyset and lock type 1 is read-only. It is used only to
         ' find the highest PROGRESSIVO already in use.
-        RsEstrazioneNumeroSocietà.Open("SELECT * FROM D WHERE ID=" & IDcomAziendaPresente & " ORDER BY PROGRESSIVO", Base, 1, 1)
+        RsEstrazioneNumeroSocietà.Open("SELECT * FROM D WHERE ID=" & IDcomAziendaPresente & " ORDER BY PROGRESSIVO", Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockReadOnly)
         '**************** 17/10/2017 ******************
         Do While RsEstrazioneNumeroSocietà.EOF = False
             ' Rows with a null PROGRESSIVO are skipped, so they never affect the numbering.
@@ -51,10 +51,10 @@ Partial Public Class frmImportaFile
 
         ' The whole D table is opened updatable (lock type 2, pessimistic), but only to append
         ' rows with AddNew. No existing row is changed.
-        RsDD.Open("SELECT * FROM D", Base, 1, 2)
+        RsDD.Open("SELECT * FROM D", Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockPessimistic)
         ' Ordering by PROGRESSIVO keeps the imported declarations in their original relative order
         ' under the new numbers. For example, source values 1 and 3 become 6 and 7.
-        RsDLSorgente.Open("SELECT * FROM D WHERE ID=" & IDcom & " ORDER BY PROGRESSIVO", Base, 1, 1)
+        RsDLSorgente.Open("SELECT * FROM D WHERE ID=" & IDcom & " ORDER BY PROGRESSIVO", Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockReadOnly)
 
         ' New rows take the open company's ID, so they never fall under this source filter while
         ' the loop runs. This holds only while the two IDs differ.
@@ -115,10 +115,10 @@ Partial Public Class frmImportaFile
             ' Each section follows the same pattern. Open the whole target table updatable, open
             ' the source rows matching the imported ID and the source declaration's PROGRESSIVO,
             ' then append one copy per source row.
-            RsDH.Open("SELECT * FROM H", Base, 1, 2)
+            RsDH.Open("SELECT * FROM H", Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockPessimistic)
             ' RsDF is reused for the H, G1, G2 and G3 sources. It must be closed before each
             ' reopen, so the Close calls after every section loop cannot be dropped or reordered.
-            RsDF.Open("SELECT * FROM H WHERE ID=" & IDcom & " AND PROGRESSIVO=" & RsDLSorgente!PROGRESSIVO & "", Base, 1, 1)
+            RsDF.Open("SELECT * FROM H WHERE ID=" & IDcom & " AND PROGRESSIVO=" & RsDLSorgente!PROGRESSIVO & "", Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockReadOnly)
             Do While RsDF.EOF = False
                 RsDH.AddNew()
                 ' Section rows must carry the same new ID and PROGRESSIVO as the declaration just
@@ -218,8 +218,8 @@ Partial Public Class frmImportaFile
 
             ' The L section uses RsDN as its source rather than RsDF. The pattern and
             ' ID/PROGRESSIVO rewriting are the same as for H.
-            RsDL.Open("SELECT * FROM L", Base, 1, 2)
-            RsDN.Open("SELECT * FROM L WHERE ID=" & IDcom & " AND PROGRESSIVO=" & RsDLSorgente!PROGRESSIVO & "", Base, 1, 1)
+            RsDL.Open("SELECT * FROM L", Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockPessimistic)
+            RsDN.Open("SELECT * FROM L WHERE ID=" & IDcom & " AND PROGRESSIVO=" & RsDLSorgente!PROGRESSIVO & "", Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockReadOnly)
             Do While RsDN.EOF = False
                 RsDL.AddNew()
                 ' Same renumbering as the declaration row: new company ID and the current I.
@@ -326,8 +326,8 @@ Partial Public Class frmImportaFile
 
             ' G1 rows are copied with the same rewrite rules: ID and PROGRESSIVO from the open
             ' company, CodiceAz from the source declaration.
-            RsDG1.Open("SELECT * FROM G1", Base, 1, 2)
-            RsDF.Open("SELECT * FROM G1 WHERE ID=" & IDcom & " AND PROGRESSIVO=" & RsDLSorgente!PROGRESSIVO & "", Base, 1, 1)
+            RsDG1.Open("SELECT * FROM G1", Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockPessimistic)
+            RsDF.Open("SELECT * FROM G1 WHERE ID=" & IDcom & " AND PROGRESSIVO=" & RsDLSorgente!PROGRESSIVO & "", Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockReadOnly)
             Do While RsDF.EOF = False
                 RsDG1.AddNew()
                 ' Rewritten keys tie this G1 row to the declaration numbered I.
@@ -613,8 +613,8 @@ Partial Public Class frmImportaFile
             RsDG1.Close()
 
             ' G2 rows are copied with the same rewrite rules as the other sections.
-            RsDG2.Open("SELECT * FROM G2", Base, 1, 2)
-            RsDF.Open("SELECT * FROM G2 WHERE ID=" & IDcom & " AND PROGRESSIVO=" & RsDLSorgente!PROGRESSIVO & "", Base, 1, 1)
+            RsDG2.Open("SELECT * FROM G2", Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockPessimistic)
+            RsDF.Open("SELECT * FROM G2 WHERE ID=" & IDcom & " AND PROGRESSIVO=" & RsDLSorgente!PROGRESSIVO & "", Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockReadOnly)
             Do While RsDF.EOF = False
                 RsDG2.AddNew()
                 ' Rewritten keys tie this G2 row to the declaration numbered I.
@@ -875,8 +875,8 @@ Partial Public Class frmImportaFile
             RsDF.Close()
             RsDG2.Close()
 
-            RsDG3.Open("SELECT * FROM G3", Base, 1, 2)
-            RsDF.Open("SELECT * FROM G3 WHERE ID=" & IDcom & " AND PROGRESSIVO=" & RsDLSorgente!PROGRESSIVO & "", Base, 1, 1)
+            RsDG3.Open("SELECT * FROM G3", Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockPessimistic)
+            RsDF.Open("SELECT * FROM G3 WHERE ID=" & IDcom & " AND PROGRESSIVO=" & RsDLSorgente!PROGRESSIVO & "", Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockReadOnly)
             Do While RsDF.EOF = False
                 RsDG3.AddNew()
                 ' Rewritten keys tie this G3 row to the declaration numbered I.

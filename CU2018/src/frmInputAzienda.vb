@@ -69,7 +69,7 @@ errl:
         Me.rptcLista.ClearItems()
 
         ' Cursor type 1 is a keyset cursor and lock type 3 is optimistic locking.
-        myRS1.Open("SELECT * FROM AB_AZIENDE ORDER BY CF", Base, 1, 3)
+        myRS1.Open("SELECT * FROM AB_AZIENDE ORDER BY CF", Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockOptimistic)
         ' These buttons read SelectedItems(0) or need stored companies, so they are enabled only
         ' when at least one row exists.
         If (myRS1.EOF) = False Then
@@ -178,7 +178,7 @@ errl:
 
         ' Any existing row means a further company is being added, which is allowed only when
         ' VersioneMultiaziendale returns True.
-        myRs.Open("SELECT CodiceAz FROM AB_AZIENDE", Base, 1, 3)
+        myRs.Open("SELECT CodiceAz FROM AB_AZIENDE", Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockOptimistic)
 
         If (myRs.EOF) = False Then
 

@@ -175,7 +175,7 @@ Partial Public Class clsStampaModelloSintetico
             rsAZ = New ADODB.Recordset
             ' The two 1 arguments are ADO's adOpenKeyset cursor and adLockReadOnly lock, and every
             ' query in this function is read-only in the same way.
-            Call rsAZ.Open("SELECT * FROM AB_AZIENDE WHERE CodiceAz='" & CodiceAziendaSql & "'", Base, 1, 1)
+            Call rsAZ.Open("SELECT * FROM AB_AZIENDE WHERE CodiceAz='" & CodiceAziendaSql & "'", Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockReadOnly)
             If Not rsAZ.EOF Then
                 CFAZINTERO = rsAZ.Fields("CF").Value
                 Dim lung As Integer
@@ -224,7 +224,7 @@ Partial Public Class clsStampaModelloSintetico
             rsAZ = Nothing
 
             rsAZ = New ADODB.Recordset
-            Call rsAZ.Open("SELECT * FROM AB_FRONTESPIZIO WHERE ID=" & IdcSql & "  AND CodiceAz='" & CodiceAziendaSql & "'", Base, 1, 1)
+            Call rsAZ.Open("SELECT * FROM AB_FRONTESPIZIO WHERE ID=" & IdcSql & "  AND CodiceAz='" & CodiceAziendaSql & "'", Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockReadOnly)
             If Not rsAZ.EOF Then
                 DataFirma = rsAZ.Fields("DATAFIRMA").Value
                 ' Checked for Null so that a missing FIRMAST gives "" instead of going through the
@@ -252,7 +252,7 @@ Partial Public Class clsStampaModelloSintetico
             End If
 
             ' The ORDER BY column fixes the order in which recipients are printed.
-            Call rs.Open("SELECT * FROM D WHERE ID=" & IdcSql & "  AND CodiceAz='" & CodiceAziendaSql & "'" & FiltroSingoloprogessivo & ApTutti & If(CampoDOrdinamento <> "", " ORDER BY " & CampoDOrdinamento, ""), Base, 1, 1)
+            Call rs.Open("SELECT * FROM D WHERE ID=" & IdcSql & "  AND CodiceAz='" & CodiceAziendaSql & "'" & FiltroSingoloprogessivo & ApTutti & If(CampoDOrdinamento <> "", " ORDER BY " & CampoDOrdinamento, ""), Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockReadOnly)
 
             'Carica campi fissi nel Foglio1
             '*******************************
@@ -344,7 +344,7 @@ Partial Public Class clsStampaModelloSintetico
 
                 rsGenerali = New ADODB.Recordset()
                 ' Each G1 row is one module of the current recipient, printed in MODULO order.
-                Call rsGenerali.Open("SELECT * FROM G1 WHERE ID=" & IdcSql & " AND CodiceAz='" & CodiceAziendaSql & "' AND PROGRESSIVO=" & rs.Fields("PROGRESSIVO").Value & " ORDER BY MODULO", Base, 1, 1)
+                Call rsGenerali.Open("SELECT * FROM G1 WHERE ID=" & IdcSql & " AND CodiceAz='" & CodiceAziendaSql & "' AND PROGRESSIVO=" & rs.Fields("PROGRESSIVO").Value & " ORDER BY MODULO", Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockReadOnly)
                 While Not rsGenerali.EOF
 
 
@@ -470,7 +470,7 @@ Partial Public Class clsStampaModelloSintetico
                     ' G2 holds one row per PROGRESSIVO and MODULO. Pages 3 and 4 are printed only
                     ' when that row exists. Without it, the CampiQuadroMD values already loaded
                     ' from G1 for this module are not printed.
-                    Call rsFirma.Open("SELECT * FROM G2 WHERE ID=" & IdcSql & " And CodiceAz='" & CodiceAziendaSql & "' AND PROGRESSIVO=" & rs.Fields("PROGRESSIVO").Value & " AND MODULO=" & rsGenerali.Fields("MODULO").Value & "", Base, 1, 1)
+                    Call rsFirma.Open("SELECT * FROM G2 WHERE ID=" & IdcSql & " And CodiceAz='" & CodiceAziendaSql & "' AND PROGRESSIVO=" & rs.Fields("PROGRESSIVO").Value & " AND MODULO=" & rsGenerali.Fields("MODULO").Value & "", Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockReadOnly)
 
 
                     If Not rsFirma.EOF Then
@@ -714,7 +714,7 @@ Partial Public Class clsStampaModelloSintetico
                         ' G3 must be read before Fq(8) to Fq(48) are turned into the rb arrays and
                         ' before CreaFoglio4. Fq(801..813) and Fq(920) only come from here. When
                         ' there is no G3 row they stay as cleared for this module.
-                        Call rsAZ.Open("SELECT * FROM G3 WHERE ID=" & IdcSql & " And CodiceAz='" & CodiceAziendaSql & "' AND PROGRESSIVO=" & rs.Fields("PROGRESSIVO").Value & " AND MODULO=" & rsGenerali.Fields("MODULO").Value & "", Base, 1, 1)
+                        Call rsAZ.Open("SELECT * FROM G3 WHERE ID=" & IdcSql & " And CodiceAz='" & CodiceAziendaSql & "' AND PROGRESSIVO=" & rs.Fields("PROGRESSIVO").Value & " AND MODULO=" & rsGenerali.Fields("MODULO").Value & "", Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockReadOnly)
                         If Not rsAZ.EOF Then
 
 
@@ -792,7 +792,7 @@ Partial Public Class clsStampaModelloSintetico
                     'ANNOTAZIONI
                     rsFirma = New ADODB.Recordset()
                     ' G3 is read again here for the notes. A Null value gives an empty string.
-                    Call rsFirma.Open("SELECT * FROM G3 WHERE ID=" & IdcSql & " And CodiceAz='" & CodiceAziendaSql & "' AND PROGRESSIVO=" & rs.Fields("PROGRESSIVO").Value & " AND MODULO=" & rsGenerali.Fields("MODULO").Value & "", Base, 1, 1)
+                    Call rsFirma.Open("SELECT * FROM G3 WHERE ID=" & IdcSql & " And CodiceAz='" & CodiceAziendaSql & "' AND PROGRESSIVO=" & rs.Fields("PROGRESSIVO").Value & " AND MODULO=" & rsGenerali.Fields("MODULO").Value & "", Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockReadOnly)
                     Annotazioni = ""
                     If Not rsFirma.EOF Then
 
@@ -815,7 +815,7 @@ Partial Public Class clsStampaModelloSintetico
                 ' for each recipient before H is queried.
                 MD = False
                 rsGenerali = New ADODB.Recordset
-                Call rsGenerali.Open("SELECT * FROM H WHERE ID=" & IdcSql & " AND CodiceAz='" & CodiceAziendaSql & "' AND PROGRESSIVO=" & rs.Fields("PROGRESSIVO").Value & " ORDER BY MODULO", Base, 1, 1)
+                Call rsGenerali.Open("SELECT * FROM H WHERE ID=" & IdcSql & " AND CodiceAz='" & CodiceAziendaSql & "' AND PROGRESSIVO=" & rs.Fields("PROGRESSIVO").Value & " ORDER BY MODULO", Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockReadOnly)
 
                 While Not rsGenerali.EOF
                     MD = True
@@ -902,7 +902,7 @@ Partial Public Class clsStampaModelloSintetico
                 End If
 
                 rsGenerali = New ADODB.Recordset
-                Call rsGenerali.Open("SELECT * FROM L WHERE ID=" & IdcSql & " AND CodiceAz='" & CodiceAziendaSql & "' AND PROGRESSIVO=" & rs.Fields("PROGRESSIVO").Value & " ORDER BY MODULO", Base, 1, 1)
+                Call rsGenerali.Open("SELECT * FROM L WHERE ID=" & IdcSql & " AND CodiceAz='" & CodiceAziendaSql & "' AND PROGRESSIVO=" & rs.Fields("PROGRESSIVO").Value & " ORDER BY MODULO", Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockReadOnly)
                 While Not rsGenerali.EOF
                     ' Each L row gives one page 7. Column LB001nnn goes to ImpDer(nnn), as with
                     ' the other pages.

@@ -1,5 +1,5 @@
 ' Stand-in for ADODB (ActiveX Data Objects, COM), which can't be had here: the enums the code uses,
-' with ADO's values (the code also passes them as plain numbers).
+' with ADO's values.
 
 Public Enum CursorTypeEnum
     adOpenUnspecified = -1
