@@ -64,7 +64,7 @@ Partial Public Class frmImportaCSV
         ' reason shown to the user. Style 16 is the critical icon.
         Conferma = K.LoadFile(ArchivioCSV)
         If Conferma = False Then
-            MsgBox(K.LastErrorText, 16, Me.Text)
+            MsgBox(K.LastErrorText, MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
 
