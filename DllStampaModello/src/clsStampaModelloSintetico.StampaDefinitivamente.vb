@@ -112,6 +112,7 @@ VbErr1:
         ' An existing file with the same name is deleted before saving over it.
         If File.Exists(NomeF) Then Kill(NomeF)
 
+        ErroreSalvataggio = False
         FileP.SaveToFile(NomeF, False)
         If ErroreSalvataggio Then Exit Sub
 
