@@ -113,7 +113,7 @@ Partial Public Class frmImportaCSV
             ' Every imported row is an L-only row: the DI and recovery flags are fixed False and
             ' the L flag is fixed True.
             Dato(35) = True 'FLAG QUADRO L sempre uguale ai dati in L
-            Dato(25) = Strings.Left(TogliSpazi(CSV.GetCell(iRow, 87)), 16) 'CF SOSTITUITO
+            Dato(25) = "" 'CF SOSTITUITO: the L file has no such column (column 87 is LB001316)
             Dato(26) = 0  'TIPO DI RECORD
             Dato(27) = 0 'DATI MONOCOMMITTENTE
             Dato(36) = 1

@@ -43,8 +43,8 @@ Public Class ImportaDatiTest
     End Sub
 
     ' A CSV file without the section's column count is refused and adds nothing; H, L and G
-    ' rows become recipients with their section (an L row counts an L module), and the G notes go
-    ' into the G3 row of the same tax code.
+    ' rows become recipients with their section (an L row counts an L module, and its fourth
+    ' block's flags are no internal order), and the G notes go into the G3 row of the same tax code.
     <Fact>
     Public Sub CsvImportaSoloFileConLeColonneRichieste()
         Using A As New Archivio
@@ -58,7 +58,7 @@ Public Class ImportaDatiTest
                         "Nel file sono presenti 87 colonne invece che le 88 richieste. File non conforme.")
                 Assert.Equal(0, Modello.dsD.Tables("D").Rows.Count)
                 Importa(F, F.optQuadroH, Csv(A, "H", 88, Persona.Concat({0, CF_ROSSI, 1, "ROSSI", 2, "MARIO", 24, "A", 27, "1000,00", 31, "1000,00", 32, "200,00"}).ToArray()), "Import terminato.")
-                Importa(F, F.optQuadroL, Csv(A, "L", 104, Persona.Concat({0, CF_VERDI, 1, "VERDI", 2, "LUIGI", 24, "500,00"}).ToArray()), "Import terminato.")
+                Importa(F, F.optQuadroL, Csv(A, "L", 104, Persona.Concat({0, CF_VERDI, 1, "VERDI", 2, "LUIGI", 24, "500,00", 87, "X"}).ToArray()), "Import terminato.")
                 Importa(F, F.optQuadroG, Csv(A, "G", 643, Persona.Concat({0, "BNCLRA85M41F205X", 1, "BIANCHI", 2, "LAURA", 24, "15000,00", 25, "365"}).ToArray()), "Import terminato.")
                 Importa(F, F.optQuadroGNote, Csv(A, "GNote", 2, {0, "BNCLRA85M41F205X", 1, "NOTA DI PROVA"}), "Import terminato.")
             Finally
@@ -73,6 +73,7 @@ Public Class ImportaDatiTest
                 Assert.Equal({0, 0, 1}, D.Select(Function(R) CInt(R("NMODULIL"))))
                 Assert.Equal(1000.0, CDbl(Modello.dsH.Tables("H").Rows(0)("AU001004")))
                 Assert.Equal(500.0, CDbl(Modello.dsL.Tables("L").Rows(0)("LB001001")))
+                Assert.Equal("", D(2)("ORDINEINTERNO"))
                 Assert.Equal(15000.0, CDbl(Modello.dsG1.Tables("G1").Rows(0)("DB001001")))
                 Assert.Equal("NOTA DI PROVA", Modello.dsG3.Tables("G3").Rows(0)("ANNOTAZIONI"))
             Finally
