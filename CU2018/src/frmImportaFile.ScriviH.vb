@@ -35,6 +35,7 @@ Partial Public Class frmImportaFile
         Next
         ' A new row gets a default for every column the import may leave out. An existing row
         ' keeps its current values for any code not present in Dato.
+        Dim RigaNuova As Boolean = R.EOF
         If R.EOF Then
             R.AddNew()
             R("ID").Value = ID
@@ -458,9 +459,9 @@ Partial Public Class frmImportaFile
         ' If no D record exists, the H row is still kept but nothing is marked or counted.
         If Not Rd.EOF Then
             Rd("QUADROH").Value = True
-            ' NMODULIH goes up by one on every call, including calls that updated an H row that
-            ' was already there.
-            Rd("NMODULIH").Value = Rd("NMODULIH").Value + 1
+            ' NMODULIH goes up by one only when this call added the H row, not when a module
+            ' carried on a further record updated it.
+            If RigaNuova Then Rd("NMODULIH").Value = Rd("NMODULIH").Value + 1
             Rd.Update()
         End If
         Rd.Close()

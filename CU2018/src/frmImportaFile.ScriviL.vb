@@ -3,9 +3,9 @@ Partial Public Class frmImportaFile
 
     ''' <summary>
     ''' Creates or updates the L row for one recipient module from the raw items in Dato. It then
-    ''' flags the matching D row and adds one to its module count. Each item holds an 8-character
-    ''' field code, then a value in characters 9 to 24. For example, "LB001005" followed by a
-    ''' 16-character amount sets LB001005 from that amount.
+    ''' flags the matching D row and, for a new row, adds one to its module count. Each item
+    ''' holds an 8-character field code, then a value in characters 9 to 24. For example,
+    ''' "LB001005" followed by a 16-character amount sets LB001005 from that amount.
     ''' </summary>
     Private Sub ScriviL(ByVal ID As Long, _
                     ByVal shProgressivo As Long, _
@@ -35,6 +35,7 @@ Partial Public Class frmImportaFile
         ' Defaults are written only when the row is new. On an existing row, any code missing from
         ' Dato keeps its stored value. Every column gets a typed value here so the row can be
         ' saved even when Dato covers only a few codes.
+        Dim RigaNuova As Boolean = rsL.EOF
         If rsL.EOF = True Then
             rsL.AddNew()
             rsL.Fields("ID").Value = ID
@@ -474,10 +475,9 @@ Partial Public Class frmImportaFile
             ' This marks that the recipient now has at least one L module. Later calls keep it
             ' True.
             rsDLocal.Fields("QUADROL").Value = True
-            ' This is incremented on every call, including when the L row for this ID, PROGRESSIVO
-            ' and MODULO already existed. Importing the same module twice therefore counts it
-            ' twice.
-            rsDLocal.Fields("NMODULIL").Value = rsDLocal.Fields("NMODULIL").Value + 1
+            ' This is incremented only when this call added the L row for this ID, PROGRESSIVO
+            ' and MODULO, so a module carried on two records counts once.
+            If RigaNuova Then rsDLocal.Fields("NMODULIL").Value = rsDLocal.Fields("NMODULIL").Value + 1
             rsDLocal.Update()
         End If
         rsDLocal.Close()

@@ -22,7 +22,9 @@ Public Class ImportaTest
             Record("D", CF, "00000001", "RSSMRA80A01H501U", "00001", "DA002002", "ROSSI", "DA002003", "MARIO"),
             Record("G", CF, "00000001", "RSSMRA80A01H501U", "00001", "DB001001", "1000,5", "DB001511", "50", "DF001801", "7", "DB001008", "31122017"),
             Record("H", CF, "00000001", "RSSMRA80A01H501U", "00001", "AU001001", "A", "AU001004", "1234,5"),
+            Record("H", CF, "00000001", "RSSMRA80A01H501U", "00001", "AU001005", "10"),
             Record("L", CF, "00000001", "RSSMRA80A01H501U", "00001", "LB001001", "300"),
+            Record("L", CF, "00000001", "RSSMRA80A01H501U", "00001", "LB001005", "20"),
             Record("D", CF, "00000001", "VRDLGU75B02F205X", "00002", "DA002002", "VERDI"),
             Record("H", CF, "00000001", "VRDLGU75B02F205X", "00002", "AU001004", "99"),
             Record("Z", "", "", "", "")}
@@ -48,9 +50,9 @@ Public Class ImportaTest
         R.Close()
     End Function
 
-    ' The file's records land in their tables (G split by code into G1/G2/G3 and flagged on D);
-    ' a second import of the same company and type merges into the existing filing under new
-    ' progressives and leaves nothing of the imported one.
+    ' The file's records land in their tables (G split by code into G1/G2/G3 and flagged on D), a
+    ' module carried on two records counting once; a second import of the same company and type
+    ' merges into the existing filing under new progressives and leaves nothing of the imported one.
     <Fact>
     Public Sub TelematicoImportaEFondeNelModelloEsistente()
         Using A As New Archivio
@@ -71,6 +73,9 @@ Public Class ImportaTest
             Assert.Equal(1L, CLng(Leggi(A, "SELECT NMODULIG FROM D WHERE PROGRESSIVO=1")))
             Assert.Equal(1234.5, CDbl(Leggi(A, "SELECT AU001004 FROM H WHERE PROGRESSIVO=1")))
             Assert.Equal(300.0, CDbl(Leggi(A, "SELECT LB001001 FROM L WHERE PROGRESSIVO=1")))
+            Assert.Equal(10.0, CDbl(Leggi(A, "SELECT AU001005 FROM H WHERE PROGRESSIVO=1")))
+            Assert.Equal(1L, CLng(Leggi(A, "SELECT NMODULIH FROM D WHERE PROGRESSIVO=1")))
+            Assert.Equal(1L, CLng(Leggi(A, "SELECT NMODULIL FROM D WHERE PROGRESSIVO=1")))
             Assert.Equal(99.0, CDbl(Leggi(A, "SELECT AU001004 FROM H WHERE PROGRESSIVO=2")))
 
             Using R As New Risposte()
